@@ -153,7 +153,7 @@ Partial Public Class VM2XDataSet
             Me.columnSeriennummer.AllowDBNull = false
             Me.columnBemerkungen.MaxLength = 255
             Me.columnCOM.AllowDBNull = false
-            Me.columnCOM.MaxLength = 6
+            Me.columnCOM.MaxLength = 50
             Me.columnLizenz.MaxLength = 19
             Me.columnDemoUnit.DefaultValue = false
         End Sub
@@ -525,6 +525,130 @@ Partial Public Class VM2XDataSet
             Return rowMessorteRow
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As MessorteDataTable = CType(MyBase.Clone,MessorteDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New MessorteDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnlfdNr = MyBase.Columns("lfdNr")
+            Me.columnBezeichnung = MyBase.Columns("Bezeichnung")
+            Me.columnBemerkung = MyBase.Columns("Bemerkung")
+            Me.columnKennzeichnung = MyBase.Columns("Kennzeichnung")
+            Me.columnNenndrehzahl = MyBase.Columns("Nenndrehzahl")
+            Me.columnNennleistung = MyBase.Columns("Nennleistung")
+            Me.columnFunktion = MyBase.Columns("Funktion")
+            Me.columnProjektNr = MyBase.Columns("ProjektNr")
+            Me.columnAufstellung = MyBase.Columns("Aufstellung")
+            Me.columnWellenkupplung = MyBase.Columns("Wellenkupplung")
+            Me.columnMaschinenartID = MyBase.Columns("MaschinenartID")
+            Me.columnAntriebsartID = MyBase.Columns("AntriebsartID")
+            Me.columnAntriebskonfigurationID = MyBase.Columns("AntriebskonfigurationID")
+            Me.columnDemoOrt = MyBase.Columns("DemoOrt")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnlfdNr = New Global.System.Data.DataColumn("lfdNr", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlfdNr)
+            Me.columnBezeichnung = New Global.System.Data.DataColumn("Bezeichnung", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBezeichnung)
+            Me.columnBemerkung = New Global.System.Data.DataColumn("Bemerkung", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBemerkung)
+            Me.columnKennzeichnung = New Global.System.Data.DataColumn("Kennzeichnung", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKennzeichnung)
+            Me.columnNenndrehzahl = New Global.System.Data.DataColumn("Nenndrehzahl", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNenndrehzahl)
+            Me.columnNennleistung = New Global.System.Data.DataColumn("Nennleistung", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNennleistung)
+            Me.columnFunktion = New Global.System.Data.DataColumn("Funktion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFunktion)
+            Me.columnProjektNr = New Global.System.Data.DataColumn("ProjektNr", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjektNr)
+            Me.columnAufstellung = New Global.System.Data.DataColumn("Aufstellung", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAufstellung)
+            Me.columnWellenkupplung = New Global.System.Data.DataColumn("Wellenkupplung", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWellenkupplung)
+            Me.columnMaschinenartID = New Global.System.Data.DataColumn("MaschinenartID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaschinenartID)
+            Me.columnAntriebsartID = New Global.System.Data.DataColumn("AntriebsartID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAntriebsartID)
+            Me.columnAntriebskonfigurationID = New Global.System.Data.DataColumn("AntriebskonfigurationID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAntriebskonfigurationID)
+            Me.columnDemoOrt = New Global.System.Data.DataColumn("DemoOrt", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDemoOrt)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnlfdNr}, true))
+            Me.columnlfdNr.AutoIncrement = true
+            Me.columnlfdNr.AllowDBNull = false
+            Me.columnlfdNr.ReadOnly = true
+            Me.columnlfdNr.Unique = true
+            Me.columnBezeichnung.AllowDBNull = false
+            Me.columnBezeichnung.MaxLength = 50
+            Me.columnBemerkung.MaxLength = 255
+            Me.columnKennzeichnung.MaxLength = 50
+            Me.columnFunktion.MaxLength = 50
+            Me.columnDemoOrt.DefaultValue = CType(false,Boolean)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MessorteRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MessorteRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.MessorteRowChangedEvent) Is Nothing) Then
+                RaiseEvent MessorteRowChanged(Me, New MessorteRowChangeEvent(CType(e.Row,MessorteRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.MessorteRowChangingEvent) Is Nothing) Then
+                RaiseEvent MessorteRowChanging(Me, New MessorteRowChangeEvent(CType(e.Row,MessorteRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.MessorteRowDeletedEvent) Is Nothing) Then
+                RaiseEvent MessorteRowDeleted(Me, New MessorteRowChangeEvent(CType(e.Row,MessorteRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.MessorteRowDeletingEvent) Is Nothing) Then
+                RaiseEvent MessorteRowDeleting(Me, New MessorteRowChangeEvent(CType(e.Row,MessorteRow), e.Action))
+            End If
+        End Sub
     End Class
     
 End Class

@@ -18,6 +18,14 @@ Partial Public Class frmMain
         tangential
         horizontal
         vertikal
+        Unbekannt
+    End Enum
+
+    Private Enum enNodeType
+        Gerät = 0
+        Projekt = 1
+        Messort = 2
+        Messstelle = 3
     End Enum
 
 #End Region
@@ -394,7 +402,7 @@ Partial Public Class frmMain
                     Case Else
                         Return 4
                 End Select
-            Case "mm/2"
+            Case "mm/s"
                 If HP.Contains("10") Then
                     Return 0
                 Else

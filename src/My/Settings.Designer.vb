@@ -286,9 +286,9 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property PCEVersion() As Boolean
+        Public ReadOnly Property MITEZAVersion() As Boolean
             Get
-                Return CType(Me("PCEVersion"),Boolean)
+                Return CType(Me("MITEZAVersion"),Boolean)
             End Get
         End Property
     End Class
