@@ -1354,7 +1354,6 @@ Partial Class frmMain
         '
         Me.Messstellen_MesswerteBindingSource.DataMember = "Messtellen_Messwerte"
         Me.Messstellen_MesswerteBindingSource.DataSource = Me.MesstellenBindingSource
-        Me.Messstellen_MesswerteBindingSource.Sort = "Datum"
         '
         'MesswerteChart
         '

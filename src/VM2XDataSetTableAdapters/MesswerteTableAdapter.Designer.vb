@@ -154,7 +154,7 @@ Namespace VM2XDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(3) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Messstelle, Bezeichnung_1, Bezeichnung_2, Datum, Effektivwert, Spitzenwert, Einheit, Hochpass, Tiefpass, Gerät, Gerätenummer, MessstellenID, lfdNr, Notiz, BasisKt, DemoMesswert FROM Messwerte"
+            Me._commandCollection(0).CommandText = "SELECT Messstelle, Bezeichnung_1, Bezeichnung_2, Datum, Effektivwert, Spitzenwert, Einheit, Hochpass, Tiefpass, Gerät, Gerätenummer, MessstellenID, lfdNr, Notiz, BasisKt, DemoMesswert FROM Messwerte ORDER BY Datum"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(1).Connection = Me.Connection

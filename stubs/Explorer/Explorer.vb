@@ -1,0 +1,7 @@
+' Stand-in for Windows Explorer, which the program starts with Shell("explorer /e,<folder>") after saving a file:
+' it prints what it was asked to open.
+Module Explorer
+    Sub Main(ByVal args() As String)
+        Console.WriteLine("explorer: " & String.Join(" ", args))
+    End Sub
+End Module
