@@ -1,0 +1,70 @@
+Imports System.Data.SqlServerCe
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Makes a new database file from the program's schema script and points the program's connection string at it.
+''' </summary>
+Public Module TestDatabase
+    Public Function Create() As String
+        Dim strFile As String = Path.Combine(Path.GetTempPath(), "vm2x-test-" & Guid.NewGuid().ToString("N") & ".sdf")
+        Dim strConnection As String = "Data Source=" & strFile
+        File.WriteAllBytes(strFile, {})
+        Using cn As New SqlCeConnection(strConnection)
+            cn.Open()
+            Using cmd As New SqlCeCommand With {.Connection = cn, .CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources", "Database", "VM2X.sql"))}
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Global.VM2x_Measurement_Management.My.MySettings.Default.VM2XConnectionString = strConnection
+        Return strConnection
+    End Function
+
+    Public Function Scalar(ByVal strSql As String) As Object
+        Using cn As New SqlCeConnection(Global.VM2x_Measurement_Management.My.MySettings.Default.VM2XConnectionString)
+            cn.Open()
+            Using cmd As New SqlCeCommand With {.Connection = cn, .CommandText = strSql}
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Module
+
+''' <summary>
+''' Answers the message boxes that the program shows while it lives: records each text and closes the box with Answer.
+''' </summary>
+Public Class MessageBoxes
+    Implements IDisposable
+    Public ReadOnly Texts As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents tmrClose As New Timer With {.Interval = 100, .Enabled = True}
+
+    Private Sub tmrClose_Tick(sender As Object, e As EventArgs) Handles tmrClose.Tick
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If frm.GetType().Name = "MessageBoxForm" Then
+                Texts.Add(CStr(frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
+                frm.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmrClose.Dispose()
+    End Sub
+End Class
+
+Public Module Program
+    ''' <summary>Calls a private member of a form of the program, as its own event handlers do.</summary>
+    Public Function CallPrivate(ByVal target As Object, ByVal strName As String, ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Function
+
+    ''' <summary>Opens the main window on a new database, as the program starts.</summary>
+    Public Function StartMainForm() As frmMain
+        TestDatabase.Create()
+        Dim frm As New frmMain
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+End Module
