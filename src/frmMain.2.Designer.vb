@@ -170,7 +170,7 @@ Partial Class frmMain
         '
         'WellenkupplungCheckBox
         '
-        Me.WellenkupplungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MessorteBindingSource, "Wellenkupplung", True))
+        Me.WellenkupplungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MessorteBindingSource, "Wellenkupplung", True))
         resources.ApplyResources(Me.WellenkupplungCheckBox, "WellenkupplungCheckBox")
         Me.WellenkupplungCheckBox.Name = "WellenkupplungCheckBox"
         Me.hpMain.SetShowHelp(Me.WellenkupplungCheckBox, CType(resources.GetObject("WellenkupplungCheckBox.ShowHelp"), Boolean))
@@ -197,7 +197,7 @@ Partial Class frmMain
         '
         'AufstellungCheckBox
         '
-        Me.AufstellungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MessorteBindingSource, "Aufstellung", True))
+        Me.AufstellungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MessorteBindingSource, "Aufstellung", True))
         resources.ApplyResources(Me.AufstellungCheckBox, "AufstellungCheckBox")
         Me.AufstellungCheckBox.Name = "AufstellungCheckBox"
         Me.hpMain.SetShowHelp(Me.AufstellungCheckBox, CType(resources.GetObject("AufstellungCheckBox.ShowHelp"), Boolean))

@@ -53,6 +53,12 @@ Partial Public Class frmMain
             MesswerteTableAdapter.Fill(Me.VM2XDataSet.Messwerte)
             AddWaitingPoint()
 
+            ' Mono's BindingSource drops a DataMember that InitializeComponent sets before its
+            ' DataSource, so the related lists are named again once the tables are filled.
+            Projekte_MessorteBindingSource.DataMember = "Projekte_Messorte"
+            MessorteMesstellenBindingSource.DataMember = "Messorte_Messtellen"
+            Messstellen_MesswerteBindingSource.DataMember = "Messtellen_Messwerte"
+
             ' Checked after Messorte is filled, so the details group is disabled only when the
             ' database holds no measuring sites.
             If Me.VM2XDataSet.Messorte.Rows.Count = 0 Then
