@@ -12,7 +12,7 @@ Public Module TestDatabase
         File.WriteAllBytes(strFile, {})
         Using cn As New SqlCeConnection(strConnection)
             cn.Open()
-            Using cmd As New SqlCeCommand With {.Connection = cn, .CommandText = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources", "Database", "VM2X.sql"))}
+            Using cmd As New SqlCeCommand With {.Connection = cn, .CommandText = File.ReadAllText(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "Resources", "Database", "VM2X.sql"))}
                 cmd.ExecuteNonQuery()
             End Using
         End Using
