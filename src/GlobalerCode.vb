@@ -234,4 +234,22 @@ Module GlobalerCode
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate is an empty stub; the forms' Validate calls come here to do its work
+    ''' before EndEdit: the focused control's value goes into its data source, a grid commits its cell.
+    ''' </summary>
+    Public Function ValidateActiveControl(ByVal Container As ContainerControl) As Boolean
+        Dim ctl As Control = Container.ActiveControl
+        While TypeOf ctl Is ContainerControl AndAlso CType(ctl, ContainerControl).ActiveControl IsNot Nothing
+            ctl = CType(ctl, ContainerControl).ActiveControl
+        End While
+        If ctl Is Nothing Then Return True
+        Dim dgv As DataGridView = TryCast(If(TypeOf ctl Is DataGridView, ctl, ctl.Parent), DataGridView)
+        If dgv IsNot Nothing Then dgv.EndEdit()
+        For Each b As Binding In ctl.DataBindings
+            b.WriteValue()
+        Next
+        Return True
+    End Function
+
 End Module

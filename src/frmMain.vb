@@ -43,4 +43,8 @@ Partial Public Class frmMain
     Dim ceconn As SqlCeConnection
 #End Region
 
+    Public Shadows Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
 End Class

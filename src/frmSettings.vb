@@ -3,6 +3,10 @@ Imports System.ComponentModel
 Public Class frmSettings
     Dim myOriginalBackcolor As Color
 
+    Public Shadows Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub frmSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         For Each ctl As Control In gbCompany.Controls
