@@ -1,4 +1,20 @@
+Imports Res = VM2x_Measurement_Management.My.Resources.Resources
+
 Public Class MainFormTests
+    Private Shared Function Count(ByVal strTable As String) As Integer
+        Return CInt(TestDatabase.Scalar("SELECT COUNT(*) FROM " & strTable))
+    End Function
+
+    Private Shared Function StartWithDemoData(ByVal boxes As MessageBoxes) As frmMain
+        Dim frm As frmMain = StartMainForm()
+        CallPrivate(frm, "tsmiCreateRecordSample_Click", Nothing, EventArgs.Empty)
+        Return frm
+    End Function
+
+    Private Shared Function Node(ByVal tnParent As TreeNode, ByVal strTag As String) As TreeNode
+        Return tnParent.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = strTag)
+    End Function
+
     <Fact>
     Public Sub StartSeedsTheLookupTablesAndBuildsTheTree()
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
@@ -7,6 +23,162 @@ Public Class MainFormTests
             Assert.Equal(5, frm.VM2XDataSet.Achslagen.Count)
             Assert.Equal(4, frm.tvMain.Nodes.Count)
             Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DemoDataSetIsCreatedAndDeleted()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            Assert.Equal({3, 8, 36, 180}, {Count("Projekte"), Count("Messorte"), Count("Messtellen"), Count("Messwerte")})
+            Assert.Equal(3, frm.tvMain.Nodes(1).Nodes.Count)
+            CallPrivate(frm, "tsmiDeleteRecordSample_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({0, 0, 0, 0}, {Count("Projekte"), Count("Messorte"), Count("Messtellen"), Count("Messwerte")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TreeSelectionOpensTheRowAndStateIconsFollowTheLimits()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            ' Site 1 has the limits 1.8, 4.5 and 9.3: 1 lies below A/B, 5 in zone C and 20 past C/D.
+            TestDatabase.Scalar("UPDATE Messwerte SET Effektivwert = 5 WHERE MessstellenID <= 4")
+            TestDatabase.Scalar("UPDATE Messwerte SET Effektivwert = 1 WHERE MessstellenID = 1")
+            TestDatabase.Scalar("UPDATE Messwerte SET Effektivwert = 20 WHERE MessstellenID = 3")
+            CallPrivate(frm, "FillTreeView")
+            Dim tnSite As TreeNode = Node(frm.tvMain.Nodes(2), "2-1")
+            Assert.Equal({0, 1, 2, 1}, tnSite.Nodes.Cast(Of TreeNode).Select(Function(n) n.StateImageIndex).ToArray())
+            Assert.Equal(2, tnSite.StateImageIndex)
+
+            frm.tvMain.SelectedNode = Node(tnSite, "3-3")
+            Assert.Same(frm.tpMesspunkte, frm.tcMain.SelectedTab)
+            Assert.Equal(3, CInt(CType(frm.MesstellenBindingSource.Current, DataRowView)("lfdNr")))
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-2")
+            Assert.Same(frm.tpProjects, frm.tcMain.SelectedTab)
+            Assert.Equal(2, CInt(CType(frm.ProjekteBindingSource.Current, DataRowView)("ProjektID")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchSelectsTheFirstMatchOrSaysThatNothingMatches()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.txtSuchfeld.Text = "Generator Windrad II"
+            CallPrivate(frm, "btnFind_Click", Nothing, EventArgs.Empty)
+            Assert.Equal("Generator Windrad II", frm.tvMain.SelectedNode.Text)
+            Assert.True(frm.tvMain.SelectedNode.Parent.IsExpanded)
+            frm.txtSuchfeld.Text = ""
+            CallPrivate(frm, "btnFind_Click", Nothing, EventArgs.Empty)
+            frm.txtSuchfeld.Text = "no such node"
+            CallPrivate(frm, "btnFind_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({Res.strNoMatch}, boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProjectNameMustBeUniqueAndIsSavedOnEnter()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-2")
+            Dim txt As TextBox = frm.txtProjektBezeichnung
+            Assert.False(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = ""}))
+            Assert.False(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = "Windpark Dresden der Windkraft Muster AG"}))
+            Assert.True(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = txt.Text}))
+            txt.Focus()
+            txt.Text = "Gaskraftwerk Nord"
+            CallPrivate(frm, "txtProjekt_KeyUp", txt, New KeyEventArgs(Keys.Enter))
+            Assert.Equal("Gaskraftwerk Nord", TestDatabase.Scalar("SELECT Bezeichnung FROM Projekte WHERE ProjektID = 2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InputChecksOfSitesAndPoints()
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            ' Rated speed and power: whole numbers from 0, an empty box becomes "-".
+            For Each strCase In {"-", "1500", "0"}
+                Assert.True(CallPrivate(frm, "ValidateNundP", New TextBox With {.Text = strCase}), strCase)
+            Next
+            For Each strCase In {"1.5", "1,5", "abc", "-5"}
+                Assert.False(CallPrivate(frm, "ValidateNundP", New TextBox With {.Text = strCase}), strCase)
+            Next
+            Dim txtEmpty As New TextBox
+            Assert.True(CallPrivate(frm, "ValidateNundP", txtEmpty))
+            Assert.Equal("-", txtEmpty.Text)
+
+            ' ID parts keep A-Z, digits and spaces only.
+            Dim txtID As New TextBox With {.Text = "ab1 C"}
+            Assert.False(CallPrivate(frm, "ValidateTextBox", txtID))
+            Assert.Equal("1 C", txtID.Text)
+
+            ' Zone limits: a number or "-", coloured by their zone.
+            Dim txtLimit As New TextBox With {.Name = "txtZoneLimitBC", .Text = "7.1"}
+            Assert.True(CallPrivate(frm, "ValidateLimitTextBox", txtLimit))
+            Assert.Equal(Drawing.Color.Orange, txtLimit.BackColor)
+            Assert.False(CallPrivate(frm, "ValidateLimitTextBox", New TextBox With {.Text = "x"}))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MimosaCodeIsBuiltFromItsParts()
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Dim tAxis As Type = GetType(frmMain).GetNestedType("Messachslage", Reflection.BindingFlags.NonPublic)
+            Assert.Equal("M1XX005AC090RN", CallPrivate(frm, "MIMOSA", "M1", "5", "90", [Enum].ToObject(tAxis, 0), True))
+            Assert.Equal("PUMP1XXXACXXXXR", CallPrivate(frm, "MIMOSA", "PUMP1", "0", "-", [Enum].ToObject(tAxis, 5), False))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PointsAreMovedAndReadingsAssignedToAVirtualVMiD()
+        Using boxes As New MessageBoxes
+            StartWithDemoData(boxes).Dispose()
+            ' Mono binds the related grids to their columns when the form starts, so this job runs on
+            ' data that was there at the start, as after a restart.
+            Using frm As frmMain = StartMainForm(False)
+                frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
+                GetType(frmMain).GetField("bMesspunktändern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(frm, True)
+                CallPrivate(frm, "tpMesspunkte_Enter", Nothing, EventArgs.Empty)
+                frm.dgvMesstellen.ClearSelection()
+                frm.dgvMesstellen.Rows(0).Selected = True
+                frm.tscbxNeuerMessort.SelectedIndex = 7
+                Assert.Equal(8, CInt(TestDatabase.Scalar("SELECT MessOrtID FROM Messtellen WHERE lfdNr = 1")))
+
+                CallPrivate(frm, "CreateAVirtualVMiDToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+                Assert.Equal({"Virtual VMiD 000" & Res.strCreated}, boxes.Texts)
+                Dim iVirtual As Integer = CInt(TestDatabase.Scalar("SELECT lfdNr FROM Messtellen WHERE ID = 'Virtual VMiD 000'"))
+
+                frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-2")
+                frm.dgvMessstellen_Messwerte.ClearSelection()
+                frm.dgvMessstellen_Messwerte.Rows(0).Selected = True
+                frm.dgvMessstellen_Messwerte.Rows(1).Selected = True
+                Assert.True(CallPrivate(frm, "FillVirtualVMiD"))
+                frm.tscbxVirtualVMiD.SelectedIndex = 0
+                Assert.Equal(2, Count("Messwerte WHERE MessstellenID = " & iVirtual & " AND Messstelle = 'Virtual VMiD 000'"))
+                Assert.Equal(3, Count("Messwerte WHERE MessstellenID = 2"))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadingsAreFilteredByTheDateRange()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
+            ' The demo readings of point 1 are taken on 10 to 14 March 2011.
+            frm.dtpStart.Value = #3/11/2011#
+            frm.dtpEnde.Value = #3/12/2011#
+            CallPrivate(frm, "SetMeasurementFilter")
+            Assert.Equal(2, frm.Messstellen_MesswerteBindingSource.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitSavesPendingEditsAndTheTreeState()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.VM2XDataSet.Projekte(0).Beschreibung = "pending"
+            frm.tvMain.Nodes(1).Expand()
+            Node(frm.tvMain.Nodes(1), "1-2").Expand()
+            CallPrivate(frm, "BeendenToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        End Using
+        Assert.Equal(1, Count("Projekte WHERE Beschreibung = 'pending'"))
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm(False)
+            Assert.True(frm.tvMain.Nodes(1).IsExpanded)
+            Assert.True(Node(frm.tvMain.Nodes(1), "1-2").IsExpanded)
+            Assert.False(Node(frm.tvMain.Nodes(1), "1-1").IsExpanded)
         End Using
     End Sub
 End Class

@@ -60,9 +60,9 @@ Public Module Program
     End Function
 
     ''' <summary>Opens the main window on a new database, as the program starts.</summary>
-    Public Function StartMainForm() As frmMain
-        TestDatabase.Create()
-        Dim frm As New frmMain
+    Public Function StartMainForm(Optional ByVal bNewDatabase As Boolean = True) As frmMain
+        If bNewDatabase Then TestDatabase.Create()
+        Dim frm As frmMain = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmMain
         frm.Show()
         Application.DoEvents()
         Return frm
