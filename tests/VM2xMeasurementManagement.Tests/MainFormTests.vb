@@ -27,6 +27,37 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub SettingsApplySavesAndCancelDiscards()
+        Dim mySettings = Global.VM2x_Measurement_Management.My.MySettings.Default
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Try
+                Dim settings As frmSettings = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmSettings
+                settings.txtFirma.Text = "Acme Vibration GmbH"
+                settings.rbPEAK.Checked = True
+                settings.MaschinenartTextBox.Focus()
+                settings.MaschinenartTextBox.Text = "Motor X"
+                CallPrivate(settings, "btnÜbernehmen_Click", Nothing, EventArgs.Empty)
+                Assert.Equal("Acme Vibration GmbH", mySettings.Firma)
+                Assert.False(mySettings.RMS)
+                Assert.Equal(1, Count("Maschinenarten WHERE Maschinenart = 'Motor X'"))
+                Assert.Equal("Motor X", frm.VM2XDataSet.Maschinenarten.Rows(0)("Maschinenart"))
+
+                settings = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmSettings
+                settings.Show()
+                Assert.Equal("Acme Vibration GmbH", settings.txtFirma.Text)
+                settings.MaschinenartTextBox.Focus()
+                settings.MaschinenartTextBox.Text = "Pump Y"
+                settings.Validate()
+                CallPrivate(settings, "btnCancel_Click", Nothing, EventArgs.Empty)
+                Assert.Equal(0, Count("Maschinenarten WHERE Maschinenart = 'Pump Y'"))
+            Finally
+                mySettings.Firma = ""
+                mySettings.RMS = True
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DemoDataSetIsCreatedAndDeleted()
         Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
             Assert.Equal({3, 8, 36, 180}, {Count("Projekte"), Count("Messorte"), Count("Messtellen"), Count("Messwerte")})
