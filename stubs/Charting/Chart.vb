@@ -42,6 +42,21 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Next
             IsShowPointValues = True
             AddHandler PointValueEvent, AddressOf OnPointValue
+            If IsHandleCreated Then DestroyHandle()
+        End Sub
+
+        ''' <summary>
+        ''' ZedGraphControl makes its window when it is built and draws on it to fit a new size; under Mono a window made
+        ''' before the form's stays outside the form when the chart starts hidden. So the window waits for the form, and the
+        ''' pane is fitted once it is there.
+        ''' </summary>
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            If IsHandleCreated Then MyBase.OnSizeChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            MyBase.OnSizeChanged(e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -102,7 +117,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Next
             p.XAxis.Type = If(isDate, AxisType.Date, AxisType.Linear)
             p.Border.IsVisible = BorderlineDashStyle <> ChartDashStyle.NotSet : p.Border.Color = BorderlineColor
-            AxisChange()
+            p.AxisChange()
             Invalidate()
         End Sub
 
