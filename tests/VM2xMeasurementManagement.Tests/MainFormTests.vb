@@ -32,9 +32,10 @@ Public Class MainFormTests
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
             Try
                 Dim settings As frmSettings = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmSettings
+                settings.Show()
                 settings.txtFirma.Text = "Acme Vibration GmbH"
                 settings.rbPEAK.Checked = True
-                settings.MaschinenartTextBox.Focus()
+                settings.ActiveControl = settings.MaschinenartTextBox
                 settings.MaschinenartTextBox.Text = "Motor X"
                 CallPrivate(settings, "btnÜbernehmen_Click", Nothing, EventArgs.Empty)
                 Assert.Equal("Acme Vibration GmbH", mySettings.Firma)
@@ -45,7 +46,7 @@ Public Class MainFormTests
                 settings = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmSettings
                 settings.Show()
                 Assert.Equal("Acme Vibration GmbH", settings.txtFirma.Text)
-                settings.MaschinenartTextBox.Focus()
+                settings.ActiveControl = settings.MaschinenartTextBox
                 settings.MaschinenartTextBox.Text = "Pump Y"
                 settings.Validate()
                 CallPrivate(settings, "btnCancel_Click", Nothing, EventArgs.Empty)
@@ -111,7 +112,7 @@ Public Class MainFormTests
             Assert.False(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = ""}))
             Assert.False(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = "Windpark Dresden der Windkraft Muster AG"}))
             Assert.True(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = txt.Text}))
-            txt.Focus()
+            frm.ActiveControl = txt
             txt.Text = "Gaskraftwerk Nord"
             CallPrivate(frm, "txtProjekt_KeyUp", txt, New KeyEventArgs(Keys.Enter))
             Assert.Equal("Gaskraftwerk Nord", TestDatabase.Scalar("SELECT Bezeichnung FROM Projekte WHERE ProjektID = 2"))

@@ -61,6 +61,9 @@ Public Module Program
 
     ''' <summary>Opens the main window on a new database, as the program starts.</summary>
     Public Function StartMainForm(Optional ByVal bNewDatabase As Boolean = True) As frmMain
+        For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
+            frmOpen.Dispose()
+        Next
         If bNewDatabase Then TestDatabase.Create()
         Dim frm As frmMain = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmMain
         frm.Show()
