@@ -53,11 +53,6 @@ Partial Public Class frmMain
             MesswerteTableAdapter.Fill(Me.VM2XDataSet.Messwerte)
             AddWaitingPoint()
 
-            ' Mono's BindingSource drops a DataMember that InitializeComponent sets before its
-            ' DataSource, so the related lists are named again once the tables are filled.
-            Projekte_MessorteBindingSource.DataMember = "Projekte_Messorte"
-            MessorteMesstellenBindingSource.DataMember = "Messorte_Messtellen"
-            Messstellen_MesswerteBindingSource.DataMember = "Messtellen_Messwerte"
 
             ' Checked after Messorte is filled, so the details group is disabled only when the
             ' database holds no measuring sites.
@@ -293,6 +288,30 @@ Partial Public Class frmMain
             AchslagenTableAdapter.Fill(Me.VM2XDataSet.Achslagen)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono's BindingSource drops a DataMember that InitializeComponent sets before its DataSource, and it cannot
+    ''' bind a relation while the parent has no rows. Once the parent has rows, the relation and its grid are bound
+    ''' anew; a relation that is bound as a DataView is left alone.
+    ''' </summary>
+    Private Sub BindRelation(ByVal bsParent As BindingSource, ByVal bsChild As BindingSource, ByVal strRelation As String, ByVal dgvChild As DataGridView)
+        If bsParent.Count = 0 OrElse bsChild.DataSource IsNot bsParent OrElse TypeOf bsChild.List Is DataView Then Exit Sub
+        dgvChild.DataSource = Nothing
+        bsChild.DataMember = strRelation
+        dgvChild.DataSource = bsChild
+    End Sub
+
+    Private Sub ProjekteBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles ProjekteBindingSource.ListChanged
+        BindRelation(ProjekteBindingSource, Projekte_MessorteBindingSource, "Projekte_Messorte", dgvProjekte_Messorte)
+    End Sub
+
+    Private Sub MessorteBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles MessorteBindingSource.ListChanged
+        BindRelation(MessorteBindingSource, MessorteMesstellenBindingSource, "Messorte_Messtellen", dgvMessort_Messstellen)
+    End Sub
+
+    Private Sub MesstellenBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles MesstellenBindingSource.ListChanged
+        BindRelation(MesstellenBindingSource, Messstellen_MesswerteBindingSource, "Messtellen_Messwerte", dgvMessstellen_Messwerte)
     End Sub
 
     ''' <summary>

@@ -157,32 +157,27 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub PointsAreMovedAndReadingsAssignedToAVirtualVMiD()
-        Using boxes As New MessageBoxes
-            StartWithDemoData(boxes).Dispose()
-            ' Mono binds the related grids to their columns when the form starts, so this job runs on
-            ' data that was there at the start, as after a restart.
-            Using frm As frmMain = StartMainForm(False)
-                frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
-                GetType(frmMain).GetField("bMesspunktändern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(frm, True)
-                CallPrivate(frm, "tpMesspunkte_Enter", Nothing, EventArgs.Empty)
-                frm.dgvMesstellen.ClearSelection()
-                frm.dgvMesstellen.Rows(0).Selected = True
-                frm.tscbxNeuerMessort.SelectedIndex = 7
-                Assert.Equal(8, CInt(TestDatabase.Scalar("SELECT MessOrtID FROM Messtellen WHERE lfdNr = 1")))
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
+            GetType(frmMain).GetField("bMesspunktändern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(frm, True)
+            CallPrivate(frm, "tpMesspunkte_Enter", Nothing, EventArgs.Empty)
+            frm.dgvMesstellen.ClearSelection()
+            frm.dgvMesstellen.Rows(0).Selected = True
+            frm.tscbxNeuerMessort.SelectedIndex = 7
+            Assert.Equal(8, CInt(TestDatabase.Scalar("SELECT MessOrtID FROM Messtellen WHERE lfdNr = 1")))
 
-                CallPrivate(frm, "CreateAVirtualVMiDToolStripMenuItem_Click", Nothing, EventArgs.Empty)
-                Assert.Equal({"Virtual VMiD 000" & Res.strCreated}, boxes.Texts)
-                Dim iVirtual As Integer = CInt(TestDatabase.Scalar("SELECT lfdNr FROM Messtellen WHERE ID = 'Virtual VMiD 000'"))
+            CallPrivate(frm, "CreateAVirtualVMiDToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"Virtual VMiD 000" & Res.strCreated}, boxes.Texts)
+            Dim iVirtual As Integer = CInt(TestDatabase.Scalar("SELECT lfdNr FROM Messtellen WHERE ID = 'Virtual VMiD 000'"))
 
-                frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-2")
-                frm.dgvMessstellen_Messwerte.ClearSelection()
-                frm.dgvMessstellen_Messwerte.Rows(0).Selected = True
-                frm.dgvMessstellen_Messwerte.Rows(1).Selected = True
-                Assert.True(CallPrivate(frm, "FillVirtualVMiD"))
-                frm.tscbxVirtualVMiD.SelectedIndex = 0
-                Assert.Equal(2, Count("Messwerte WHERE MessstellenID = " & iVirtual & " AND Messstelle = 'Virtual VMiD 000'"))
-                Assert.Equal(3, Count("Messwerte WHERE MessstellenID = 2"))
-            End Using
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-2")
+            frm.dgvMessstellen_Messwerte.ClearSelection()
+            frm.dgvMessstellen_Messwerte.Rows(0).Selected = True
+            frm.dgvMessstellen_Messwerte.Rows(1).Selected = True
+            Assert.True(CallPrivate(frm, "FillVirtualVMiD"))
+            frm.tscbxVirtualVMiD.SelectedIndex = 0
+            Assert.Equal(2, Count("Messwerte WHERE MessstellenID = " & iVirtual & " AND Messstelle = 'Virtual VMiD 000'"))
+            Assert.Equal(3, Count("Messwerte WHERE MessstellenID = 2"))
         End Using
     End Sub
 
