@@ -985,7 +985,7 @@ Partial Class frmMain
         '
         'BewegungsrichtungCheckBox
         '
-        Me.BewegungsrichtungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MesstellenBindingSource, "Bewegungsrichtung", True))
+        Me.BewegungsrichtungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MesstellenBindingSource, "Bewegungsrichtung", True))
         resources.ApplyResources(Me.BewegungsrichtungCheckBox, "BewegungsrichtungCheckBox")
         Me.BewegungsrichtungCheckBox.Name = "BewegungsrichtungCheckBox"
         Me.hpMain.SetShowHelp(Me.BewegungsrichtungCheckBox, CType(resources.GetObject("BewegungsrichtungCheckBox.ShowHelp"), Boolean))

@@ -42,6 +42,26 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Next
             IsShowPointValues = True
             AddHandler PointValueEvent, AddressOf OnPointValue
+            DestroyHandle()
+        End Sub
+
+        ''' <summary>
+        ''' ZedGraph makes the window in its constructor and again when sized (CreateGraphics), before the chart's
+        ''' parent has one, and Mono then keeps that window apart from the parent's: the constructor drops it, and
+        ''' until the window is made with the parent's, the pane is sized with a bitmap's Graphics (and
+        ''' ZedGraph's own sizing runs once the window is made).
+        ''' </summary>
+        Protected Overrides Sub OnResize(e As EventArgs)
+            If IsHandleCreated Then MyBase.OnResize(e) : Return
+            If MasterPane Is Nothing Then Return
+            Using b As New Bitmap(1, 1), g = Graphics.FromImage(b)
+                MasterPane.ReSize(g, New RectangleF(0, 0, Width, Height))
+            End Using
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            MyBase.OnResize(e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
