@@ -10,6 +10,6 @@ exe=src/bin/Debug/net48/VM2xMeasurementManagement.exe
 [ -f "$exe" ] || dotnet build src -nologo -v q
 db="/Users/Public/Documents/Belvora Torlebex/VM2XDB/Resources/Database/VM2X.sdf"
 [ -f "$db" ] || { mkdir -p "$(dirname "$db")"; sqlite3 "$db" < src/Resources/Database/VM2X.sql; }
-[ -f stubs/Explorer/bin/explorer ] || { dotnet build stubs/Explorer -nologo -v q; ln -sf Debug/net48/explorer.exe stubs/Explorer/bin/explorer; }
+[ -x stubs/Explorer/bin/explorer ] || { dotnet build stubs/Explorer -nologo -v q; chmod +x stubs/Explorer/bin/Debug/net48/explorer.exe; ln -sf Debug/net48/explorer.exe stubs/Explorer/bin/explorer; }
 export MONO_IOMAP=all PATH="$PWD/stubs/Explorer/bin:$PATH"
 exec stubs/VM2xDevice/run-with-device.sh mono "$exe" "$@"

@@ -18,9 +18,6 @@ Partial Public Class frmMain
         bClosing = True
         Cursor = Cursors.WaitCursor
         MesstellenTableAdapter.Fill(VM2XDataSet.Messtellen)
-        ' Mono binds a related list to its parent's own rows while the parent is empty (as at start), so the
-        ' readings are bound to the point's relation anew once the points are loaded.
-        Messstellen_MesswerteBindingSource.DataMember = "" : Messstellen_MesswerteBindingSource.DataMember = "Messtellen_Messwerte"
         Refresh()
         ' With no points there is nothing to edit, so the details group is disabled.
         If VM2XDataSet.Messtellen.Rows.Count = 0 Then

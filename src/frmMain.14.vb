@@ -400,6 +400,16 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
+    ''' Mono binds a related list to its parent's own rows while the parent is empty (as at start): once points
+    ''' are there, the readings and their grid are bound to the point's relation anew.
+    ''' </summary>
+    Private Sub MesstellenBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles MesstellenBindingSource.ListChanged
+        If MesstellenBindingSource.Count = 0 OrElse Not TypeOf Messstellen_MesswerteBindingSource.List Is BindingSource Then Exit Sub
+        Messstellen_MesswerteBindingSource.DataMember = "" : Messstellen_MesswerteBindingSource.DataMember = "Messtellen_Messwerte"
+        dgvMessstellen_Messwerte.DataSource = Nothing : dgvMessstellen_Messwerte.DataSource = Messstellen_MesswerteBindingSource
+    End Sub
+
+    ''' <summary>
     ''' Having this handler at all stops the grid from showing its default error dialog.
     ''' </summary>
     Private Sub MesstellenDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvMesstellen.DataError

@@ -163,8 +163,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         ''' the image is written with the PNG encoder, the closest lossless format Mono can write.
         ''' </summary>
         Public Sub SaveImage(imageFileName As String, format As ImageFormat)
-            Using img = GetChartImage()
-                img.Save(imageFileName, If(format.Equals(ImageFormat.Emf), ImageFormat.Png, format))
+            ' Written through a FileStream so that Mono maps a Windows path (backslashes) as for any file; libgdiplus would not.
+            Using img = GetChartImage(), fs As New IO.FileStream(imageFileName, IO.FileMode.Create)
+                img.Save(fs, If(format.Equals(ImageFormat.Emf), ImageFormat.Png, format))
             End Using
         End Sub
 
