@@ -41,20 +41,29 @@ Public Class frmAbout
     ''' both handlers in step with the edition test in About_Load.
     ''' </summary>
     Private Sub llPELSANOR_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llPELSANOR.LinkClicked
-        If True = My.Settings.MITEZAVersion Then
-            Process.Start(My.Resources.strInternetMITEZA)
-        Else
-            Process.Start(My.Resources.strInternet)
-        End If
+        ' Without a web browser Process.Start throws; a notice is shown instead, as for the support request.
+        Try
+            If True = My.Settings.MITEZAVersion Then
+                Process.Start(My.Resources.strInternetMITEZA)
+            Else
+                Process.Start(My.Resources.strInternet)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(My.Resources.strNoCompatibleProgram, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
         Close()
     End Sub
 
     Private Sub pbPELSANOR_MouseClick(sender As Object, e As MouseEventArgs) Handles pbPELSANOR.MouseClick
-        If True = My.Settings.MITEZAVersion Then
-            Process.Start(My.Resources.strInternetMITEZA)
-        Else
-            Process.Start(My.Resources.strInternet)
-        End If
+        Try
+            If True = My.Settings.MITEZAVersion Then
+                Process.Start(My.Resources.strInternetMITEZA)
+            Else
+                Process.Start(My.Resources.strInternet)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(My.Resources.strNoCompatibleProgram, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
 
         Close()
     End Sub
