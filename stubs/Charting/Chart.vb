@@ -42,21 +42,26 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Next
             IsShowPointValues = True
             AddHandler PointValueEvent, AddressOf OnPointValue
-            If IsHandleCreated Then DestroyHandle()
+            DestroyHandle()
         End Sub
 
         ''' <summary>
-        ''' ZedGraphControl makes its window when it is built and draws on it to fit a new size; under Mono a window made
-        ''' before the form's stays outside the form when the chart starts hidden. So the window waits for the form, and the
-        ''' pane is fitted once it is there.
+        ''' ZedGraph makes the window in its constructor and again when sized (CreateGraphics), before the chart's
+        ''' parent has one, and Mono then keeps that window apart from the parent's: the constructor drops it, and
+        ''' until the window is made with the parent's, the pane is sized with a bitmap's Graphics (and
+        ''' ZedGraph's own sizing runs once the window is made).
         ''' </summary>
-        Protected Overrides Sub OnSizeChanged(e As EventArgs)
-            If IsHandleCreated Then MyBase.OnSizeChanged(e)
+        Protected Overrides Sub OnResize(e As EventArgs)
+            If IsHandleCreated Then MyBase.OnResize(e) : Return
+            If MasterPane Is Nothing Then Return
+            Using b As New Bitmap(1, 1), g = Graphics.FromImage(b)
+                MasterPane.ReSize(g, New RectangleF(0, 0, Width, Height))
+            End Using
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
-            MyBase.OnSizeChanged(e)
+            MyBase.OnResize(e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -158,8 +163,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         ''' the image is written with the PNG encoder, the closest lossless format Mono can write.
         ''' </summary>
         Public Sub SaveImage(imageFileName As String, format As ImageFormat)
-            Using img = GetChartImage()
-                img.Save(imageFileName, If(format.Equals(ImageFormat.Emf), ImageFormat.Png, format))
+            ' Written through a FileStream so that Mono maps a Windows path (backslashes) as for any file; libgdiplus would not.
+            Using img = GetChartImage(), fs As New IO.FileStream(imageFileName, IO.FileMode.Create)
+                img.Save(fs, If(format.Equals(ImageFormat.Emf), ImageFormat.Png, format))
             End Using
         End Sub
 
