@@ -399,15 +399,16 @@ Public Class frmExport
 
             Try
                 ' The combo text has the form built in FillDeviceComboBox, type & " #" & serial.
-                ' The type is taken as its first 4 characters and the serial as exactly 6
-                ' characters after '#'. A shorter entry makes Substring throw. The empty Catch
-                ' then leaves str_Port empty, and the device-not-found message follows.
+                ' The type is taken as its first 4 characters and the serial as the digits after
+                ' '#' (any number of them, as CStr writes it). Without a chosen entry the empty
+                ' Catch leaves str_Port empty, and the device-not-found message follows.
                 Dim str_type As String = cbxDevices.SelectedItem.ToString.Substring(0, 4)
-                Dim int_Serialnumber As Integer = CInt(cbxDevices.SelectedItem.ToString.Substring(cbxDevices.SelectedItem.ToString.IndexOf("#") + 1, 6))
+                Dim int_Serialnumber As Integer = CInt(cbxDevices.SelectedItem.ToString.Substring(cbxDevices.SelectedItem.ToString.IndexOf("#") + 1))
                 For Each PortName As String In My.Computer.Ports.SerialPortNames
-                    ' A port counts as the selected device only when GetDeviceID returns an empty
-                    ' string for the type and serial number taken from the combo entry.
-                    If GetDeviceID(PortName, str_type, int_Serialnumber, #1/1/2012#, "001.001") = "" Then
+                    ' A port counts as the selected device only when the device answering there
+                    ' has the type and serial number taken from the combo entry.
+                    Dim str_PortType As String = "", int_PortSerial As Integer
+                    If GetDeviceID(PortName, str_PortType, int_PortSerial, #1/1/2012#, "001.001") = "" AndAlso str_PortType = str_type AndAlso int_PortSerial = int_Serialnumber Then
                         str_Port = PortName
                         Exit For
                     End If

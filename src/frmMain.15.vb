@@ -410,7 +410,7 @@ Partial Public Class frmMain
                 End If
             Case "mm"
                 Return 5
-            Case "1/min - °C"
+            Case "1/min"
                 Return 6
             Case ""
                 Return 7

@@ -1,0 +1,202 @@
+<Assembly: DisposeForms>
+
+''' <summary>
+''' After every test of the assembly: disposes the forms a job left open and the program's default form instances
+''' (My.Forms), so that no form is left to the finalizer when the test domain unloads (a form finalized then may throw
+''' on the finalizer thread, and the runner ends before its summary).
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public NotInheritable Class DisposeFormsAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(ByVal methodUnderTest As Reflection.MethodInfo)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            frm.Dispose()
+        Next
+        Dim forms As Object = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        For Each field In forms.GetType().GetFields()
+            CType(field.GetValue(forms), Form)?.Dispose()
+            field.SetValue(forms, Nothing)
+        Next
+    End Sub
+End Class
+
+''' <summary>
+''' The device jobs against the stand-in device (stubs/VM2xDevice), which each test starts on /dev/ttyUSB0 of the
+''' private /dev that tests/run gives the runner. Licensed paths begin behind CheckLicence; no key is ever made.
+''' </summary>
+Public Class DeviceTests
+    Private Const Port As String = "/dev/ttyUSB0"
+
+    ''' <summary>The stand-in device on Port, started as run-with-device.sh starts it; settings override its data.</summary>
+    Private NotInheritable Class Device
+        Implements IDisposable
+        Public ReadOnly Data As String = Path.GetTempFileName()
+        Private ReadOnly prcSocat As Process
+
+        Public Sub New(ParamArray settings() As String)
+            File.WriteAllLines(Data, {"type=VM25", "serial=123456", "firmware=001.002", "calibrated=Mar 2013",
+                "P|101|PUMP 1|MOTOR DE|0", "P|102|PUMP 1|MOTOR NDE|4", "M|101|10.03.13 07:05|2.345|3.316|0",
+                "M|101|10.04.13 07:10|2.871|4.060|0", "M|103|11.04.13 08:00|1480|1480|6", "K|102|01.03.13 08:00|11.00|15.56"})
+            prcSocat = Process.Start("socat", "pty,link=" & Port & ",raw,echo=0,mode=0666 ""EXEC:mono " &
+                Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VM2xDevice.exe") & " " & Data & " " & String.Join(" ", settings) & """")
+            For i = 1 To 100
+                If File.Exists(Data & ".state") AndAlso File.Exists(Port) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+        End Sub
+
+        Public Function Records(ByVal strKind As String) As String()
+            Return File.ReadAllLines(Data & ".state").Where(Function(l) l.StartsWith(strKind & "|")).ToArray()
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Process.Start("kill", CStr(prcSocat.Id)).WaitForExit()
+            prcSocat.WaitForExit()
+        End Sub
+    End Class
+
+    ''' <summary>Refreshes the devices; then lets frmProgress (a default instance) fade out and close, as the program does.</summary>
+    Private Shared Sub Refresh(ByVal frm As frmMain)
+        CallPrivate(frm, "tsbtnRefresh_Click", Nothing, EventArgs.Empty)
+        For i = 1 To 300
+            If Not Application.OpenForms.OfType(Of frmProgress).Any() Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Function Download(ByVal intSelector As Integer) As Byte()
+        Dim method = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.GlobalerCode").GetMethod("GetVM2XData")
+        Dim args() As Object = {Port, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
+        Assert.Equal("", method.Invoke(Nothing, args))
+        Return args(1)
+    End Function
+
+    Private Shared Function Latin1(ByVal strText As String) As Byte()
+        Return Text.Encoding.GetEncoding(28591).GetBytes(strText)
+    End Function
+
+    <Fact>
+    Public Sub RefreshAddsTheDeviceUpdatesItAndDownloadsBehindTheLicence()
+        Using dev As New Device, boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Refresh(frm)
+            frm.GeräteTableAdapter.UpdateComPortAndCalDate("COM9", #1/1/2010#, "000.900", "VM25", 123456)
+            Refresh(frm)
+            Dim row As DataRow = frm.VM2XDataSet.Geräte.Single()
+            Assert.Equal({Port, "001.002", "2013-03-01"}, {row("COM"), row("Version"), CDate(row("CalDate")).ToString("yyyy-MM-dd")})
+            Assert.Equal({"VM25 #123456:" & vbNewLine & boxes.Texts(1), boxes.Texts(1)}, boxes.Texts)
+
+            ' behind CheckLicence: the download as tsbtnRefresh_Click makes it
+            CallPrivate(frm, "StoreMeasurementPoints", Download(0))
+            CallPrivate(frm, "StoreMeasurements", Download(2), True)
+            CallPrivate(frm, "StoreMeasurements", Download(1), False)
+            Assert.Equal("0000000000000101 PUMP 1     MOTOR DE   0;0000000000000102 PUMP 1     MOTOR NDE  4;0000000000000103 6", TestDatabase.Scalar("SELECT group_concat(ID || ' ' || CASE WHEN ID LIKE '%103' THEN '' ELSE Bezeichnung_1 || ' ' || Bezeichnung_2 || ' ' END || Messmodus, ';') FROM Messtellen"))
+            Assert.Equal("0000000000000101 2013-03-10 07:05 2.345 3.316 mm/s 0;0000000000000101 2013-04-10 07:10 2.871 4.06 mm/s 0;0000000000000103 2013-04-11 08:00 1480 1480 1/min 0;0000000000000102 2013-03-01 08:00 11 15.56 m/s^2 1",
+                         TestDatabase.Scalar("SELECT group_concat(Messstelle || ' ' || substr(Datum, 1, 16) || ' ' || printf('%g %g', Effektivwert, Spitzenwert) || ' ' || Einheit || ' ' || BasisKt, ';') FROM (SELECT * FROM Messwerte ORDER BY BasisKt, Datum)"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RefreshWithARefusingDeviceFindsNone()
+        Using dev As New Device("refuse=S"), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Refresh(frm)
+            Assert.Equal(0L, TestDatabase.Scalar("SELECT COUNT(*) FROM Geräte"))
+            Assert.Contains("No VM2x device found", boxes.Texts.Single())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AWrongLicenceKeyIsRefusedAndCleared()
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            frm.GeräteTableAdapter.AddDevice("VM25", "001.002", 123456, Port, #3/1/2013#)
+            frm.GeräteTableAdapter.Fill(frm.VM2XDataSet.Geräte)
+            CallPrivate(frm, "btnActivate_Click", Nothing, EventArgs.Empty)
+            Dim key As frmSWKey = Application.OpenForms.OfType(Of frmSWKey).Single()
+            key.Controls.Find("mtxtSWKey", True)(0).Text = "0123-4567-89AB-CDEF"
+            CallPrivate(key, "btnOK_Click", Nothing, EventArgs.Empty)
+            Assert.Equal("", TestDatabase.Scalar("SELECT Lizenz FROM Geräte"))
+            Assert.Equal({"The licence key is not valid."}, boxes.Texts)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Firmwareupdate's sending loop, entered as a resend (LastComPortName and content given, no device matching the
+    ''' asked serial number), the path that skips the file dialog: 0 when all lines are taken, 6 when one is refused,
+    ''' 5 when the device stops answering.
+    ''' </summary>
+    <Theory, InlineData("fwrefuse=0", 0, 3), InlineData("fwrefuse=2", 6, 2), InlineData("fwstop=2", 5, 2)>
+    Public Sub FirmwareUpdateSendsTheFileLineByLine(ByVal strSetting As String, ByVal intResult As Integer, ByVal intLines As Integer)
+        Using dev As New Device(strSetting), frm As frmMain = StartMainForm()
+            Dim args() As Object = {"VM25", 654321, "", ":10000000AA" & vbCrLf & ":10001000BB" & vbCrLf & ":00000001FF" & vbCrLf, Port}
+            Assert.Equal(CByte(intResult), CallPrivate(frm, "Firmwareupdate", args))
+            Assert.Contains("fwlines=" & intLines, File.ReadAllLines(dev.Data & ".state"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SendPutsTheChosenProjectOnlyOnTheChosenDevice()
+        Using dev As New Device("serial=1234"), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            CallPrivate(frm, "DemoDatensatz")
+            Using exp As New frmExport
+                exp.Show()
+                ' behind CheckLicence: the entries FillDeviceComboBox makes for licensed devices
+                Dim cbx As ComboBox = exp.Controls.Find("cbxDevices", True)(0)
+                cbx.Items.AddRange({"VM25 #123456", "VM25 #1234"})
+                CType(exp.Controls.Find("lvProjekte", True)(0), ListView).Items.Cast(Of ListViewItem).Single(Function(i) i.Text.StartsWith("Spitzenheizkraftwerk")).Checked = True
+                CType(exp.Controls.Find("chbxChecklist", True)(0), CheckBox).Checked = True
+                cbx.SelectedIndex = 0
+                CallPrivate(exp, "btnSend_Click", Nothing, EventArgs.Empty)
+                Assert.Equal(2, dev.Records("P").Length)
+                cbx.SelectedIndex = 1
+                CallPrivate(exp, "btnSend_Click", Nothing, EventArgs.Empty)
+                Assert.Equal(10, dev.Records("P").Length)
+                Assert.Equal(50, dev.Records("M").Length)
+                Assert.Equal(CDbl(TestDatabase.Scalar("SELECT Effektivwert FROM Messwerte WHERE Messstelle = '0000000014600027' AND Datum LIKE '2012-03%'")), Val(dev.Records("M").First(Function(r) r.Contains("0000000014600027|01.03.12")).Split("|"c)(3)), 3)
+                Assert.Equal("The selected device was not found.", boxes.Texts(1))
+                Assert.Equal("60 of 60 records transferred successfully.", boxes.Texts.Last())
+                Assert.Single(Application.OpenForms.OfType(Of frmReport))
+            End Using
+        End Using
+    End Sub
+
+    <Theory, InlineData("/n"), InlineData("no data/a")>
+    Public Sub RefusedAndEmptyRepliesStoreNothing(ByVal strReply As String)
+        Using frm As frmMain = StartMainForm()
+            CallPrivate(frm, "StoreMeasurementPoints", Latin1(strReply))
+            CallPrivate(frm, "StoreMeasurements", Latin1(strReply), False)
+            Assert.Equal(0L, TestDatabase.Scalar("SELECT (SELECT COUNT(*) FROM Messtellen) + (SELECT COUNT(*) FROM Messwerte)"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordsAreReadAtFixedOffsets()
+        Using frm As frmMain = StartMainForm()
+            ' a point record shorter than 40 characters ends the import of points
+            CallPrivate(frm, "StoreMeasurementPoints", Latin1("0000000000000007 NAME ONE   NAME TWO   3" & vbCr & "0000000000000008 SHORT" & vbCr & "0000000000000009 NAME ONE   NAME TWO   3" & vbCr & "/a"))
+            ' a reading of the all-zero ID makes a "NO ID" point of mode 8; a value that does not parse is 0
+            CallPrivate(frm, "StoreMeasurements", Latin1("0000000000000000" & vbCr & "31.12.13 23:59 x.xxx  1.000  mm/s      2Hz  300Hz" & vbCr & "/a"), False)
+            Assert.Equal("0000000000000000 NO ID      NO PAD     8;0000000000000007 NAME ONE   NAME TWO   3", TestDatabase.Scalar("SELECT group_concat(ID || ' ' || Bezeichnung_1 || ' ' || Bezeichnung_2 || ' ' || Messmodus, ';') FROM (SELECT * FROM Messtellen ORDER BY ID)"))
+            Assert.Equal("2013-12-31 23:59 0 1 mm/s 2Hz 300Hz", TestDatabase.Scalar("SELECT substr(Datum, 1, 16) || ' ' || printf('%g %g', Effektivwert, Spitzenwert) || ' ' || Einheit || ' ' || Hochpass || ' ' || Tiefpass FROM Messwerte"))
+        End Using
+    End Sub
+
+    <Theory, InlineData("10.03.13 07:05", "2013-03-10 07:05"), InlineData("31.02.13 07:05", Nothing), InlineData("10.03.13 7:05", Nothing)>
+    Public Sub GetDateReadsDdMmYyHhMm(ByVal strDate As String, ByVal strExpected As String)
+        Using frm As New frmMain
+            If strExpected Is Nothing Then
+                Assert.IsType(Of ArgumentOutOfRangeException)(Assert.Throws(Of Reflection.TargetInvocationException)(Function() CallPrivate(frm, "GetDate", strDate)).InnerException)
+            Else
+                Assert.Equal(Date.Parse(strExpected), CallPrivate(frm, "GetDate", strDate))
+            End If
+        End Using
+    End Sub
+
+    <Theory, InlineData("mm/s", "10Hz", 0), InlineData("mm/s", "2Hz", 1), InlineData("m/s^2", "0.1Hz", 2), InlineData("m/s^2", "3Hz", 3),
+        InlineData("m/s^2", "1Hz", 4), InlineData("mm", "5Hz", 5), InlineData("1/min", "", 6), InlineData("", "1Hz", 7), InlineData("?", "", 8)>
+    Public Sub GetModeFollowsUnitAndHighPass(ByVal strUnit As String, ByVal strHP As String, ByVal intMode As Integer)
+        Using frm As New frmMain
+            Assert.Equal(intMode, CallPrivate(frm, "GetMode", strUnit, strHP))
+        End Using
+    End Sub
+End Class
