@@ -66,6 +66,7 @@ Public Class DeviceTests
         Next
     End Sub
 
+    ''' <summary>GlobalerCode.GetVM2XData (a Friend module) on Port; selector 0 points, 1 readings, 2 K(t) values.</summary>
     Private Shared Function Download(ByVal intSelector As Integer) As Byte()
         Dim method = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.GlobalerCode").GetMethod("GetVM2XData")
         Dim args() As Object = {Port, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
@@ -121,15 +122,25 @@ Public Class DeviceTests
     End Sub
 
     ''' <summary>
-    ''' Firmwareupdate's sending loop, entered as a resend (LastComPortName and content given, no device matching the
-    ''' asked serial number), the path that skips the file dialog: 0 when all lines are taken, 6 when one is refused,
-    ''' 5 when the device stops answering.
+    ''' The firmware button of the device's row: the file is chosen in the file dialog (answered here), the update
+    ''' confirmed, the lines sent one by one; the device takes all (0), refuses the 2nd line (6) or stops answering (5).
     ''' </summary>
-    <Theory, InlineData("fwrefuse=0", 0, 3), InlineData("fwrefuse=2", 6, 2), InlineData("fwstop=2", 5, 2)>
-    Public Sub FirmwareUpdateSendsTheFileLineByLine(ByVal strSetting As String, ByVal intResult As Integer, ByVal intLines As Integer)
-        Using dev As New Device(strSetting), frm As frmMain = StartMainForm()
-            Dim args() As Object = {"VM25", 654321, "", ":10000000AA" & vbCrLf & ":10001000BB" & vbCrLf & ":00000001FF" & vbCrLf, Port}
-            Assert.Equal(CByte(intResult), CallPrivate(frm, "Firmwareupdate", args))
+    <Theory, InlineData("fwrefuse=0", 3, "The firmware update was successful."), InlineData("fwrefuse=2", 2, "The firmware update failed: checksum error."),
+        InlineData("fwstop=2", 2, "The firmware update failed: the device did not answer in time.")>
+    Public Sub FirmwareUpdateSendsTheChosenFileLineByLine(ByVal strSetting As String, ByVal intLines As Integer, ByVal strResult As String)
+        Dim strFile As String = Path.GetTempFileName()
+        File.WriteAllText(strFile, ":10000000AA" & vbCrLf & ":10001000BB" & vbCrLf & ":00000001FF" & vbCrLf)
+        Using dev As New Device(strSetting), boxes As New MessageBoxes, frm As frmMain = StartMainForm(), tmrDialog As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler tmrDialog.Tick, Sub()
+                                           For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                                               dlg.ActiveControl.Text = strFile
+                                               CType(dlg.AcceptButton, Button).PerformClick()
+                                           Next
+                                       End Sub
+            frm.GeräteTableAdapter.AddDevice("VM25", "001.002", 123456, Port, #3/1/2013#)
+            frm.GeräteTableAdapter.Fill(frm.VM2XDataSet.Geräte)
+            CallPrivate(frm, "dgvGeräte_CellContentClick", Nothing, New DataGridViewCellEventArgs(9, 0))
+            Assert.Equal(strResult, boxes.Texts.Last())
             Assert.Contains("fwlines=" & intLines, File.ReadAllLines(dev.Data & ".state"))
         End Using
     End Sub
@@ -147,12 +158,13 @@ Public Class DeviceTests
                 CType(exp.Controls.Find("chbxChecklist", True)(0), CheckBox).Checked = True
                 cbx.SelectedIndex = 0
                 CallPrivate(exp, "btnSend_Click", Nothing, EventArgs.Empty)
-                Assert.Equal(2, dev.Records("P").Length)
+                Assert.Equal(2, dev.Records("P").Length)    ' the device on the port is not the chosen one: nothing sent
                 cbx.SelectedIndex = 1
                 CallPrivate(exp, "btnSend_Click", Nothing, EventArgs.Empty)
                 Assert.Equal(10, dev.Records("P").Length)
                 Assert.Equal(50, dev.Records("M").Length)
-                Assert.Equal(CDbl(TestDatabase.Scalar("SELECT Effektivwert FROM Messwerte WHERE Messstelle = '0000000014600027' AND Datum LIKE '2012-03%'")), Val(dev.Records("M").First(Function(r) r.Contains("0000000014600027|01.03.12")).Split("|"c)(3)), 3)
+                Assert.Equal(CDbl(TestDatabase.Scalar("SELECT Effektivwert FROM Messwerte WHERE Messstelle = '0000000014600027' AND Datum LIKE '2012-03-01%'")),
+                             Val(dev.Records("M").Single(Function(r) r.StartsWith("M|0000000014600027|01.03.12")).Split("|"c)(3)), 3)
                 Assert.Equal("The selected device was not found.", boxes.Texts(1))
                 Assert.Equal("60 of 60 records transferred successfully.", boxes.Texts.Last())
                 Assert.Single(Application.OpenForms.OfType(Of frmReport))
