@@ -53,6 +53,7 @@ Public Class DeviceTests
         Public Sub Dispose() Implements IDisposable.Dispose
             Process.Start("kill", CStr(prcSocat.Id)).WaitForExit()
             prcSocat.WaitForExit()
+            File.Delete(Data & ".state") : File.Delete(Data)
         End Sub
     End Class
 
