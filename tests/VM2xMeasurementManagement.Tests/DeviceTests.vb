@@ -1,26 +1,3 @@
-<Assembly: DisposeForms>
-
-''' <summary>
-''' After every test of the assembly: disposes the forms a job left open and the program's default form instances
-''' (My.Forms), so that no form is left to the finalizer when the test domain unloads (a form finalized then may throw
-''' on the finalizer thread, and the runner ends before its summary).
-''' </summary>
-<AttributeUsage(AttributeTargets.Assembly)>
-Public NotInheritable Class DisposeFormsAttribute
-    Inherits Xunit.Sdk.BeforeAfterTestAttribute
-
-    Public Overrides Sub After(ByVal methodUnderTest As Reflection.MethodInfo)
-        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            frm.Dispose()
-        Next
-        Dim forms As Object = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        For Each field In forms.GetType().GetFields()
-            CType(field.GetValue(forms), Form)?.Dispose()
-            field.SetValue(forms, Nothing)
-        Next
-    End Sub
-End Class
-
 ''' <summary>
 ''' The device jobs against the stand-in device (stubs/VM2xDevice), which each test starts on /dev/ttyUSB0 of the
 ''' private /dev that tests/run gives the runner. Licensed paths begin behind CheckLicence; no key is ever made.

@@ -18,18 +18,12 @@ Public Class ReportExportTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.SetEnvironmentVariable("PATH", strPath)
-        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            frm.Dispose()
-        Next
         Directory.Delete(strDir, True)
     End Sub
 
     ''' <summary>The main window as the program's default instance (frmExport works on that one), with the demo data set.</summary>
     Private Shared Function StartWithDemoData() As frmMain
-        TestDatabase.Create()
-        Dim forms = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        Dim frm As frmMain = CType(forms.GetType().GetProperty("frmMain").GetValue(forms), frmMain)
-        frm.Show()
+        Dim frm As frmMain = StartMainForm()
         CallPrivate(frm, "tsmiCreateRecordSample_Click", Nothing, EventArgs.Empty)
         frm.tcMain.SelectedTab = frm.tpProjects
         frm.tcMain.SelectedTab = frm.tpMesspunkte

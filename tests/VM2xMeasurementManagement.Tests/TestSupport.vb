@@ -1,6 +1,28 @@
 Imports System.Data.SqlServerCe
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: DisposeForms>
+
+''' <summary>
+''' After every test of the assembly: disposes the forms a job left open and the program's default form instances
+''' (My.Forms), so that no form is left to the finalizer when the test domain unloads (a form finalized then may throw
+''' on the finalizer thread, and the runner ends before its summary).
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public NotInheritable Class DisposeFormsAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(ByVal methodUnderTest As Reflection.MethodInfo)
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            frm.Dispose()
+        Next
+        Dim forms As Object = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        For Each field In forms.GetType().GetFields()
+            CType(field.GetValue(forms), Form)?.Dispose()
+            field.SetValue(forms, Nothing)
+        Next
+    End Sub
+End Class
 
 ''' <summary>
 ''' Makes a new database file from the program's schema script and points the program's connection string at it.
@@ -61,9 +83,6 @@ Public Module Program
 
     ''' <summary>Opens the main window on a new database, as the program starts.</summary>
     Public Function StartMainForm(Optional ByVal bNewDatabase As Boolean = True) As frmMain
-        For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
-            frmOpen.Dispose()
-        Next
         If bNewDatabase Then TestDatabase.Create()
         Dim frm As frmMain = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmMain
         frm.Show()
