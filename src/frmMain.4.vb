@@ -53,7 +53,6 @@ Partial Public Class frmMain
             MesswerteTableAdapter.Fill(Me.VM2XDataSet.Messwerte)
             AddWaitingPoint()
 
-
             ' Checked after Messorte is filled, so the details group is disabled only when the
             ' database holds no measuring sites.
             If Me.VM2XDataSet.Messorte.Rows.Count = 0 Then
