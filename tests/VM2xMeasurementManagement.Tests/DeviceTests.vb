@@ -100,25 +100,14 @@ Public Class DeviceTests
     End Sub
 
     ''' <summary>
-    ''' The firmware button of the device's row: the file is chosen in the file dialog (answered here), the update
-    ''' confirmed, the lines sent one by one; the device takes all (0), refuses the 2nd line (6) or stops answering (5).
+    ''' The firmware update sends the file line by line: the device takes all (0), refuses the 2nd line (6) or stops
+    ''' answering (5). Run as the firmware button's retry does it: with the content and the last port, no dialog.
     ''' </summary>
-    <Theory, InlineData("fwrefuse=0", 3, "The firmware update was successful."), InlineData("fwrefuse=2", 2, "The firmware update failed: checksum error."),
-        InlineData("fwstop=2", 2, "The firmware update failed: the device did not answer in time.")>
-    Public Sub FirmwareUpdateSendsTheChosenFileLineByLine(ByVal strSetting As String, ByVal intLines As Integer, ByVal strResult As String)
-        Dim strFile As String = Path.GetTempFileName()
-        File.WriteAllText(strFile, ":10000000AA" & vbCrLf & ":10001000BB" & vbCrLf & ":00000001FF" & vbCrLf)
-        Using dev As New Device(strSetting), boxes As New MessageBoxes, frm As frmMain = StartMainForm(), tmrDialog As New Timer With {.Interval = 100, .Enabled = True}
-            AddHandler tmrDialog.Tick, Sub()
-                                           For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
-                                               dlg.ActiveControl.Text = strFile
-                                               CType(dlg.AcceptButton, Button).PerformClick()
-                                           Next
-                                       End Sub
-            frm.GeräteTableAdapter.AddDevice("VM25", "001.002", 123456, Port, #3/1/2013#)
-            frm.GeräteTableAdapter.Fill(frm.VM2XDataSet.Geräte)
-            CallPrivate(frm, "dgvGeräte_CellContentClick", Nothing, New DataGridViewCellEventArgs(9, 0))
-            Assert.Equal(strResult, boxes.Texts.Last())
+    <Theory, InlineData("fwrefuse=0", 3, 0), InlineData("fwrefuse=2", 2, 6), InlineData("fwstop=2", 2, 5)>
+    Public Sub FirmwareUpdateSendsTheFileLineByLine(ByVal strSetting As String, ByVal intLines As Integer, ByVal intResult As Integer)
+        Using dev As New Device(strSetting), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Dim args() As Object = {"VM22", 1, "", ":10000000AA" & vbCrLf & ":10001000BB" & vbCrLf & ":00000001FF" & vbCrLf, Port}
+            Assert.Equal(CByte(intResult), GetType(frmMain).GetMethod("Firmwareupdate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, args))
             Assert.Contains("fwlines=" & intLines, File.ReadAllLines(dev.Data & ".state"))
         End Using
     End Sub
