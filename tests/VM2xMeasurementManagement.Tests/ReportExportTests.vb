@@ -150,6 +150,8 @@ Public Class ReportExportTests
     <Fact>
     Public Sub ExportWritesEachTableInEachFormat()
         Using boxes As New MessageBoxes, dlg As New Dialogs, main As frmMain = StartWithDemoData(), frm As frmExport = ExportForm()
+            ' Mono's file dialog opens in ~/Desktop and refuses to save while that folder is missing.
+            frm.sfdExport.InitialDirectory = strDir
             Dim tables = {(frm.rbProjects, 3), (frm.rbMeasuringSites, 8), (frm.rbMeasuringPoints, 36), (frm.rbMeasurements, 180)}
             For Each fmt In {frm.rbExcel, frm.rbWord, frm.rbPDF, frm.rbXML}
                 fmt.Checked = True
