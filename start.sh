@@ -11,5 +11,7 @@ exe=src/bin/Debug/net48/VM2xMeasurementManagement.exe
 db="/Users/Public/Documents/Belvora Torlebex/VM2XDB/Resources/Database/VM2X.sdf"
 [ -f "$db" ] || { mkdir -p "$(dirname "$db")"; sqlite3 "$db" < src/Resources/Database/VM2X.sql; }
 [ -x stubs/Explorer/bin/explorer ] || { dotnet build stubs/Explorer -nologo -v q; chmod +x stubs/Explorer/bin/Debug/net48/explorer.exe; ln -sf Debug/net48/explorer.exe stubs/Explorer/bin/explorer; }
+# Mono's file dialogs open in ~/Desktop and refuse to save while it is missing.
+mkdir -p "$HOME/Desktop"
 export MONO_IOMAP=all PATH="$PWD/stubs/Explorer/bin:$PATH"
 exec stubs/VM2xDevice/run-with-device.sh mono "$exe" "$@"
