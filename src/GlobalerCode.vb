@@ -236,10 +236,11 @@ Module GlobalerCode
 
     ''' <summary>
     ''' Mono's ContainerControl.Validate is an empty stub; the forms' Validate calls come here to do its work
-    ''' before EndEdit: the focused control's value goes into its data source, a grid commits its cell.
+    ''' before EndEdit: the value of the control being left goes into its data source, a grid commits its cell.
+    ''' That is the control that still has the focus: Mono raises Leave when ActiveControl already is the next one.
     ''' </summary>
     Public Function ValidateActiveControl(ByVal Container As ContainerControl) As Boolean
-        Dim ctl As Control = Container.ActiveControl
+        Dim ctl As Control = If(FocusedControl(Container), Container.ActiveControl)
         While TypeOf ctl Is ContainerControl AndAlso CType(ctl, ContainerControl).ActiveControl IsNot Nothing
             ctl = CType(ctl, ContainerControl).ActiveControl
         End While
@@ -247,9 +248,28 @@ Module GlobalerCode
         Dim dgv As DataGridView = TryCast(If(TypeOf ctl Is DataGridView, ctl, ctl.Parent), DataGridView)
         If dgv IsNot Nothing Then dgv.EndEdit()
         For Each b As Binding In ctl.DataBindings
-            b.WriteValue()
+            ' The NullValue shown (e.g. "-") goes back as the source's null value, as on .NET; Mono would parse it.
+            If Equals(b.NullValue, ctl.Text) Then
+                b.BindingManagerBase.GetItemProperties()(b.BindingMemberInfo.BindingField).SetValue(b.BindingManagerBase.Current, b.DataSourceNullValue)
+            Else
+                b.WriteValue()
+            End If
         Next
         Return True
     End Function
+
+    Private Function FocusedControl(ByVal Parent As Control) As Control
+        Return Parent.Controls.Cast(Of Control).Select(Function(c) If(c.Focused, c, FocusedControl(c))).FirstOrDefault(Function(c) c IsNot Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Mono's BindingSource.AddNew leaves the position on the row that was shown: once a navigator's Add new item
+    ''' has added its row, that row becomes the current one, as on .NET.
+    ''' </summary>
+    Public Sub ShowNewRows(ByVal ParamArray Navigators() As BindingNavigator)
+        For Each nav As BindingNavigator In Navigators
+            AddHandler nav.AddNewItem.Click, Sub() nav.BindingSource.Position = nav.BindingSource.Count - 1
+        Next
+    End Sub
 
 End Module

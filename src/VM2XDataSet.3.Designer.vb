@@ -599,6 +599,8 @@ Partial Public Class VM2XDataSet
             Me.columnBemerkung.MaxLength = 255
             Me.columnKennzeichnung.MaxLength = 50
             Me.columnFunktion.MaxLength = 50
+            Me.columnAufstellung.DefaultValue = CType(false,Boolean)
+            Me.columnWellenkupplung.DefaultValue = CType(false,Boolean)
             Me.columnDemoOrt.DefaultValue = CType(false,Boolean)
         End Sub
         

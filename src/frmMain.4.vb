@@ -120,6 +120,7 @@ Partial Public Class frmMain
                     End With
                 End If
             Next
+            ShowNewRows(MessprojekteBindingNavigator, MessorteBindingNavigator)
 
             For Each control As Control In gbMesssorteDetails.Controls
                 If control.Name.Contains("txt") Then

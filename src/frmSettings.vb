@@ -39,6 +39,7 @@ Public Class frmSettings
         Me.MaschinenartenTableAdapter.Fill(Me.VM2XDataSet.Maschinenarten)
         Me.AntriebsartenTableAdapter.Fill(Me.VM2XDataSet.Antriebsarten)
         Me.AntriebskonfigurationTableAdapter.Fill(Me.VM2XDataSet.Antriebskonfiguration)
+        ShowNewRows(MaschinenartenBindingNavigator, AntriebsartenBindingNavigator, AntriebskonfigurationsBindingNavigator)
 
         'RMS/PEAK
         If My.Settings.RMS = True Then

@@ -15,6 +15,14 @@ Public Class MainFormTests
         Return tnParent.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = strTag)
     End Function
 
+    ''' <summary>Types into a box, then moves the focus to the next control as a click on it does.</summary>
+    Private Shared Sub TypeAndLeave(ByVal txt As Control, ByVal strText As String, ByVal ctlNext As Control)
+        txt.Focus()
+        txt.Text = strText
+        ctlNext.Focus()
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub StartSeedsTheLookupTablesAndBuildsTheTree()
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
@@ -35,13 +43,15 @@ Public Class MainFormTests
                 settings.Show()
                 settings.txtFirma.Text = "Acme Vibration GmbH"
                 settings.rbPEAK.Checked = True
-                settings.ActiveControl = settings.MaschinenartTextBox
-                settings.MaschinenartTextBox.Text = "Motor X"
-                CallPrivate(settings, "btnÜbernehmen_Click", Nothing, EventArgs.Empty)
+                ' "+" shows the new, empty row; what is typed there is added by Apply.
+                settings.BindingNavigatorAddNewItem.PerformClick()
+                Assert.Equal("", settings.MaschinenartTextBox.Text)
+                TypeAndLeave(settings.MaschinenartTextBox, "Motor X", settings.btnÜbernehmen)
+                settings.btnÜbernehmen.PerformClick()
                 Assert.Equal("Acme Vibration GmbH", mySettings.Firma)
                 Assert.False(mySettings.RMS)
-                Assert.Equal(1, Count("Maschinenarten WHERE Maschinenart = 'Motor X'"))
-                Assert.Equal("Motor X", frm.VM2XDataSet.Maschinenarten.Rows(0)("Maschinenart"))
+                Assert.Equal({7, 1}, {Count("Maschinenarten"), Count("Maschinenarten WHERE Maschinenart = 'Motor X'")})
+                Assert.Equal("Motor X", frm.VM2XDataSet.Maschinenarten.Rows(6)("Maschinenart"))
 
                 settings = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmSettings
                 settings.Show()
@@ -116,6 +126,49 @@ Public Class MainFormTests
             txt.Text = "Gaskraftwerk Nord"
             CallPrivate(frm, "txtProjekt_KeyUp", txt, New KeyEventArgs(Keys.Enter))
             Assert.Equal("Gaskraftwerk Nord", TestDatabase.Scalar("SELECT Bezeichnung FROM Projekte WHERE ProjektID = 2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewProjectIsShownAfterAddNewAndSavedBoxByBox()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-1")
+            Dim strFirst As String = frm.txtProjektBezeichnung.Text
+            frm.MessprojekteAddNew.PerformClick()
+            Assert.Equal("", frm.txtProjektBezeichnung.Text)
+            TypeAndLeave(frm.txtProjektBezeichnung, "Pumpwerk Nord", frm.txtProjektverantwortlicher)
+            TypeAndLeave(frm.txtProjektverantwortlicher, "M. Muster", frm.txtFirma)
+            frm.MessprojekteSpeichern.PerformClick()
+            Assert.Equal(1, Count("Projekte WHERE Bezeichnung = 'Pumpwerk Nord' AND Projektverantwortlicher = 'M. Muster'"))
+            Assert.Equal(strFirst, TestDatabase.Scalar("SELECT Bezeichnung FROM Projekte WHERE ProjektID = 1"))
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewSiteIsShownAfterAddNewAndSavedWithItsRatedSpeed()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(2), "2-1")
+            frm.MessorteAddNewItem.PerformClick()
+            Assert.Equal("", frm.txtMessstellenbezeichnung.Text)
+            TypeAndLeave(frm.txtMessstellenbezeichnung, "Pumpe 3", frm.NenndrehzahlTextBox)
+            TypeAndLeave(frm.NenndrehzahlTextBox, "1500", frm.NennleistungTextBox)
+            ' Saved while the rated power box, empty, shows its "-".
+            frm.MessorteSpeichern.PerformClick()
+            Assert.Equal("1500 0 0", TestDatabase.Scalar("SELECT Nenndrehzahl || ' ' || Aufstellung || ' ' || Wellenkupplung FROM Messorte WHERE Bezeichnung = 'Pumpe 3'"))
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeavingAZoneLimitSavesItAtOnce()
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
+            ' The point's details are enabled when its page is entered, e.g. by its tab.
+            frm.tcMain.SelectedTab = frm.tpProjects
+            frm.tcMain.SelectedTab = frm.tpMesspunkte
+            TypeAndLeave(frm.txtZoneLimitAB, "2.2", frm.BauteilTextBox)
+            Assert.Equal(2.2, CDbl(TestDatabase.Scalar("SELECT GrenzwertOK FROM Messtellen WHERE lfdNr = 1")))
         End Using
     End Sub
 
