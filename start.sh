@@ -13,5 +13,5 @@ db="/Users/Public/Documents/Belvora Torlebex/VM2XDB/Resources/Database/VM2X.sdf"
 [ -x stubs/Explorer/bin/explorer ] || { dotnet build stubs/Explorer -nologo -v q; chmod +x stubs/Explorer/bin/Debug/net48/explorer.exe; ln -sf Debug/net48/explorer.exe stubs/Explorer/bin/explorer; }
 # Mono's file dialogs open in ~/Desktop and refuse to save while it is missing.
 mkdir -p "$HOME/Desktop"
-export MONO_IOMAP=all PATH="$PWD/stubs/Explorer/bin:$PATH"
+export MONO_IOMAP=all PATH="$PWD/stubs/Explorer/bin:$PATH" MONO_HELP_VIEWER="$PWD/stubs/Explorer/bin/explorer"
 exec stubs/VM2xDevice/run-with-device.sh mono "$exe" "$@"

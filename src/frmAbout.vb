@@ -37,11 +37,11 @@ Public Class frmAbout
 
 
     ''' <summary>
-    ''' Opens the site of the active edition, for the link and the logo alike, then closes the dialog;
-    ''' keep it in step with the edition test in About_Load.
+    ''' Opens the same site as the logo click for the active edition, then closes the dialog; keep
+    ''' both handlers in step with the edition test in About_Load. Without a web browser Process.Start
+    ''' throws; both show the program's notice instead, as the support request does.
     ''' </summary>
-    Private Sub llPELSANOR_LinkClicked(sender As Object, e As EventArgs) Handles llPELSANOR.LinkClicked, pbPELSANOR.MouseClick
-        ' Without a web browser Process.Start throws; a notice is shown instead, as for the support request.
+    Private Sub llPELSANOR_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llPELSANOR.LinkClicked
         Try
             If True = My.Settings.MITEZAVersion Then
                 Process.Start(My.Resources.strInternetMITEZA)
@@ -51,6 +51,20 @@ Public Class frmAbout
         Catch ex As Exception
             MessageBox.Show(My.Resources.strNoCompatibleProgram, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+        Close()
+    End Sub
+
+    Private Sub pbPELSANOR_MouseClick(sender As Object, e As MouseEventArgs) Handles pbPELSANOR.MouseClick
+        Try
+            If True = My.Settings.MITEZAVersion Then
+                Process.Start(My.Resources.strInternetMITEZA)
+            Else
+                Process.Start(My.Resources.strInternet)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(My.Resources.strNoCompatibleProgram, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+
         Close()
     End Sub
 End Class

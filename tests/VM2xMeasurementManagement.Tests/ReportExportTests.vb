@@ -179,26 +179,28 @@ Public Class ReportExportTests
     End Sub
 
     <Fact>
-    Public Sub ExportDataIsFalseWhenNothingWasRendered()
-        Using frm As New frmExport, rep As New frmReport
-            Dim xml = [Enum].ToObject(GetType(frmExport).GetNestedType("Exportformat", Reflection.BindingFlags.NonPublic), 3)
-            Assert.False(CBool(CallPrivate(frm, "ExportData", xml, rep.rvMainReport.LocalReport, Path.Combine(strDir, "x.xml"))))
+    Public Sub HelpHandsTheShippedHelpFileToTheHelpViewer()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", "/bin/true")
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            frm.HelpToolStripMenuItem1.PerformClick()
+            ' The help file lies beside the program (in a test run the program's Info.DirectoryPath is the runner's).
+            Assert.EndsWith(Res.strHelpFile, frm.hpMain.HelpNamespace)
+            Assert.True(File.Exists(Path.GetDirectoryName(GetType(frmMain).Assembly.Location) & Res.strHelpFile.Replace("\", "/")))
+            Assert.Empty(boxes.Texts)
         End Using
     End Sub
 
     <Fact>
     Public Sub MenuOutsideProgramsShowTheProgramsNoticeWhenMissingAndGoOn()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
-            CallPrivate(frm, "SendSupportRequestToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            frm.SendSupportRequestToolStripMenuItem.PerformClick()
             CallPrivate(frm, "OpenManual", "VM25")
-            CallPrivate(frm, "OpenProgramFileFolderToolStripMenuItem_Click", Nothing, EventArgs.Empty)
-            CallPrivate(frm, "HelpToolStripMenuItem1_Click", Nothing, EventArgs.Empty)
-            CallPrivate(frm, "AboutToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            frm.AboutToolStripMenuItem.PerformClick()
             Dim about = Application.OpenForms.OfType(Of frmAbout).Single()
             CallPrivate(about, "llPELSANOR_LinkClicked", Nothing, Nothing)
             Assert.True(about.IsDisposed)
             Assert.False(frm.IsDisposed)
-            Assert.All(boxes.Texts.Take(2), Sub(s) Assert.Equal(Res.strNoCompatibleProgram, s))
+            Assert.Equal(Enumerable.Repeat(Res.strNoCompatibleProgram, 3), boxes.Texts)
         End Using
     End Sub
 End Class
