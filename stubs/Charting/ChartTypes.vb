@@ -31,7 +31,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     Public Enum ChartElementType
-        [Nothing]
         DataPoint
     End Enum
 

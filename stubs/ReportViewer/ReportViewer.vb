@@ -43,10 +43,10 @@ Namespace Microsoft.Reporting.WinForms
                 Case "PDF"
                     mimeType = "application/pdf" : encoding = Nothing : fileNameExtension = "pdf"
                     Return Pdf(lines.Select(Function(s) AsText(s)).ToList())
-                Case "EXCEL", "EXCELOPENXML"
+                Case "EXCEL"
                     mimeType = "text/tab-separated-values" : encoding = "utf-8" : fileNameExtension = "xls"
                     Return New UTF8Encoding(True).GetPreamble().Concat(System.Text.Encoding.UTF8.GetBytes(String.Join(vbCrLf, lines))).ToArray()
-                Case "WORD", "WORDOPENXML"
+                Case "WORD"
                     mimeType = "text/plain" : encoding = "utf-8" : fileNameExtension = "doc"
                     Return New UTF8Encoding(True).GetPreamble().Concat(System.Text.Encoding.UTF8.GetBytes(String.Join(vbCrLf, lines.Select(Function(s) AsText(s))))).ToArray()
             End Select

@@ -176,12 +176,12 @@ Namespace System.Data.SqlServerCe
             Return New SqlCeParameter()
         End Function
 
-        ' Builds the SQLite command: @@IDENTITY becomes last_insert_rowid(), DateTime values are bound as
-        ' sortable text and Boolean as 1/0. A parameter tested as "(@p = 1 AND col IS NULL)" (the
-        ' designer's null check of an original value) gets 1 for a null value and 0 otherwise.
+        ' Builds the SQLite command: DateTime values are bound as sortable text and Boolean as 1/0. A parameter tested
+        ' as "(@p = 1 AND col IS NULL)" (the designer's null check of an original value) gets 1 for a null value and 0
+        ' otherwise.
         Private Function Prepared() As SqliteCommand
             If Connection Is Nothing OrElse Connection.Inner Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
-            Dim sql = Regex.Replace(CommandText, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
+            Dim sql = CommandText
             Dim c As New SqliteCommand(sql, Connection.Inner)
             If Transaction IsNot Nothing Then c.Transaction = Transaction.Inner
             For Each p As SqlCeParameter In _params
@@ -233,31 +233,16 @@ Namespace System.Data.SqlServerCe
             Me.Value = value
         End Sub
 
-        Public Sub New(parameterName As String, dbType As SqlDbType)
-            Me.ParameterName = parameterName
-            SqlDbType = dbType
-        End Sub
-
-        Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer)
-            Me.New(parameterName, dbType)
-            Me.Size = size
-        End Sub
-
-        Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer, sourceColumn As String)
-            Me.New(parameterName, dbType, size)
-            Me.SourceColumn = sourceColumn
-        End Sub
-
         Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer, direction As ParameterDirection, isNullable As Boolean,
                        precision As Byte, scale As Byte, sourceColumn As String, sourceVersion As DataRowVersion, value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            Me.New(parameterName, value)
+            Me.Size = size
+            Me.SourceColumn = sourceColumn
             Me.Direction = direction
             Me.IsNullable = isNullable
             Me.SourceVersion = sourceVersion
-            Me.Value = value
         End Sub
 
-        Public Property SqlDbType As SqlDbType = SqlDbType.NVarChar
         Public Overrides Property DbType As Global.System.Data.DbType = Global.System.Data.DbType.String
         Public Overrides Property Direction As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable As Boolean
@@ -296,15 +281,6 @@ Namespace System.Data.SqlServerCe
             End Get
             Set(value As SqlCeParameter)
                 _list(index) = value
-            End Set
-        End Property
-
-        Default Public Shadows Property Item(parameterName As String) As SqlCeParameter
-            Get
-                Return _list(IndexOf(parameterName))
-            End Get
-            Set(value As SqlCeParameter)
-                _list(IndexOf(parameterName)) = value
             End Set
         End Property
 

@@ -7,7 +7,8 @@
 ' Data file (Latin-1 text, one item a line, lines starting with # are comments):
 '   type=VM25 / serial=123456 / firmware=001.002 / calibrated=Mar 2013     (the "#S" identity)
 '   refuse=<letters>   these commands are answered "/n", e.g. S (not found), IWZ (records refused)
-'   fwrefuse=N         the N-th firmware line since start is answered "/n" (firmware result 6); 0 = never
+'   fwrefuse=N         the N-th firmware line since start is answered "/n" (firmware result 6), as is any line that
+'                      is not a well-formed Intel HEX record; 0 = never
 '   fwstop=N           from the N-th firmware line on no answer at all (firmware result 5); 0 = never
 '   fwlines=N          (state file) firmware lines received
 '   P|<ID>|<name 1>|<name 2>|<mode 0-8>                     measuring point
@@ -86,14 +87,14 @@ Module VM2xDevice
                         If c = "#Z" Then KValues.Add(r.ToArray()) Else Readings.Add(r.ToArray())
                         Save() : Reply("/a")
                     End If
-                Case Else   ' a firmware line
+                Case Else   ' a firmware line: an Intel HEX record, refused ("/n") when it is not well formed
                     Dim n As Integer = CInt(Val(Setting("fwlines"))) + 1
                     Settings("fwlines") = CStr(n)
                     Save()
                     If Val(Setting("fwstop")) > 0 AndAlso n >= Val(Setting("fwstop")) Then
                         Console.Error.WriteLine("   (firmware line " & n & " not answered)")
                     Else
-                        Reply(If(n = Val(Setting("fwrefuse")), "/n", "/a"))
+                        Reply(If(n = Val(Setting("fwrefuse")) OrElse Not IsHexRecord(cmd), "/n", "/a"))
                     End If
             End Select
         Catch ex As Exception
@@ -101,6 +102,13 @@ Module VM2xDevice
             Reply("/n")
         End Try
     End Sub
+
+    ' ":" and hex digits: byte count, address (2 bytes), type, the data of that count, checksum; all bytes add up to 0.
+    Function IsHexRecord(s As String) As Boolean
+        If Not s.StartsWith(":") OrElse s.Length < 11 OrElse s.Length Mod 2 = 0 OrElse Not s.Skip(1).All(AddressOf Uri.IsHexDigit) Then Return False
+        Dim bytes = Enumerable.Range(0, s.Length \ 2).Select(Function(i) Convert.ToInt32(s.Substring(1 + 2 * i, 2), 16)).ToArray()
+        Return bytes(0) + 5 = bytes.Length AndAlso bytes.Sum() Mod 256 = 0
+    End Function
 
     ' "no data" for an empty list, else the records, each ending in CR, then "/a"
     Function List(items As List(Of String()), format As Func(Of String(), String)) As String

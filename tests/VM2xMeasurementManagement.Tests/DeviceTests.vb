@@ -1,3 +1,5 @@
+Imports Res = VM2x_Measurement_Management.My.Resources.Resources
+
 ''' <summary>
 ''' The device jobs against the stand-in device (stubs/VM2xDevice), which each test starts on /dev/ttyUSB0 of the
 ''' private /dev that tests/run gives the runner. Licensed paths begin behind CheckLicence; no key is ever made.
@@ -64,7 +66,7 @@ Public Class DeviceTests
             Refresh(frm)
             Dim row As DataRow = frm.VM2XDataSet.Geräte.Single()
             Assert.Equal({Port, "001.002", "2013-03-01"}, {row("COM"), row("Version"), CDate(row("CalDate")).ToString("yyyy-MM-dd")})
-            Assert.Equal({"VM25 #123456:" & vbNewLine & boxes.Texts(1), boxes.Texts(1)}, boxes.Texts)
+            Assert.Equal({"VM25 #123456:" & vbNewLine & Res.strActivationNotice, Res.strActivationNotice}, boxes.Texts)
 
             ' behind CheckLicence: the download as tsbtnRefresh_Click makes it
             CallPrivate(frm, "StoreMeasurementPoints", Download(0))
@@ -99,14 +101,26 @@ Public Class DeviceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DeleteRemovesTheSelectedDevice()
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            frm.GeräteTableAdapter.AddDevice("VM25", "001.002", 123456, Port, #3/1/2013#)
+            frm.GeräteTableAdapter.Fill(frm.VM2XDataSet.Geräte)
+            frm.dgvGeräte.Rows(0).Selected = True
+            frm.tsbtnDeleteDevice.PerformClick()
+            Assert.Equal(0L, TestDatabase.Scalar("SELECT COUNT(*) FROM Geräte"))
+            Assert.Empty(frm.VM2XDataSet.Geräte)
+        End Using
+    End Sub
+
     ''' <summary>
-    ''' The firmware update sends the file line by line: the device takes all (0), refuses the 2nd line (6) or stops
+    ''' The firmware update sends the file line by line: the device takes all (0), refuses a corrupt 2nd line (6) or stops
     ''' answering (5). Run as the firmware button's retry does it: with the content and the last port, no dialog.
     ''' </summary>
-    <Theory, InlineData("fwrefuse=0", 3, 0), InlineData("fwrefuse=2", 2, 6), InlineData("fwstop=2", 2, 5)>
-    Public Sub FirmwareUpdateSendsTheFileLineByLine(ByVal strSetting As String, ByVal intLines As Integer, ByVal intResult As Integer)
+    <Theory, InlineData(":0100010011ED", "", 3, 0), InlineData(":0100010011EE", "", 2, 6), InlineData(":0100010011ED", "fwstop=2", 2, 5)>
+    Public Sub FirmwareUpdateSendsTheFileLineByLine(ByVal strLine2 As String, ByVal strSetting As String, ByVal intLines As Integer, ByVal intResult As Integer)
         Using dev As New Device(strSetting), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
-            Dim args() As Object = {"VM22", 1, "", ":10000000AA" & vbCrLf & ":10001000BB" & vbCrLf & ":00000001FF" & vbCrLf, Port}
+            Dim args() As Object = {"VM22", 1, "", ":0100000000FF" & vbCrLf & strLine2 & vbCrLf & ":00000001FF" & vbCrLf, Port}
             Assert.Equal(CByte(intResult), GetType(frmMain).GetMethod("Firmwareupdate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, args))
             Assert.Contains("fwlines=" & intLines, File.ReadAllLines(dev.Data & ".state"))
         End Using
