@@ -64,6 +64,8 @@ Partial Public Class frmMain
         ' Redrawing stays suspended until EndUpdate, which runs after the branches are
         ' re-expanded.
         tvMain.BeginUpdate()
+        ' No node stays selected while the roots are removed, so clearing selects none of them.
+        tvMain.SelectedNode = Nothing
         tvMain.Nodes.Clear()
         CE = New SqlCeConnection(My.Settings.VM2XConnectionString)
         CE.Open()

@@ -79,6 +79,17 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub RefillingTheTreeSelectsNoTabAndLeavesThePointsEditable()
+        Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Dim tpShown As TabPage = frm.tcMain.SelectedTab
+            frm.tsmiCreateRecordSample.PerformClick()
+            Assert.Same(tpShown, frm.tcMain.SelectedTab)
+            frm.tcMain.SelectedTab = frm.tpMesspunkte
+            Assert.True(frm.gbMesspunkteDetails.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TreeSelectionOpensTheRowAndStateIconsFollowTheLimits()
         Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
             ' Site 1 has the limits 1.8, 4.5 and 9.3: 1 lies below A/B, 5 in zone C and 20 past C/D.
@@ -164,9 +175,6 @@ Public Class MainFormTests
     Public Sub LeavingAZoneLimitSavesItAtOnce()
         Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
-            ' The point's details are enabled when its page is entered, e.g. by its tab.
-            frm.tcMain.SelectedTab = frm.tpProjects
-            frm.tcMain.SelectedTab = frm.tpMesspunkte
             TypeAndLeave(frm.txtZoneLimitAB, "2.2", frm.BauteilTextBox)
             Assert.Equal(2.2, CDbl(TestDatabase.Scalar("SELECT GrenzwertOK FROM Messtellen WHERE lfdNr = 1")))
         End Using
@@ -210,8 +218,6 @@ Public Class MainFormTests
     Public Sub PointsAreMovedAndReadingsAssignedToAVirtualVMiD()
         Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
-            GetType(frmMain).GetField("bMesspunktändern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(frm, True)
-            CallPrivate(frm, "tpMesspunkte_Enter", Nothing, EventArgs.Empty)
             frm.dgvMesstellen.ClearSelection()
             frm.dgvMesstellen.Rows(0).Selected = True
             frm.tscbxNeuerMessort.SelectedIndex = 7
