@@ -5,12 +5,6 @@ Public Class MainFormTests
         Return CInt(TestDatabase.Scalar("SELECT COUNT(*) FROM " & strTable))
     End Function
 
-    Private Shared Function StartWithDemoData(ByVal boxes As MessageBoxes) As frmMain
-        Dim frm As frmMain = StartMainForm()
-        CallPrivate(frm, "tsmiCreateRecordSample_Click", Nothing, EventArgs.Empty)
-        Return frm
-    End Function
-
     Private Shared Function Node(ByVal tnParent As TreeNode, ByVal strTag As String) As TreeNode
         Return tnParent.Nodes.Cast(Of TreeNode).First(Function(n) CStr(n.Tag) = strTag)
     End Function
@@ -70,7 +64,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub DemoDataSetIsCreatedAndDeleted()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             Assert.Equal({3, 8, 36, 180}, {Count("Projekte"), Count("Messorte"), Count("Messtellen"), Count("Messwerte")})
             Assert.Equal(3, frm.tvMain.Nodes(1).Nodes.Count)
             CallPrivate(frm, "tsmiDeleteRecordSample_Click", Nothing, EventArgs.Empty)
@@ -91,7 +85,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub TreeSelectionOpensTheRowAndStateIconsFollowTheLimits()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             ' Site 1 has the limits 1.8, 4.5 and 9.3: 1 lies below A/B, 5 in zone C and 20 past C/D.
             TestDatabase.Scalar("UPDATE Messwerte SET Effektivwert = 5 WHERE MessstellenID <= 4")
             TestDatabase.Scalar("UPDATE Messwerte SET Effektivwert = 1 WHERE MessstellenID = 1")
@@ -112,7 +106,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub SearchSelectsTheFirstMatchOrSaysThatNothingMatches()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.txtSuchfeld.Text = "Generator Windrad II"
             CallPrivate(frm, "btnFind_Click", Nothing, EventArgs.Empty)
             Assert.Equal("Generator Windrad II", frm.tvMain.SelectedNode.Text)
@@ -127,7 +121,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub ProjectNameMustBeUniqueAndIsSavedOnEnter()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-2")
             Dim txt As TextBox = frm.txtProjektBezeichnung
             Assert.False(CallPrivate(frm, "CheckProjektBezeichung", New TextBox With {.Text = ""}))
@@ -142,7 +136,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub NewProjectIsShownAfterAddNewAndSavedBoxByBox()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-1")
             Dim strFirst As String = frm.txtProjektBezeichnung.Text
             frm.MessprojekteAddNew.PerformClick()
@@ -158,7 +152,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub NewSiteIsShownAfterAddNewAndSavedWithItsRatedSpeed()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(2), "2-1")
             frm.MessorteAddNewItem.PerformClick()
             Assert.Equal("", frm.txtMessstellenbezeichnung.Text)
@@ -173,7 +167,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub LeavingAZoneLimitSavesItAtOnce()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
             TypeAndLeave(frm.txtZoneLimitAB, "2.2", frm.BauteilTextBox)
             Assert.Equal(2.2, CDbl(TestDatabase.Scalar("SELECT GrenzwertOK FROM Messtellen WHERE lfdNr = 1")))
@@ -216,7 +210,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub PointsAreMovedAndReadingsAssignedToAVirtualVMiD()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
             frm.dgvMesstellen.ClearSelection()
             frm.dgvMesstellen.Rows(0).Selected = True
@@ -240,7 +234,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub ReadingsAreFilteredByTheDateRange()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-1")
             ' The demo readings of point 1 are taken on 10 to 14 March 2011.
             frm.dtpStart.Value = #3/11/2011#
@@ -252,7 +246,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub ExitSavesPendingEditsAndTheTreeState()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData(boxes)
+        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
             frm.VM2XDataSet.Projekte(0).Beschreibung = "pending"
             frm.tvMain.Nodes(1).Expand()
             Node(frm.tvMain.Nodes(1), "1-2").Expand()

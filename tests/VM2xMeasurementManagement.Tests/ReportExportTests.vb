@@ -21,11 +21,9 @@ Public Class ReportExportTests
         Directory.Delete(strDir, True)
     End Sub
 
-    ''' <summary>The main window as the program's default instance (frmExport works on that one), with the demo data set.</summary>
-    Private Shared Function StartWithDemoData() As frmMain
-        Dim frm As frmMain = StartMainForm()
-        CallPrivate(frm, "tsmiCreateRecordSample_Click", Nothing, EventArgs.Empty)
-        frm.tcMain.SelectedTab = frm.tpProjects
+    ''' <summary>The main window as the program's default instance (frmExport works on that one), with the demo data set, on its points page.</summary>
+    Private Shared Function StartOnThePointsPage() As frmMain
+        Dim frm As frmMain = StartWithDemoData()
         frm.tcMain.SelectedTab = frm.tpMesspunkte
         Application.DoEvents()
         Return frm
@@ -75,7 +73,7 @@ Public Class ReportExportTests
 
     <Fact>
     Public Sub SaveChartWritesTheDrawnChartInEachFormat()
-        Using boxes As New MessageBoxes, dlg As New Dialogs, frm As frmMain = StartWithDemoData()
+        Using boxes As New MessageBoxes, dlg As New Dialogs, frm As frmMain = StartOnThePointsPage()
             CallPrivate(frm, "tsmiToggle_Click", Nothing, EventArgs.Empty)
             frm.fbdMain.SelectedPath = strDir
             For Each item In {frm.tsmiBMP, frm.tsmiEMF, frm.tsmiJPEG, frm.tsmiPNG}
@@ -93,7 +91,7 @@ Public Class ReportExportTests
 
     <Fact>
     Public Sub ReadingsGridAndChartFollowTheSelectedPointOnceThePointsAreLoaded()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
+        Using boxes As New MessageBoxes, frm As frmMain = StartOnThePointsPage()
             frm.MesstellenBindingSource.Position = 5
             Dim iPoint As Integer = CInt(CType(frm.MesstellenBindingSource.Current, DataRowView)("lfdNr"))
             Assert.Equal(5, frm.dgvMessstellen_Messwerte.Rows.Count)
@@ -105,7 +103,7 @@ Public Class ReportExportTests
     <Fact>
     Public Sub ReportsShowTheCheckedRowsWithTheCompanyData()
         Global.VM2x_Measurement_Management.My.MySettings.Default.Firma = "Acme Test GmbH"
-        Using boxes As New MessageBoxes, main As frmMain = StartWithDemoData(), frm As frmExport = ExportForm()
+        Using boxes As New MessageBoxes, main As frmMain = StartOnThePointsPage(), frm As frmExport = ExportForm()
             frm.chbxOpenSubreports.Checked = True
             For Each t In {(frm.rbProject, frm.lvProjekte, "[Messorte]"), (frm.rbMeasuringSite, frm.lvMessorte, "[Messtellen]"), (frm.rbVMiD, frm.lvMesspunkte, "[Messwerte]")}
                 Dim lv = t.Item2
@@ -126,7 +124,7 @@ Public Class ReportExportTests
 
     <Fact>
     Public Sub ReportWithNothingCheckedShowsNothing()
-        Using boxes As New MessageBoxes, main As frmMain = StartWithDemoData(), frm As frmExport = ExportForm()
+        Using boxes As New MessageBoxes, main As frmMain = StartOnThePointsPage(), frm As frmExport = ExportForm()
             For Each rb In {frm.rbProject, frm.rbMeasuringSite, frm.rbVMiD}
                 rb.Checked = True
                 CallPrivate(frm, "btnReport_Click", Nothing, EventArgs.Empty)
@@ -137,7 +135,7 @@ Public Class ReportExportTests
 
     <Fact>
     Public Sub PointsReportFromThePointsGridShowsTheSelectedPoints()
-        Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
+        Using boxes As New MessageBoxes, frm As frmMain = StartOnThePointsPage()
             frm.dgvMesstellen.ClearSelection()
             frm.dgvMesstellen.Rows(2).Selected = True
             CallPrivate(frm, "tsmiMesstelleDrucken_Click", Nothing, EventArgs.Empty)
@@ -149,7 +147,7 @@ Public Class ReportExportTests
 
     <Fact>
     Public Sub ExportWritesEachTableInEachFormat()
-        Using boxes As New MessageBoxes, dlg As New Dialogs, main As frmMain = StartWithDemoData(), frm As frmExport = ExportForm()
+        Using boxes As New MessageBoxes, dlg As New Dialogs, main As frmMain = StartOnThePointsPage(), frm As frmExport = ExportForm()
             ' Mono's file dialog opens in ~/Desktop and refuses to save while that folder is missing.
             frm.sfdExport.InitialDirectory = strDir
             Dim tables = {(frm.rbProjects, 3), (frm.rbMeasuringSites, 8), (frm.rbMeasuringPoints, 36), (frm.rbMeasurements, 180)}

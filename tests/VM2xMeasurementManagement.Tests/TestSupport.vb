@@ -89,4 +89,11 @@ Public Module Program
         Application.DoEvents()
         Return frm
     End Function
+
+    ''' <summary>Opens the main window on a new database and creates the demo data set, as its menu item does.</summary>
+    Public Function StartWithDemoData() As frmMain
+        Dim frm As frmMain = StartMainForm()
+        CallPrivate(frm, "tsmiCreateRecordSample_Click", Nothing, EventArgs.Empty)
+        Return frm
+    End Function
 End Module
