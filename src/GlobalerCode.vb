@@ -169,6 +169,8 @@ Module GlobalerCode
         Try
             Try
                 Using objComport As SerialPort = My.Computer.Ports.OpenSerialPort(ComPort)
+                    ' A device that stops sending before "/a" ends the read with a TimeoutException.
+                    objComport.ReadTimeout = 5000
                     objComport.Write(Buffer & vbCrLf)
                     Dim ByteRead As Byte
                     Dim iByte As Integer
@@ -194,7 +196,8 @@ Module GlobalerCode
                     End While
                 End Using
             Catch ex As Exception
-                'An exception occured guess it's the end of transmission
+                'A port that fails or a transmission without its end marker is an error for the caller
+                Throw
             End Try
 
             'Download is complete revert to default position

@@ -107,6 +107,7 @@ Public Class frmExport
                             SelectProjekt.ReadFirst()
 
                             lvItem.SubItems.Add(SelectProjekt.Item("Bezeichnung"))
+                            SelectProjekt.Close()
                         Catch ex As Exception
                             lvItem.SubItems.Add("-")
                         End Try
@@ -435,9 +436,12 @@ Public Class frmExport
                         'Delete Measuringpoints on device
                         frmPort.Write("#K" & vbNewLine)
                         datetime_start = Now()
-                        ' Each delete command is finished when the device sends "/a". ReadExisting
-                        ' empties the receive buffer on every pass.
-                        Do Until frmPort.ReadExisting.Contains("/a")
+                        ' Each delete command is finished when the device sends "/a". What
+                        ' ReadExisting takes from the receive buffer is kept until then, so a
+                        ' marker split across two reads is found too.
+                        Dim strReply As String = ""
+                        Do Until strReply.Contains("/a")
+                            strReply &= frmPort.ReadExisting
                             ' The counter wraps at 101 so that pbProgress.Value stays within
                             ' 0..100, matching the Maximum set above. It only animates while
                             ' waiting and shows no real progress.
@@ -458,7 +462,9 @@ Public Class frmExport
                         frmProgress.lblInfo.Text = My.Resources.strLöscheMesswerte
                         frmProgress.Refresh()
 
-                        Do Until frmPort.ReadExisting.Contains("/a")
+                        strReply = ""
+                        Do Until strReply.Contains("/a")
+                            strReply &= frmPort.ReadExisting
                             If counter = 101 Then counter = 0
                             Threading.Thread.Sleep(100)
                             frmProgress.pbProgress.Value = counter
@@ -476,7 +482,9 @@ Public Class frmExport
                         frmProgress.lblInfo.Text = My.Resources.strLöscheKWerte
                         frmProgress.Refresh()
 
-                        Do Until frmPort.ReadExisting.Contains("/a")
+                        strReply = ""
+                        Do Until strReply.Contains("/a")
+                            strReply &= frmPort.ReadExisting
                             If counter = 101 Then counter = 0
                             Threading.Thread.Sleep(100)
                             frmProgress.pbProgress.Value = counter
@@ -735,7 +743,7 @@ Public Class frmExport
                 SelectMesspunkte.Parameters.AddWithValue("@ID", Point)
                 Reader = SelectMesspunkte.ExecuteResultSet(ResultSetOptions.Scrollable)
                 Reader.ReadFirst()
-                Input = Input & "#I" & FormatLength(Reader.Item("ID").ToString, 16, CChar("0"), False) & FormatLength(CStr(Reader.Item("Bezeichnung_1")), 10, CChar(" "), True) & FormatLength(CStr(Reader.Item("Bezeichnung_2")), 10, CChar(" "), True) & FormatLength(Reader.Item("Messmodus").ToString, 1, CChar("0"), False) & vbCrLf
+                Input = Input & "#I" & FormatLength(Reader.Item("ID").ToString, 16, CChar("0"), False) & FormatLength(Reader.Item("Bezeichnung_1").ToString, 10, CChar(" "), True) & FormatLength(Reader.Item("Bezeichnung_2").ToString, 10, CChar(" "), True) & FormatLength(Reader.Item("Messmodus").ToString, 1, CChar("0"), False) & vbCrLf
 
                 Dim i32_MesstID As Int32 = Reader.Item("lfdNr")
                 Dim byte_mode As Byte = CByte(Reader.Item("Messmodus"))
@@ -908,7 +916,8 @@ Public Class frmExport
                                 .Parameters.Clear()
                                 .Parameters.AddWithValue("@Bezeichnung", temListviewItem.Text)
                                 reader_Messstellen = .ExecuteResultSet(ResultSetOptions.Scrollable)
-                                reader_Messstellen.ReadFirst()
+                                ' A site or project without measuring points adds no row.
+                                If Not reader_Messstellen.ReadFirst() Then reader_Messstellen.Close() : Continue For
 
                                 Do
                                     dtr_Messtelle = DirectCast(ds_VM2x.Messtellen.NewRow, VM2XDataSet.MesstellenRow)
@@ -953,7 +962,8 @@ Public Class frmExport
                                 .Parameters.Clear()
                                 .Parameters.AddWithValue("@Bezeichnung", temListviewItem.Text)
                                 reader_Messstellen = .ExecuteResultSet(ResultSetOptions.Scrollable)
-                                reader_Messstellen.ReadFirst()
+                                ' A site or project without measuring points adds no row.
+                                If Not reader_Messstellen.ReadFirst() Then reader_Messstellen.Close() : Continue For
 
                                 Do
                                     dtr_Messtelle = DirectCast(ds_VM2x.Messtellen.NewRow, VM2XDataSet.MesstellenRow)
@@ -1416,8 +1426,7 @@ Public Class frmExport
             Dim Result As DialogResult = sfdExport.ShowDialog()
 
             If Result = DialogResult.OK Then
-                ' Any failure while writing XML or starting Explorer is swallowed without a
-                ' message.
+                ' Any failure while writing XML or starting Explorer is shown.
                 Try
                     Dim fs_Data As New IO.FileStream(sfdExport.FileName, IO.FileMode.Create)
 
@@ -1429,28 +1438,27 @@ Public Class frmExport
                             frmMain.VM2XDataSet.Projekte.TableName = My.Resources.strProjectTable
                             frmMain.VM2XDataSet.Projekte.WriteXml(fs_Data)
                             fs_Data.Close()
-                            ' The schema is written next to the data file with ".xml" replaced by
-                            ' ".xsd", for example Projekte.xml gives Projekte.xsd. Without ".xml"
-                            ' in the name, the schema overwrites the data file.
-                            fs_Data = New IO.FileStream(sfdExport.FileName.Replace(".xml", ".xsd"), IO.FileMode.Create)
+                            ' The schema is written next to the data file with its extension
+                            ' changed to ".xsd", for example Projekte.XML gives Projekte.xsd.
+                            fs_Data = New IO.FileStream(IO.Path.ChangeExtension(sfdExport.FileName, ".xsd"), IO.FileMode.Create)
                             frmMain.VM2XDataSet.Projekte.WriteXmlSchema(fs_Data)
                         Case rbMeasuringSites.Checked
                             frmMain.VM2XDataSet.Messorte.TableName = My.Resources.strMeasuringsitetable
                             frmMain.VM2XDataSet.Messorte.WriteXml(fs_Data)
                             fs_Data.Close()
-                            fs_Data = New IO.FileStream(sfdExport.FileName.Replace(".xml", ".xsd"), IO.FileMode.Create)
+                            fs_Data = New IO.FileStream(IO.Path.ChangeExtension(sfdExport.FileName, ".xsd"), IO.FileMode.Create)
                             frmMain.VM2XDataSet.Messorte.WriteXmlSchema(fs_Data)
                         Case rbMeasuringPoints.Checked
                             frmMain.VM2XDataSet.Messtellen.TableName = My.Resources.strMeasuringpointtable
                             frmMain.VM2XDataSet.Messtellen.WriteXml(fs_Data)
                             fs_Data.Close()
-                            fs_Data = New IO.FileStream(sfdExport.FileName.Replace(".xml", ".xsd"), IO.FileMode.Create)
+                            fs_Data = New IO.FileStream(IO.Path.ChangeExtension(sfdExport.FileName, ".xsd"), IO.FileMode.Create)
                             frmMain.VM2XDataSet.Messtellen.WriteXmlSchema(fs_Data)
                         Case rbMeasurements.Checked
                             frmMain.VM2XDataSet.Messwerte.TableName = My.Resources.strMeasurementtable
                             frmMain.VM2XDataSet.Messwerte.WriteXml(fs_Data)
                             fs_Data.Close()
-                            fs_Data = New IO.FileStream(sfdExport.FileName.Replace(".xml", ".xsd"), IO.FileMode.Create)
+                            fs_Data = New IO.FileStream(IO.Path.ChangeExtension(sfdExport.FileName, ".xsd"), IO.FileMode.Create)
                             frmMain.VM2XDataSet.Messwerte.WriteXmlSchema(fs_Data)
                     End Select
                     fs_Data.Close()
@@ -1459,7 +1467,7 @@ Public Class frmExport
                     ' This opens Explorer on the written XML file.
                     Shell("explorer /e,""" & sfdExport.FileName & """", AppWinStyle.NormalFocus)
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End If
         End If

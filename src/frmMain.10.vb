@@ -306,7 +306,8 @@ Partial Public Class frmMain
             Return False
         End If
 
-        If Not IsNumeric(Textbox.Text) Then
+        ' A number past the Integer range is refused too, so that CInt below cannot overflow.
+        If Not IsNumeric(Textbox.Text) OrElse Math.Abs(CDbl(Textbox.Text)) > Integer.MaxValue Then
             epMain.SetError(Textbox, My.Resources.strOnlyInteger)
             epMain.SetIconPadding(Textbox, 1)
             Textbox.SelectAll()
@@ -499,7 +500,8 @@ Partial Public Class frmMain
     Private Sub btnOpenProject_Click(sender As Object, e As System.EventArgs) Handles btnOpenProject.Click
         'Projekt suchen und öffnen
 
-        If ProjektNrTextBox.Text <> "" Then
+        ' Text that is no Integer finds no project, the same as a number without a project.
+        If Integer.TryParse(ProjektNrTextBox.Text, Nothing) Then
             ' The project number from the box is converted to Integer to match the type of the
             ' ProjektID column.
             Dim ProjNumber As Integer = ProjektNrTextBox.Text
@@ -535,10 +537,14 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub tpMessort_Leave(sender As Object, e As System.EventArgs) Handles tpMessort.Leave
         Me.Cursor = Cursors.WaitCursor
-        Me.Validate()
-        Me.MessorteBindingSource.EndEdit()
-        'Das Typed Dataset bei jeder Änderung aktualisieren.
-        Me.TableAdapterManager.UpdateAll(Me.VM2XDataSet)
+        Try
+            Me.Validate()
+            Me.MessorteBindingSource.EndEdit()
+            'Das Typed Dataset bei jeder Änderung aktualisieren.
+            Me.TableAdapterManager.UpdateAll(Me.VM2XDataSet)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
         Me.Refresh()
         Me.Cursor = Cursors.Default
 

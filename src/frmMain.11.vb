@@ -124,8 +124,8 @@ Partial Public Class frmMain
                         ' A non-digit at column 39 throws InvalidCastException, which also reaches
                         ' the outer Catch and stops the import.
                         Dim intMPMMd As Integer = CInt(strMPMMd)
-                        ' Errors from the database calls are swallowed per record, so one failing
-                        ' record does not stop the rest.
+                        ' Errors from the database calls are shown per record, and the rest of the
+                        ' records go on.
                         Try
                             ceComm.CommandText = "SELECT COUNT(*) FROM Messtellen WHERE ID = @ID"
                             ' The same command object is reused for every statement, so its old
@@ -135,6 +135,7 @@ Partial Public Class frmMain
                             Dim ceDRRo As SqlCeResultSet = ceComm.ExecuteResultSet(ResultSetOptions.Scrollable)
                             ceDRRo.ReadFirst()
                             Dim strExists As Integer = ceDRRo(0)
+                            ceDRRo.Close()
 
                             ' A count of 0 means the ID is new and gets inserted; any other count
                             ' updates the existing row.
@@ -145,7 +146,7 @@ Partial Public Class frmMain
                                 ceComm.Parameters.AddWithValue("@Bez1", strMPBest1)
                                 ceComm.Parameters.AddWithValue("@Bez2", strMPBest2)
                                 ceComm.Parameters.AddWithValue("@Modus", intMPMMd)
-                                ceComm.ExecuteResultSet(ResultSetOptions.Updatable)
+                                ceComm.ExecuteNonQuery()
                             Else
                                 ceComm.CommandText = "UPDATE Messtellen SET Bezeichnung_1 = @Bez1, Bezeichnung_2 = @Bez2, Messmodus = @Modus WHERE ID = @ID"
                                 ceComm.Parameters.Clear()
@@ -153,10 +154,10 @@ Partial Public Class frmMain
                                 ceComm.Parameters.AddWithValue("@Bez2", strMPBest2)
                                 ceComm.Parameters.AddWithValue("@Modus", intMPMMd)
                                 ceComm.Parameters.AddWithValue("@ID", strMPID)
-                                ceComm.ExecuteResultSet(ResultSetOptions.Updatable)
+                                ceComm.ExecuteNonQuery()
                             End If
-                            ceDRRo.Close()
                         Catch ex As Exception
+                            MessageBox.Show(strMPID & vbNewLine & ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
                         ' "/" is floating-point division in VB, and the result is rounded into the

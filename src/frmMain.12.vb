@@ -384,7 +384,8 @@ Partial Public Class frmMain
             epMain.SetIconPadding(TextBox, 1)
             TextBox.SelectionStart = TextBox.Text.Length
             Return False
-        ElseIf Not IsNumeric(TextBox.Text) Then
+        ElseIf Not IsNumeric(TextBox.Text) OrElse Math.Abs(CDbl(TextBox.Text)) > Integer.MaxValue Then
+            ' A number past the Integer range is refused too, so that CInt below cannot overflow.
             Call epMain.SetError(TextBox, My.Resources.strOnlyInteger)
             epMain.SetIconPadding(TextBox, 1)
             TextBox.SelectionStart = TextBox.Text.Length

@@ -190,6 +190,7 @@ Partial Public Class frmMain
 
     Private Sub tsmiDeleteSelection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiDeleteSelection.Click
         DeleteMesstelle()
+        Me.Cursor = Cursors.Default
     End Sub
 
     Private Function DeleteMesstelle() As Boolean
@@ -207,7 +208,7 @@ Partial Public Class frmMain
         Dim iCounter As Integer
         Try
             ' Each delete is its own command. If one fails partway, the earlier points stay
-            ' deleted and the catch only reloads the view.
+            ' deleted and the catch shows the error and reloads the view.
             For iCounter = 0 To (dgvMesstellen.SelectedRows.Count - 1)
                 selectedrowview = CType(dgvMesstellen.SelectedRows(iCounter).DataBoundItem, DataRowView)
                 selectedrow = selectedrowview.Row
@@ -229,6 +230,7 @@ Partial Public Class frmMain
             Refresh()
             Return True
         Catch ex As Exception
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             cmsMesstellen.Hide()
             bMesspunktändern = True
             tpMesspunkte_Leave(Nothing, Nothing)

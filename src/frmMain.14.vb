@@ -314,7 +314,7 @@ Partial Public Class frmMain
                             .Parameters.AddWithValue("@MessstellenID", lfdNr)
                             .Parameters.AddWithValue("@lfdNr", dgvMessstellen_Messwerte.SelectedRows(iTmp).Cells(0).Value)
 
-                            .ExecuteResultSet(ResultSetOptions.Updatable)
+                            .ExecuteNonQuery()
                         Next iTmp
                     End If
                 End With
@@ -325,10 +325,11 @@ Partial Public Class frmMain
             cnDatabaseConnection.Close()
             cnDatabaseConnection.Dispose()
         Catch ex As Exception
+            If cnDatabaseConnection IsNot Nothing Then cnDatabaseConnection.Close()
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        ' Errors above are caught without a message, and the menu close and the refresh below
-        ' still run.
+        ' Errors above are shown, and the menu close and the refresh below still run.
         cmsMesswerte_Messtellen.Close()
 
         ' --- Update the DataSet ---

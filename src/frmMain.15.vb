@@ -296,7 +296,8 @@ Partial Public Class frmMain
                             cmdCommand.Parameters.Clear()
                         Catch ex As Exception
                             ' A failing record is dropped silently and not counted, so the next
-                            ' record reuses its number.
+                            ' record reuses its number. Its open result set is closed.
+                            If rsResult IsNot Nothing Then rsResult.Close()
                             lngCounterMeasurements = lngCounterMeasurements - 1
                         End Try
 
@@ -307,8 +308,9 @@ Partial Public Class frmMain
                         lngTimeSpan = tsTimeSpan.Ticks
                         ' Remaining time is estimated total minus elapsed. For example, 20 s for 4
                         ' of 10 records gives 20*10/4 - 20 = 30 s. Only the Minutes and Seconds
-                        ' parts are shown, so hours are lost.
-                        lngTimeSpan = CLng(((strData.Length * lngTimeSpan) / lngCounterMeasurements) - lngTimeSpan)
+                        ' parts are shown, so hours are lost. A count of 0 (the first record
+                        ' failed) is taken as 1.
+                        lngTimeSpan = CLng(((strData.Length * lngTimeSpan) / Math.Max(lngCounterMeasurements, 1)) - lngTimeSpan)
                         frmProgress.lblFortschritt.Text = lngCounterMeasurements & My.Resources.strRecordsprocessed & Format(TimeSpan.FromTicks(lngTimeSpan).Minutes, "00") & ":" & Format(TimeSpan.FromTicks(lngTimeSpan).Seconds, "00")
                         frmProgress.Refresh()
                         lngCounterMeasurements = lngCounterMeasurements + 1

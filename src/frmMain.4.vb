@@ -198,7 +198,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             ' Any exception above ends the load at that point. Steps after the failing one are not
-            ' run.
+            ' run; the progress form is closed and the cursor reset.
+            frmProgress.Close()
+            Cursor = Cursors.Default
             MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

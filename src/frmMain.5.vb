@@ -211,13 +211,13 @@ Partial Public Class frmMain
                                 Dim My_Measurement_Type = GetUnintAsString(rsMsp.Item("Messmodus"))
 
                                 ' The columns are converted to Double at the call. A value that
-                                ' will not convert throws here, is caught, and leaves
-                                ' AlleWerteVorhanden unchanged.
+                                ' will not convert throws here, is caught, and leaves the point
+                                ' unjudged, whatever the point before it had.
                                 Try
                                     'Grenzwert ok?
                                     AlleWerteVorhanden = GetLimits(AB, BC, CD, rsMsp.Item("GrenzwertOK"), rsMsp.Item("GrenzwertWarnung"), rsMsp.Item("GrenzwertAlarm"))
                                 Catch ex As Exception
-
+                                    AlleWerteVorhanden = False
                                 End Try
 
                                 cmd.Parameters.Clear()
@@ -361,6 +361,10 @@ Partial Public Class frmMain
             CE.Close()
         Catch ex As Exception
             CE.Close()
+            ' The tree stays as far as it was built, the user is told and redrawing resumes.
+            tvMain.EndUpdate()
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         ' The roots are re-expanded only after all four exist, because RestoreMainNodes indexes
         ' Nodes(0) to Nodes(3).

@@ -255,6 +255,7 @@ CloseConnection:
                     Process.Start("C:\Users\Public\Documents\Belvora Torlebex\VM2XDB\Resources")
             End Select
         Catch ex As Exception
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

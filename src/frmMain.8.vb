@@ -60,8 +60,8 @@ Partial Public Class frmMain
     Private Sub BeendenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click, BeendenToolStripMenuItem.Click
         bClosing = True
 
-        ' Changes are written before Close, because FormClosing only ends edits. Errors are
-        ' ignored so that exit always proceeds.
+        ' Committed changes are written before Close; FormClosing ends the pending edits and
+        ' writes them too. Errors here are ignored, FormClosing reports its own.
         Try
             Me.TableAdapterManager.UpdateAll(Me.VM2XDataSet)
         Catch ex As Exception
@@ -94,6 +94,7 @@ Partial Public Class frmMain
             My.Settings.DeviceNodes = NodeString
 
             'Projekte
+            NodeString = ""
             For Each ProjectNodesToSave In tvMain.Nodes(1).Nodes
                 Call SaveTreenodes(ProjectNodesToSave, NodeString)
             Next
@@ -101,6 +102,7 @@ Partial Public Class frmMain
             My.Settings.ProjectNodes = NodeString
 
             'Messorte
+            NodeString = ""
             For Each SitesNodesToSave In tvMain.Nodes(2).Nodes
                 Call SaveTreenodes(SitesNodesToSave, NodeString)
             Next
@@ -108,6 +110,7 @@ Partial Public Class frmMain
             My.Settings.SitesNodes = NodeString
 
             'Messstellen
+            NodeString = ""
             For Each PointNodesToSave In tvMain.Nodes(3).Nodes
                 Call SaveTreenodes(PointNodesToSave, NodeString)
             Next
@@ -119,7 +122,7 @@ Partial Public Class frmMain
         End Try
 
         ' Validate pushes the focused control's value into its binding before EndEdit commits the
-        ' rows. The database itself is not written here.
+        ' rows, and UpdateAll writes them to the database.
         Me.Validate()
 
         Try
@@ -132,8 +135,9 @@ Partial Public Class frmMain
             Me.MesstellenBindingSource.EndEdit()
             Me.Messstellen_MesswerteBindingSource.EndEdit()
             Me.MesswerteBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.VM2XDataSet)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, Exclamation)
         End Try
 
     End Sub

@@ -87,8 +87,12 @@ Partial Public Class frmMain
         Dim lines() As String
         Try
             ' Splits on CR only. For a CRLF file every piece after the first still starts with its
-            ' LF, and that LF is sent too. Example: "A\r\nB\r\n" gives {"A", "\nB", "\n"}.
+            ' LF, and that LF is sent too. Example: "A\r\nB\r\n" gives {"A", "\nB", "\n"}. A last
+            ' record without a line break gets one, so that it is sent too.
+            If myContentFirmwarefile <> "" And Not myContentFirmwarefile.EndsWith(vbCr) And Not myContentFirmwarefile.EndsWith(vbLf) Then myContentFirmwarefile &= vbCrLf
             lines = myContentFirmwarefile.Split(New Char() {vbCr})
+            ' Content without a carriage return, such as an empty file, has no record to send.
+            If lines.Length < 2 Then Throw New IO.InvalidDataException()
 
         Catch ex As Exception
             ExMessage = ex.Message
@@ -98,9 +102,9 @@ Partial Public Class frmMain
         'Program the VM2x in bootloader mode
         frmProgress.Show()
         frmProgress.lblInfo.Text = My.Resources.strFirmwareupdateInProgress
-        ' Matches the last loop index, so the piece after the final CR is never sent. A last line
-        ' without a trailing CR is dropped. In the example above Length is 3, pieces 0 and 1 are
-        ' sent, and Maximum is 1.
+        ' Matches the last loop index, so the piece after the final CR is never sent; it holds no
+        ' more than the LF of that line break. In the example above Length is 3, pieces 0 and 1
+        ' are sent, and Maximum is 1.
         frmProgress.pbProgress.Maximum = lines.Length - 2
         frmProgress.Refresh()
         frmProgress.Cursor = Cursors.WaitCursor
@@ -157,6 +161,10 @@ Partial Public Class frmMain
                     ' Only text already received is checked. A reply containing none of the
                     ' markers below counts as acceptance, and the next piece is sent.
                     CommandStartResult = port.ReadExisting()
+                    ' A reply whose marker is cut after its first character waits for the rest.
+                    While (CommandStartResult.EndsWith("/") Or CommandStartResult.EndsWith("E")) And (Now - drStartTime).Seconds <= 5
+                        If port.BytesToRead > 0 Then CommandStartResult &= port.ReadExisting()
+                    End While
                     Select Case True
                         ' Checked in this order. "/n" is the two literal characters, not a
                         ' newline. "/n" and "E2" map to code 6, "E1" to code 7.
@@ -394,8 +402,9 @@ Partial Public Class frmMain
             'Focus setzen
             gbProjektdetails.Focus()
         Catch ex As Exception
-            ' Errors are swallowed without a message. Whatever dataset changes are pending,
-            ' including a removal already made, are still written.
+            ' The error is shown. Whatever dataset changes are pending, including a removal
+            ' already made, are still written.
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             ProjekteBindingSource.EndEdit()
             ProjekteTableAdapter.Update(VM2XDataSet.Projekte)
             Refresh()
@@ -705,8 +714,9 @@ Partial Public Class frmMain
             gbMesssorteDetails.Focus()
             Refresh()
         Catch ex As Exception
-            ' As on the projects page, errors are swallowed, and pending changes are still
+            ' As on the projects page, errors are shown, and pending changes are still
             ' written.
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             MessorteBindingSource.EndEdit()
             MessorteTableAdapter.Update(VM2XDataSet.Messorte)
             Refresh()

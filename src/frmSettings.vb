@@ -114,7 +114,8 @@ Public Class frmSettings
 
         ' Selections are saved by position before the tables are refilled, because refilling
         ' clears the rows behind the combo boxes. They are restored by position, not by ID, so
-        ' added or deleted rows can shift which entry is chosen.
+        ' added or deleted rows can shift which entry is chosen; a position past the end of the
+        ' refilled list becomes its last entry.
         If frmMain.tcMain.SelectedIndex = 2 Then
             maschinenarten = frmMain.cbxMaschinenart.SelectedIndex
             antriebsarten = frmMain.cbxAntriebsart.SelectedIndex
@@ -140,9 +141,9 @@ Public Class frmSettings
 
         'Set cbx to old selections after DB update
         If frmMain.tcMain.SelectedIndex = 2 Then
-            frmMain.cbxMaschinenart.SelectedIndex = maschinenarten
-            frmMain.cbxAntriebsart.SelectedIndex = antriebsarten
-            frmMain.cbxAntriebskonfiguration.SelectedIndex = antriebskonfigurationen
+            frmMain.cbxMaschinenart.SelectedIndex = Math.Min(maschinenarten, frmMain.cbxMaschinenart.Items.Count - 1)
+            frmMain.cbxAntriebsart.SelectedIndex = Math.Min(antriebsarten, frmMain.cbxAntriebsart.Items.Count - 1)
+            frmMain.cbxAntriebskonfiguration.SelectedIndex = Math.Min(antriebskonfigurationen, frmMain.cbxAntriebskonfiguration.Items.Count - 1)
         End If
 
         'RMS/PEAK

@@ -11,6 +11,8 @@
 '                      is not a well-formed Intel HEX record; 0 = never
 '   fwstop=N           from the N-th firmware line on no answer at all (firmware result 5); 0 = never
 '   fwlines=N          (state file) firmware lines received
+'   mute=<letters>     these commands get no answer at all, e.g. J (a device that stops sending)
+'   split=1            each firmware line's reply comes in two writes, its last character 0.2 s after the rest
 '   P|<ID>|<name 1>|<name 2>|<mode 0-8>                     measuring point
 '   M|<ID>|<dd.MM.yy HH:mm>|<RMS>|<peak>|<mode 0-8>         reading
 '   K|<ID>|<dd.MM.yy HH:mm>|<RMS>|<peak>                    K(t) value (VM25), unit from its point's mode
@@ -63,6 +65,7 @@ Module VM2xDevice
         Dim c As String = If(cmd.StartsWith("#") AndAlso cmd.Length >= 2, cmd.Substring(0, 2), "")
         Try
             If c <> "" AndAlso Setting("refuse").Contains(c.Substring(1)) Then Reply("/n") : Return
+            If c <> "" AndAlso Setting("mute").Contains(c.Substring(1)) Then Return
             Select Case c
                 Case "#S" : Reply(Setting("type") & " " & Setting("firmware") & " " & Setting("serial") & " " & Setting("calibrated") & "/a")
                 Case "#J" : Reply(List(Points, Function(p) p(0) & " " & Fit(p(1), 10) & " " & Fit(p(2), 10) & " " & p(3) & vbCr))
@@ -94,7 +97,7 @@ Module VM2xDevice
                     If Val(Setting("fwstop")) > 0 AndAlso n >= Val(Setting("fwstop")) Then
                         Console.Error.WriteLine("   (firmware line " & n & " not answered)")
                     Else
-                        Reply(If(n = Val(Setting("fwrefuse")) OrElse Not IsHexRecord(cmd), "/n", "/a"))
+                        Reply(If(n = Val(Setting("fwrefuse")) OrElse Not IsHexRecord(cmd), "/n", "/a"), Setting("split") = "1")
                     End If
             End Select
         Catch ex As Exception
@@ -160,10 +163,12 @@ Module VM2xDevice
         IO.File.WriteAllLines(DataFile & ".state", lines, Latin1)
     End Sub
 
-    Sub Reply(s As String)
+    Sub Reply(s As String, Optional split As Boolean = False)
         Dim bytes() As Byte = Latin1.GetBytes(s)
-        Output.Write(bytes, 0, bytes.Length)
+        Dim n As Integer = If(split, bytes.Length - 1, bytes.Length)
+        Output.Write(bytes, 0, n)
         Output.Flush()
+        If n < bytes.Length Then Threading.Thread.Sleep(200) : Output.Write(bytes, n, 1) : Output.Flush()
         Console.Error.WriteLine("-> " & s.Replace(vbCr, "\r"))
     End Sub
 End Module

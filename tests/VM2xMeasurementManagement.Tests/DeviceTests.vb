@@ -46,12 +46,23 @@ Public Class DeviceTests
         Next
     End Sub
 
-    ''' <summary>GlobalerCode.GetVM2XData (a Friend module) on Port; selector 0 points, 1 readings, 2 K(t) values.</summary>
-    Private Shared Function Download(ByVal intSelector As Integer) As Byte()
+    ''' <summary>GlobalerCode.GetVM2XData (a Friend module): its error text, "" when done; selector 0 points, 1 readings, 2 K(t) values.</summary>
+    Private Shared Function GetVM2XData(ByVal strPort As String, ByVal intSelector As Integer, ByRef data As Byte()) As String
         Dim method = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.GlobalerCode").GetMethod("GetVM2XData")
-        Dim args() As Object = {Port, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
-        Assert.Equal("", method.Invoke(Nothing, args))
-        Return args(1)
+        Dim args() As Object = {strPort, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
+        GetVM2XData = method.Invoke(Nothing, args)
+        data = args(1)
+    End Function
+
+    Private Shared Function Download(ByVal intSelector As Integer) As Byte()
+        Dim data() As Byte = Nothing
+        Assert.Equal("", GetVM2XData(Port, intSelector, data))
+        Return data
+    End Function
+
+    ''' <summary>The firmware update as the firmware button's retry runs it: with the content and the last port, no dialog.</summary>
+    Private Shared Function Firmware(ByVal frm As frmMain, ByVal strContent As String) As Byte
+        Return GetType(frmMain).GetMethod("Firmwareupdate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {"VM22", 1, "", strContent, Port})
     End Function
 
     Private Shared Function Latin1(ByVal strText As String) As Byte()
@@ -76,6 +87,15 @@ Public Class DeviceTests
             Assert.Equal("0000000000000101 2013-03-10 07:05 2.345 3.316 mm/s 0;0000000000000101 2013-04-10 07:10 2.871 4.06 mm/s 0;0000000000000103 2013-04-11 08:00 1480 1480 1/min 0;0000000000000102 2013-03-01 08:00 11 15.56 m/s^2 1",
                          TestDatabase.Scalar("SELECT group_concat(Messstelle || ' ' || substr(Datum, 1, 16) || ' ' || printf('%g %g', Effektivwert, Spitzenwert) || ' ' || Einheit || ' ' || BasisKt, ';') FROM (SELECT * FROM Messwerte ORDER BY BasisKt, Datum)"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADownloadThatFailsOrStopsBeforeItsEndIsAnError()
+        Dim data() As Byte = Nothing
+        Using dev As New Device("mute=J")
+            Assert.NotEqual("", GetVM2XData(Port, 0, data))
+        End Using
+        Assert.NotEqual("", GetVM2XData("/dev/ttyUSB9", 0, data))
     End Sub
 
     <Fact>
@@ -114,15 +134,24 @@ Public Class DeviceTests
     End Sub
 
     ''' <summary>
-    ''' The firmware update sends the file line by line: the device takes all (0), refuses a corrupt 2nd line (6) or stops
-    ''' answering (5). Run as the firmware button's retry does it: with the content and the last port, no dialog.
+    ''' The firmware update sends the file line by line: the device takes all (0), refuses a corrupt 2nd line (6), also
+    ''' when its reply comes in two pieces, or stops answering (5).
     ''' </summary>
-    <Theory, InlineData(":0100010011ED", "", 3, 0), InlineData(":0100010011EE", "", 2, 6), InlineData(":0100010011ED", "fwstop=2", 2, 5)>
+    <Theory, InlineData(":0100010011ED", "", 3, 0), InlineData(":0100010011EE", "", 2, 6), InlineData(":0100010011EE", "split=1", 2, 6), InlineData(":0100010011ED", "fwstop=2", 2, 5)>
     Public Sub FirmwareUpdateSendsTheFileLineByLine(ByVal strLine2 As String, ByVal strSetting As String, ByVal intLines As Integer, ByVal intResult As Integer)
         Using dev As New Device(strSetting), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
-            Dim args() As Object = {"VM22", 1, "", ":0100000000FF" & vbCrLf & strLine2 & vbCrLf & ":00000001FF" & vbCrLf, Port}
-            Assert.Equal(CByte(intResult), GetType(frmMain).GetMethod("Firmwareupdate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, args))
+            Assert.Equal(CByte(intResult), Firmware(frm, ":0100000000FF" & vbCrLf & strLine2 & vbCrLf & ":00000001FF" & vbCrLf))
             Assert.Contains("fwlines=" & intLines, File.ReadAllLines(dev.Data & ".state"))
+        End Using
+    End Sub
+
+    ''' <summary>A last line without a line break is sent too; content without any is a file processing error (4).</summary>
+    <Fact>
+    Public Sub FirmwareIsSentToItsLastLineAndEmptyFirmwareIsRefused()
+        Using dev As New Device(), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
+            Assert.Equal(CByte(0), Firmware(frm, ":0100000000FF" & vbCrLf & ":00000001FF"))
+            Assert.Contains("fwlines=2", File.ReadAllLines(dev.Data & ".state"))
+            Assert.Equal(CByte(4), Firmware(frm, ""))
         End Using
     End Sub
 
@@ -130,12 +159,16 @@ Public Class DeviceTests
     Public Sub SendPutsTheChosenProjectOnlyOnTheChosenDevice()
         Using dev As New Device("serial=1234"), boxes As New MessageBoxes, frm As frmMain = StartMainForm()
             CallPrivate(frm, "DemoDatensatz")
+            ' a project without points, for the checklist; a point without its first name is sent all the same
+            TestDatabase.Scalar("INSERT INTO Projekte (Bezeichnung) VALUES ('Leerprojekt')")
+            TestDatabase.Scalar("UPDATE Messtellen SET Bezeichnung_1 = NULL WHERE ID = '0000000014600027'")
             Using exp As New frmExport
                 exp.Show()
                 ' behind CheckLicence: the entries FillDeviceComboBox makes for licensed devices
                 Dim cbx As ComboBox = exp.Controls.Find("cbxDevices", True)(0)
                 cbx.Items.AddRange({"VM25 #123456", "VM25 #1234"})
                 CType(exp.Controls.Find("lvProjekte", True)(0), ListView).Items.Cast(Of ListViewItem).Single(Function(i) i.Text.StartsWith("Spitzenheizkraftwerk")).Checked = True
+                CType(exp.Controls.Find("lvProjekte", True)(0), ListView).Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "Leerprojekt").Checked = True
                 CType(exp.Controls.Find("chbxChecklist", True)(0), CheckBox).Checked = True
                 cbx.SelectedIndex = 0
                 CallPrivate(exp, "btnSend_Click", Nothing, EventArgs.Empty)
@@ -167,8 +200,10 @@ Public Class DeviceTests
         Using frm As frmMain = StartMainForm()
             ' a point record shorter than 40 characters ends the import of points
             CallPrivate(frm, "StoreMeasurementPoints", Latin1("0000000000000007 NAME ONE   NAME TWO   3" & vbCr & "0000000000000008 SHORT" & vbCr & "0000000000000009 NAME ONE   NAME TWO   3" & vbCr & "/a"))
-            ' a reading of the all-zero ID makes a "NO ID" point of mode 8; a value that does not parse is 0
-            CallPrivate(frm, "StoreMeasurements", Latin1("0000000000000000" & vbCr & "31.12.13 23:59 x.xxx  1.000  mm/s      2Hz  300Hz" & vbCr & "/a"), False)
+            ' a reading of the all-zero ID makes a "NO ID" point of mode 8; a value that does not parse is 0;
+            ' a first record with an impossible date is dropped and the next one stored
+            CallPrivate(frm, "StoreMeasurements", Latin1("0000000000000000" & vbCr & "31.02.13 23:59  2.000  1.000  mm/s      2Hz  300Hz" & vbCr &
+                                                         "0000000000000000" & vbCr & "31.12.13 23:59 x.xxx  1.000  mm/s      2Hz  300Hz" & vbCr & "/a"), False)
             Assert.Equal("0000000000000000 NO ID      NO PAD     8;0000000000000007 NAME ONE   NAME TWO   3", TestDatabase.Scalar("SELECT group_concat(ID || ' ' || Bezeichnung_1 || ' ' || Bezeichnung_2 || ' ' || Messmodus, ';') FROM (SELECT * FROM Messtellen ORDER BY ID)"))
             Assert.Equal("2013-12-31 23:59 0 1 mm/s 2Hz 300Hz", TestDatabase.Scalar("SELECT substr(Datum, 1, 16) || ' ' || printf('%g %g', Effektivwert, Spitzenwert) || ' ' || Einheit || ' ' || Hochpass || ' ' || Tiefpass FROM Messwerte"))
         End Using

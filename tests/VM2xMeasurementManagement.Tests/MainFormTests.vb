@@ -55,6 +55,16 @@ Public Class MainFormTests
                 settings.Validate()
                 CallPrivate(settings, "btnCancel_Click", Nothing, EventArgs.Empty)
                 Assert.Equal(0, Count("Maschinenarten WHERE Maschinenart = 'Pump Y'"))
+
+                ' Deleting the machine type the sites page shows: that page shows the last one left.
+                frm.tcMain.SelectedTab = frm.tpMessort
+                frm.cbxMaschinenart.SelectedIndex = 6
+                settings = Global.VM2x_Measurement_Management.My.MyProject.Forms.frmSettings
+                settings.Show()
+                settings.MaschinenartenBindingSource.Position = 6
+                settings.BindingNavigatorDeleteItem.PerformClick()
+                settings.btnÜbernehmen.PerformClick()
+                Assert.Equal({6, 5}, {Count("Maschinenarten"), frm.cbxMaschinenart.SelectedIndex})
             Finally
                 mySettings.Firma = ""
                 mySettings.RMS = True
@@ -94,6 +104,11 @@ Public Class MainFormTests
             Dim tnSite As TreeNode = Node(frm.tvMain.Nodes(2), "2-1")
             Assert.Equal({0, 1, 2, 1}, tnSite.Nodes.Cast(Of TreeNode).Select(Function(n) n.StateImageIndex).ToArray())
             Assert.Equal(2, tnSite.StateImageIndex)
+            ' A point without limits is not judged, whatever the point before it had.
+            TestDatabase.Scalar("UPDATE Messtellen SET GrenzwertOK = NULL, GrenzwertWarnung = NULL, GrenzwertAlarm = NULL WHERE lfdNr = 4")
+            CallPrivate(frm, "FillTreeView")
+            tnSite = Node(frm.tvMain.Nodes(2), "2-1")
+            Assert.Equal({0, 1, 2, -1}, tnSite.Nodes.Cast(Of TreeNode).Select(Function(n) n.StateImageIndex).ToArray())
 
             frm.tvMain.SelectedNode = Node(tnSite, "3-3")
             Assert.Same(frm.tpMesspunkte, frm.tcMain.SelectedTab)
@@ -101,6 +116,12 @@ Public Class MainFormTests
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-2")
             Assert.Same(frm.tpProjects, frm.tcMain.SelectedTab)
             Assert.Equal(2, CInt(CType(frm.ProjekteBindingSource.Current, DataRowView)("ProjektID")))
+
+            ' A tree that cannot be built is said so and left as far as it came.
+            TestDatabase.Scalar("UPDATE Messtellen SET Messmodus = NULL WHERE lfdNr = 1")
+            CallPrivate(frm, "FillTreeView")
+            Assert.Equal(3, frm.tvMain.Nodes.Count)
+            Assert.Single(boxes.Texts)
         End Using
     End Sub
 
@@ -162,6 +183,10 @@ Public Class MainFormTests
             frm.MessorteSpeichern.PerformClick()
             Assert.Equal("1500 0 0", TestDatabase.Scalar("SELECT Nenndrehzahl || ' ' || Aufstellung || ' ' || Wellenkupplung FROM Messorte WHERE Bezeichnung = 'Pumpe 3'"))
             Assert.Empty(boxes.Texts)
+            ' A project number that is no number opens no project.
+            frm.ProjektNrTextBox.Text = "abc"
+            frm.btnOpenProject.PerformClick()
+            Assert.Same(frm.tpMessort, frm.tcMain.SelectedTab)
         End Using
     End Sub
 
@@ -179,9 +204,11 @@ Public Class MainFormTests
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
             ' Rated speed and power: whole numbers from 0, an empty box becomes "-".
             Assert.True(CallPrivate(frm, "ValidateNundP", New TextBox With {.Text = "1500"}))
-            For Each strCase In {"1.5", "abc", "-5"}
+            For Each strCase In {"1.5", "abc", "-5", "99999999999"}
                 Assert.False(CallPrivate(frm, "ValidateNundP", New TextBox With {.Text = strCase}), strCase)
             Next
+            ' Point number and angle: whole numbers, in the Integer range.
+            Assert.False(CallPrivate(frm, "ValidateNumberTextBox", New TextBox With {.Name = "txtMesspunktNr", .Text = "99999999999"}))
             Dim txtEmpty As New TextBox
             Assert.True(CallPrivate(frm, "ValidateNundP", txtEmpty))
             Assert.Equal("-", txtEmpty.Text)
@@ -247,16 +274,23 @@ Public Class MainFormTests
     <Fact>
     Public Sub ExitSavesPendingEditsAndTheTreeState()
         Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
+            ' a box typed into and not left
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-3")
+            frm.txtProjektverantwortlicher.Focus()
+            frm.txtProjektverantwortlicher.Text = "typed"
             frm.VM2XDataSet.Projekte(0).Beschreibung = "pending"
             frm.tvMain.Nodes(1).Expand()
             Node(frm.tvMain.Nodes(1), "1-2").Expand()
-            CallPrivate(frm, "BeendenToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+            Node(frm.tvMain.Nodes(2), "2-1").Expand()
+            frm.ExitToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal(1, Count("Projekte WHERE Beschreibung = 'pending'"))
+        Assert.Equal(1, Count("Projekte WHERE ProjektID = 3 AND Projektverantwortlicher = 'typed'"))
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm(False)
             Assert.True(frm.tvMain.Nodes(1).IsExpanded)
             Assert.True(Node(frm.tvMain.Nodes(1), "1-2").IsExpanded)
             Assert.False(Node(frm.tvMain.Nodes(1), "1-1").IsExpanded)
+            Assert.True(Node(frm.tvMain.Nodes(2), "2-1").IsExpanded)
         End Using
     End Sub
 End Class
