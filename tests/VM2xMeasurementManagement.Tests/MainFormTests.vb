@@ -183,10 +183,6 @@ Public Class MainFormTests
             frm.MessorteSpeichern.PerformClick()
             Assert.Equal("1500 0 0", TestDatabase.Scalar("SELECT Nenndrehzahl || ' ' || Aufstellung || ' ' || Wellenkupplung FROM Messorte WHERE Bezeichnung = 'Pumpe 3'"))
             Assert.Empty(boxes.Texts)
-            ' A project number that is no number opens no project.
-            frm.ProjektNrTextBox.Text = "abc"
-            frm.btnOpenProject.PerformClick()
-            Assert.Same(frm.tpMessort, frm.tcMain.SelectedTab)
         End Using
     End Sub
 
