@@ -158,7 +158,7 @@ Partial Public Class frmMain
                 Call UpdateChart(False)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' The back colour is restored even when validation fails or the update throws.
         sender.BackColor = myOriginalBackcolor

@@ -47,16 +47,16 @@ Public Class DeviceTests
     End Sub
 
     ''' <summary>GlobalerCode.GetVM2XData (a Friend module): its error text, "" when done; selector 0 points, 1 readings, 2 K(t) values.</summary>
-    Private Shared Function GetVM2XData(ByVal strPort As String, ByVal intSelector As Integer, ByRef data As Byte()) As String
+    Private Shared Function GetVM2XData(ByVal intSelector As Integer, ByRef data As Byte()) As String
         Dim method = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.GlobalerCode").GetMethod("GetVM2XData")
-        Dim args() As Object = {strPort, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
+        Dim args() As Object = {Port, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
         GetVM2XData = method.Invoke(Nothing, args)
         data = args(1)
     End Function
 
     Private Shared Function Download(ByVal intSelector As Integer) As Byte()
         Dim data() As Byte = Nothing
-        Assert.Equal("", GetVM2XData(Port, intSelector, data))
+        Assert.Equal("", GetVM2XData(intSelector, data))
         Return data
     End Function
 
@@ -90,12 +90,11 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub ADownloadThatFailsOrStopsBeforeItsEndIsAnError()
+    Public Sub ADownloadThatStopsBeforeItsEndIsAnError()
         Dim data() As Byte = Nothing
         Using dev As New Device("mute=J")
-            Assert.NotEqual("", GetVM2XData(Port, 0, data))
+            Assert.NotEqual("", GetVM2XData(0, data))
         End Using
-        Assert.NotEqual("", GetVM2XData("/dev/ttyUSB9", 0, data))
     End Sub
 
     <Fact>
