@@ -60,7 +60,7 @@ Partial Public Class frmMain
                 ' Next(0, 10) gives 0 to 9, and NextDouble adds a fraction below 1, so the value
                 ' lies in [0, 10) with three decimals. The next column is this value times √2, for
                 ' example 5.0 gives 7.071.
-                myValue = Math.Round(CDouble(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -81,7 +81,7 @@ Partial Public Class frmMain
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3, 10 + myLoop2, 10, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDouble(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -102,7 +102,7 @@ Partial Public Class frmMain
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3, 10 + myLoop2, 11, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDouble(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -123,7 +123,7 @@ Partial Public Class frmMain
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3, 10 + myLoop2, 13, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDouble(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -155,7 +155,7 @@ Partial Public Class frmMain
                 ' per point.
                 myZeitpunkt = New Date(2011, 3 + myLoop2, 10, 7, 0 + (5 * myLoop1), 0)
                 ' Next(2, 50) gives 2 to 49, so values lie in [2, 50).
-                myValue = Math.Round(CDouble(myRandomChar.Next(2, 50)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandomChar.Next(2, 50)) + myRandomChar.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "m/s^2", "1Hz", "10kHz", _
                       "VM25", 2, myMesspunktID, "", False, True)
@@ -175,7 +175,7 @@ Partial Public Class frmMain
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3 + myLoop2, 10, 8, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDouble(myRandomChar.Next(2, 50)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandomChar.Next(2, 50)) + myRandomChar.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "m/s^2", "1Hz", "10kHz", _
                       "VM25", 2, myMesspunktID, "", False, True)
@@ -206,7 +206,7 @@ Partial Public Class frmMain
                 ' four decimals here, not three.
                 myZeitpunkt = New Date(2012, 3 + myLoop2, 1, 14, 0 + (5 * myLoop1), 0)
                 ' Next(0, 7) gives 0 to 6, so values lie in [0, 7).
-                myValue = Math.Round(CDouble(myRandomChar.Next(0, 7)) + myRandomChar.NextDouble, 4)
+                myValue = Math.Round(CDbl(myRandomChar.Next(0, 7)) + myRandomChar.NextDouble, 4)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 4), "mm/s", "2Hz", "300Hz", _
                       "VM22", 3, myMesspunktID, "", False, True)
@@ -227,7 +227,7 @@ Partial Public Class frmMain
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2012, 3 + myLoop2, 1, 15, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDouble(myRandomChar.Next(0, 7)) + myRandomChar.NextDouble, 4)
+                myValue = Math.Round(CDbl(myRandomChar.Next(0, 7)) + myRandomChar.NextDouble, 4)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 4), "mm/s", "2Hz", "300Hz", _
                       "VM22", 3, myMesspunktID, "", False, True)

@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Threading
-Imports VM2x_Measurement_Management.Base_Functions
 Imports Microsoft.Reporting.WinForms
 Imports System.Data.SqlServerCe
 

@@ -1,7 +1,6 @@
 Imports System.Data.SqlServerCe
 Imports Microsoft.Reporting.WinForms
 Imports System.Math
-Imports VM2x_Measurement_Management.Converters
 
 
 Partial Public Class frmMain
