@@ -65,7 +65,7 @@ Module GlobalerCode
 
     Public Function GetDeviceID(ByVal ComPort As String, ByRef Type As String, ByRef Serialnumber As Integer, Optional ByRef CalDate As DateTime = #1/1/2012#, Optional ByRef Firmwareversion As String = "001.001") As String
         Dim ReceiveBuffer As String
-        Dim strCalDate() As String
+        Dim strReplyParts() As String
         Dim intCounter As Integer
 
         Try
@@ -89,11 +89,11 @@ Module GlobalerCode
             'delete the Answer
             ReceiveBuffer = ReceiveBuffer.Replace("/a", "")
             'split the buffer up into its pieces
-            strCalDate = ReceiveBuffer.Split(New Char() {" "c})
-            Type = strCalDate(0)
-            Serialnumber = CInt(strCalDate(2))
-            Firmwareversion = strCalDate(1)
-            CalDate = DateSerial(CInt(strCalDate(4)), GetMonth(strCalDate(3)), 1)
+            strReplyParts = ReceiveBuffer.Split(New Char() {" "c})
+            Type = strReplyParts(0)
+            Serialnumber = CInt(strReplyParts(2))
+            Firmwareversion = strReplyParts(1)
+            CalDate = DateSerial(CInt(strReplyParts(4)), GetMonth(strReplyParts(3)), 1)
             GetDeviceID = ""
         Catch ex As Exception
             GetDeviceID = ex.Message
@@ -135,26 +135,26 @@ Module GlobalerCode
         Dim pValue As Integer
         Dim pMax As Integer
         Dim strText As String
-        Dim Buffer As String
+        Dim strCommand As String
         Dim mStreamBuffer As MemoryStream
 
         'Save the currentvalues
         pValue = frmProgress.pbProgress.Value
         pMax = frmProgress.pbProgress.Maximum
         strText = frmProgress.lblInfo.Text
-        Buffer = ""
+        strCommand = ""
 
         'Select the progress windows defaults
         Select Case DataSelector
             Case Is = GlobalerCode.DataSelector.MeasurementPoints
                 frmProgress.lblInfo.Text = My.Resources.strDownloadPoints
-                Buffer = "#J"
+                strCommand = "#J"
             Case Is = GlobalerCode.DataSelector.Measurements
                 frmProgress.lblInfo.Text = My.Resources.strDownloadMeasurements
-                Buffer = "#M"
+                strCommand = "#M"
             Case Is = GlobalerCode.DataSelector.KtValues
                 frmProgress.lblInfo.Text = My.Resources.strDownloadKValues
-                Buffer = "#X"
+                strCommand = "#X"
         End Select
 
         'set progressbar to default defaults
@@ -171,7 +171,7 @@ Module GlobalerCode
                 Using objComport As SerialPort = My.Computer.Ports.OpenSerialPort(ComPort)
                     ' A device that stops sending before "/a" ends the read with a TimeoutException.
                     objComport.ReadTimeout = 5000
-                    objComport.Write(Buffer & vbCrLf)
+                    objComport.Write(strCommand & vbCrLf)
                     Dim ByteRead As Byte
                     Dim iByte As Integer
                     Dim LastByte As Char

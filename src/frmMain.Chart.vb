@@ -214,11 +214,10 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub tsmiSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim strTmpPath As String
-        Dim strTmpFile As String
-        Dim DialogResult As DialogResult
+        Dim rc As DialogResult
 
-        DialogResult = fbdMain.ShowDialog() ' --- Show the folder selection dialog ---
-        If DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        rc = fbdMain.ShowDialog() ' --- Show the folder selection dialog ---
+        If rc = Windows.Forms.DialogResult.Cancel Then Exit Sub
         If fbdMain.SelectedPath = "" Then Exit Sub
         strTmpPath = fbdMain.SelectedPath
 
@@ -252,9 +251,8 @@ Partial Public Class frmMain
         ' --- will start Explorer and display all of the files in the Windows folder. ---
         ' ---------------------------------------------------------------------------------
 
-        strTmpFile = fbdMain.SelectedPath
         ' Explorer opens on the chosen folder even when no case matched and nothing was saved.
-        Call Shell("explorer /e," & strTmpFile, AppWinStyle.NormalFocus)
+        Call Shell("explorer /e," & fbdMain.SelectedPath, AppWinStyle.NormalFocus)
     End Sub
 
 #End Region
@@ -359,8 +357,7 @@ Partial Public Class frmMain
 
         If e.HitTestResult.ChartElementType = DataVisualization.Charting.ChartElementType.DataPoint Then
             With e.HitTestResult
-                Dim nIdx As Integer = .PointIndex
-                Dim p As DataVisualization.Charting.DataPoint = .Series.Points(nIdx)
+                Dim p As DataVisualization.Charting.DataPoint = .Series.Points(.PointIndex)
 
                 If p.LegendText.Contains("Zone") Then Exit Sub
 

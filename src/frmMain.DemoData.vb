@@ -23,7 +23,7 @@ Partial Public Class frmMain
         Dim myZeitpunkt As Date
         Dim myLoop1 As Integer
         Dim myLoop2 As Integer
-        Dim myRandomChar As New Random
+        Dim myRandom As New Random
         ' The counter runs on across all eight Messorte and is never reset, so every Messstelle
         ' key is unique in the whole set. For example, the first key is "0000000014600001" and the
         ' 36th and last is "0000000014600036". The ID lookups below match on this key, so
@@ -41,13 +41,13 @@ Partial Public Class frmMain
 
         ' Each Messort is tied to myProjektID, so it belongs to the project inserted most recently
         ' above it.
-        MessorteTableAdapter.Insert("Generator Windrad I", "Generator des 1. Windrades", "Stromerzeugung", "ABB03456-1201", 600, 20, CInt(myProjektID), False, True, 0, 0, 1, True)
+        MessorteTableAdapter.Insert("Generator Windrad I", "Generator des 1. Windrades", "Stromerzeugung", "ABB03456-1201", 600, 20, myProjektID, False, True, 0, 0, 1, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Generator Windrad I"))
 
         For myLoop1 = 0 To 3
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 0, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 0, myMessortID, _
                 "FRNT", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 9.3, 1.8, 4.5, True)
             ' Looked up by the same key string just inserted. The values below are linked to the
             ' Messstelle through this ID.
@@ -60,7 +60,7 @@ Partial Public Class frmMain
                 ' Next(0, 10) gives 0 to 9, and NextDouble adds a fraction below 1, so the value
                 ' lies in [0, 10) with three decimals. The next column is this value times √2, for
                 ' example 5.0 gives 7.071.
-                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandom.Next(0, 10)) + myRandom.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -69,19 +69,19 @@ Partial Public Class frmMain
 
 
         'Messort 2
-        MessorteTableAdapter.Insert("Generator Windrad II", "Generator des 2. Windrades", "Stromerzeugung", "ABB03456-1202", 600, 20, CInt(myProjektID), False, True, 0, 0, 1, True)
+        MessorteTableAdapter.Insert("Generator Windrad II", "Generator des 2. Windrades", "Stromerzeugung", "ABB03456-1202", 600, 20, myProjektID, False, True, 0, 0, 1, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Generator Windrad II"))
 
         For myLoop1 = 0 To 3
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 0, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 0, myMessortID, _
                 "FRNT", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 9.3, 1.8, 4.5, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3, 10 + myLoop2, 10, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandom.Next(0, 10)) + myRandom.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -90,19 +90,19 @@ Partial Public Class frmMain
 
 
         'Messort 3
-        MessorteTableAdapter.Insert("Generator Windrad III", "Generator des 3. Windrades", "Stromerzeugung", "ABB03456-1203", 600, 20, CInt(myProjektID), False, True, 0, 0, 1, True)
+        MessorteTableAdapter.Insert("Generator Windrad III", "Generator des 3. Windrades", "Stromerzeugung", "ABB03456-1203", 600, 20, myProjektID, False, True, 0, 0, 1, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Generator Windrad III"))
 
         For myLoop1 = 0 To 3
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 0, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 0, myMessortID, _
                 "BACK", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 9.3, 1.8, 4.5, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3, 10 + myLoop2, 11, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandom.Next(0, 10)) + myRandom.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -111,19 +111,19 @@ Partial Public Class frmMain
 
 
         'Messort 4
-        MessorteTableAdapter.Insert("Generator Windrad IV", "Generator des 4. Windrades", "Stromerzeugung", "ABB03456-1204", 600, 20, CInt(myProjektID), False, True, 0, 0, 1, True)
+        MessorteTableAdapter.Insert("Generator Windrad IV", "Generator des 4. Windrades", "Stromerzeugung", "ABB03456-1204", 600, 20, myProjektID, False, True, 0, 0, 1, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Generator Windrad IV"))
 
         For myLoop1 = 0 To 3
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 0, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 0, myMessortID, _
                 "BACK", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 9.3, 1.8, 4.5, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3, 10 + myLoop2, 13, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDbl(myRandomChar.Next(0, 10)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandom.Next(0, 10)) + myRandom.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                     "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "mm/s", "10Hz", _
                     "1kHz", "VM24", 1, myMesspunktID, "", False, True)
@@ -139,14 +139,14 @@ Partial Public Class frmMain
         myProjektID = CInt(ProjekteTableAdapter.GetDemoProjektID("Gaskraftwerk der Gasstrom Muster GmbH"))
 
         MessorteTableAdapter.Insert("Gasturbine", "Hauptgasturbine", "Kraft-Wärmekopplung", _
-                     "SIE089223658-DE58566", 1200, 300, CInt(myProjektID), False, True, 2, 0, 2, True)
+                     "SIE089223658-DE58566", 1200, 300, myProjektID, False, True, 2, 0, 2, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Gasturbine"))
 
         ' Five points here, compared with four for each Messort of the first project.
         For myLoop1 = 0 To 4
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 4, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 4, myMessortID, _
                 "BAR", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 50, 10, 25, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
@@ -155,7 +155,7 @@ Partial Public Class frmMain
                 ' per point.
                 myZeitpunkt = New Date(2011, 3 + myLoop2, 10, 7, 0 + (5 * myLoop1), 0)
                 ' Next(2, 50) gives 2 to 49, so values lie in [2, 50).
-                myValue = Math.Round(CDbl(myRandomChar.Next(2, 50)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandom.Next(2, 50)) + myRandom.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "m/s^2", "1Hz", "10kHz", _
                       "VM25", 2, myMesspunktID, "", False, True)
@@ -163,19 +163,19 @@ Partial Public Class frmMain
         Next
 
         'Messort 6
-        MessorteTableAdapter.Insert("Generator", "Generator der Gasturbine", "Stromerzeugung", "ABB03456-1357", 1200, 300, CInt(myProjektID), False, True, 0, 0, 1, True)
+        MessorteTableAdapter.Insert("Generator", "Generator der Gasturbine", "Stromerzeugung", "ABB03456-1357", 1200, 300, myProjektID, False, True, 0, 0, 1, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Generator"))
 
         For myLoop1 = 0 To 4
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 4, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 4, myMessortID, _
                 "BAR", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 50, 10, 25, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2011, 3 + myLoop2, 10, 8, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDbl(myRandomChar.Next(2, 50)) + myRandomChar.NextDouble, 3)
+                myValue = Math.Round(CDbl(myRandom.Next(2, 50)) + myRandom.NextDouble, 3)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 3), "m/s^2", "1Hz", "10kHz", _
                       "VM25", 2, myMesspunktID, "", False, True)
@@ -191,13 +191,13 @@ Partial Public Class frmMain
         myProjektID = CInt(ProjekteTableAdapter.GetDemoProjektID("Spitzenheizkraftwerk der Stadtwerke Muster"))
 
         MessorteTableAdapter.Insert("Umwälzpumpe", "Umwälzpumpe vom Hauptheizkreis", "Heizwasserumwälzung", _
-                         "M2000-3453.456", 3000, 50, CInt(myProjektID), False, True, 0, 0, 1, True)
+                         "M2000-3453.456", 3000, 50, myProjektID, False, True, 0, 0, 1, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Umwälzpumpe"))
 
         For myLoop1 = 0 To 4
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 1, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 1, myMessortID, _
                 "FRNT", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 4.5, 1.4, 2.8, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
@@ -206,7 +206,7 @@ Partial Public Class frmMain
                 ' four decimals here, not three.
                 myZeitpunkt = New Date(2012, 3 + myLoop2, 1, 14, 0 + (5 * myLoop1), 0)
                 ' Next(0, 7) gives 0 to 6, so values lie in [0, 7).
-                myValue = Math.Round(CDbl(myRandomChar.Next(0, 7)) + myRandomChar.NextDouble, 4)
+                myValue = Math.Round(CDbl(myRandom.Next(0, 7)) + myRandom.NextDouble, 4)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 4), "mm/s", "2Hz", "300Hz", _
                       "VM22", 3, myMesspunktID, "", False, True)
@@ -215,19 +215,19 @@ Partial Public Class frmMain
 
         'Messort 8
         MessorteTableAdapter.Insert("Umwälzpumpenantrieb", "Antrieb der Umwälzpumpe", "Pumpenantrieb", _
-                         "M2000-3453.458", 3000, 50, CInt(myProjektID), False, True, 0, 0, 0, True)
+                         "M2000-3453.458", 3000, 50, myProjektID, False, True, 0, 0, 0, True)
         myMessortID = CInt(MessorteTableAdapter.GetDemoMessortID("Umwälzpumpenantrieb"))
 
         For myLoop1 = 0 To 4
             myMesswertID = myMesswertID + 1
             MesstellenTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
-                "POINT " & Format$(myMesswertID, "0000"), "", 1, CInt(myMessortID), _
+                "POINT " & Format$(myMesswertID, "0000"), "", 1, myMessortID, _
                 "FRNT", True, CShort(myLoop1 + 1), CShort(0 + (myLoop1 * 90)), 1, 4.5, 1.4, 2.8, True)
             myMesspunktID = CInt(MesstellenTableAdapter.GetDemoMesspunktID("000000001460" & Format$(myMesswertID, "0000")))
 
             For myLoop2 = 0 To 4                                    'Messwerte je Messpunkt
                 myZeitpunkt = New Date(2012, 3 + myLoop2, 1, 15, 0 + (5 * myLoop1), 0)
-                myValue = Math.Round(CDbl(myRandomChar.Next(0, 7)) + myRandomChar.NextDouble, 4)
+                myValue = Math.Round(CDbl(myRandom.Next(0, 7)) + myRandom.NextDouble, 4)
                 MesswerteTableAdapter.Insert("000000001460" & Format$(myMesswertID, "0000"), "PAD   " & Format$(myMesswertID, "0000"), _
                       "POINT " & Format$(myMesswertID, "0000"), myZeitpunkt, myValue, Math.Round(myValue * Math.Sqrt(2), 4), "mm/s", "2Hz", "300Hz", _
                       "VM22", 3, myMesspunktID, "", False, True)

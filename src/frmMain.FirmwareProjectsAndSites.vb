@@ -127,13 +127,13 @@ Partial Public Class frmMain
         Try
             'Establish Comport connection
             Using port As SerialPort = My.Computer.Ports.OpenSerialPort(StrPortname)
-                Dim TimeSpan As TimeSpan
+                Dim tsElapsed As TimeSpan
                 Dim lngRestzeit As Long
-                Dim BytesReceived As Integer = 0
+                Dim BytesSent As Integer = 0
                 For i = 0 To lines.Length - 2
                     ' Counts the text plus the removed CR, not the CRLF actually written: a
                     ' 43-character piece adds 44.
-                    BytesReceived += lines(i).Length + 1
+                    BytesSent += lines(i).Length + 1
                     ' Each piece waits for some reply before the next one is written. The wait
                     ' polls without sleeping.
                     Try
@@ -142,12 +142,12 @@ Partial Public Class frmMain
                         drStartTime = Now
                         While port.BytesToRead = 0
                             'Timeout definied to 5 seconds
-                            TimeSpan = Now - drStartTime
+                            tsElapsed = Now - drStartTime
                             ' Seconds is the seconds component, not TotalSeconds, so the timeout
                             ' fires once six whole seconds have passed since the write (5.9 s
                             ' keeps waiting). Exit For leaves the outer loop, and the Using closes
                             ' the port.
-                            If TimeSpan.Seconds > 5 Then
+                            If tsElapsed.Seconds > 5 Then
                                 returncode = 5
                                 Exit For
                             End If
@@ -182,9 +182,8 @@ Partial Public Class frmMain
 
                     'More data to stram to device
                     frmProgress.pbProgress.Value = i
-                    Dim dNowTime As DateTime = Now
-                    TimeSpan = dNowTime.Subtract(dStartTime)
-                    lngRestzeit = TimeSpan.Ticks
+                    tsElapsed = Now.Subtract(dStartTime)
+                    lngRestzeit = tsElapsed.Ticks
                     ' Scales elapsed time by total pieces over pieces done, minus elapsed.
                     ' Example: 10 s elapsed after 100 of 1000 pieces gives 1000 * 10 / 100 - 10 =
                     ' 90 s left. The division yields a Double that is rounded back into the Long.
@@ -192,7 +191,7 @@ Partial Public Class frmMain
                     ' Only the minutes and seconds components are shown, so an estimate of an hour
                     ' or more loses its hours. The byte count is divided by 1000 and shown with
                     ' one decimal.
-                    frmProgress.lblFortschritt.Text = Format(BytesReceived / 1000, "0.0") + My.Resources.strBytesTransferred + Format(TimeSpan.FromTicks(lngRestzeit).Minutes, "00") + ":" + Format(TimeSpan.FromTicks(lngRestzeit).Seconds, "00")
+                    frmProgress.lblFortschritt.Text = Format(BytesSent / 1000, "0.0") + My.Resources.strBytesTransferred + Format(TimeSpan.FromTicks(lngRestzeit).Minutes, "00") + ":" + Format(TimeSpan.FromTicks(lngRestzeit).Seconds, "00")
                     frmProgress.Refresh()
                 Next
             End Using 'Close Comport connection
@@ -251,10 +250,10 @@ Partial Public Class frmMain
                 MessageBox.Show(My.Resources.strSelectedDeviceNotFound, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Case 3
                 'Error occured loading firmwarefile
-                MessageBox.Show(My.Resources.strFileLoadError + Chr(13) + Chr(10) + Errormessage, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(My.Resources.strFileLoadError + vbCrLf + Errormessage, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Case 4
                 'Error occured in file procession
-                MessageBox.Show(My.Resources.strFileProcessingError + Chr(13) + Chr(10) + Errormessage, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(My.Resources.strFileProcessingError + vbCrLf + Errormessage, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Case 5
                 'Firmwareupdate, but after starting the update timeout occurred -> Retry
                 MessageBox.Show(My.Resources.strUpdateTimeoutError, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -340,7 +339,7 @@ Partial Public Class frmMain
 
     Private Sub tsbtnDeleteMessprojekt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbtnDeleteMessprojekt.Click
         'Messpunkt +Messstellen löschen
-        Dim i As Integer
+        Dim intProjektID As Integer
         Dim iStelle As Integer
         Dim rc As DialogResult
         ' Yes deletes the project with all its locations, points and values. No removes only the
@@ -356,16 +355,16 @@ Partial Public Class frmMain
         Try
             'Bestehende Position und Bindung zur datengrid aufheben
             iStelle = MessprojektePositionItem.Text
-            i = ProjektIDTextBox.Text
+            intProjektID = ProjektIDTextBox.Text
 
             ' Children are deleted directly in the database, deepest first: values, then points,
             ' then locations, and only then the project. These deletes stay done if a later step
             ' fails.
             If rc = DialogResult.Yes Then
-                Dim dtmoesstellen As VM2XDataSet.MessorteDataTable
-                dtmoesstellen = MessorteTableAdapter.GetMessorteByProjektID(i)
+                Dim dtMessorte As VM2XDataSet.MessorteDataTable
+                dtMessorte = MessorteTableAdapter.GetMessorteByProjektID(intProjektID)
 
-                For Each row As DataRow In dtmoesstellen
+                For Each row As DataRow In dtMessorte
                     'Messstellen durchlaufen und Messwerte + ggf. Aufzeichungsdaten löschen
                     Dim dtmstellen As VM2XDataSet.MesstellenDataTable
                     dtmstellen = MesstellenTableAdapter.GetMesstellenByMessortID(row(0))
@@ -558,9 +557,7 @@ Partial Public Class frmMain
             Dim i As Integer = dgvProjekte_Messorte.Rows(e.RowIndex).Cells(0).Value
             tcMain.SelectedTab = tpMessort
 
-            Dim index As Integer
-            index = MessorteBindingSource.Find("lfdNr", i)
-            MessorteBindingSource.Position = index 'Row stellung auf den Tabellencontent angleichen
+            MessorteBindingSource.Position = MessorteBindingSource.Find("lfdNr", i) 'Row stellung auf den Tabellencontent angleichen
         End If
 
     End Sub
@@ -670,7 +667,7 @@ Partial Public Class frmMain
     Private Sub tsbtnDeleteMessort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbtnDeleteMessort.Click
 
         'Messort+Messstelle löschen
-        Dim i As Integer
+        Dim intMessortNr As Integer
         Dim iStelle As Integer
         Dim rc As DialogResult
         ' Yes deletes the location's points and their values first. No removes only the location
@@ -686,11 +683,11 @@ Partial Public Class frmMain
             iStelle = MessortePositionItem.Text
             ' The location key for the point query comes from TextboxMesstellenlfdNr. Non-numeric
             ' text throws into the Catch.
-            i = TextboxMesstellenlfdNr.Text
+            intMessortNr = TextboxMesstellenlfdNr.Text
 
             If rc = DialogResult.Yes Then
                 Dim dtmstellen As VM2XDataSet.MesstellenDataTable
-                dtmstellen = MesstellenTableAdapter.GetMesstellenByMessortID(i)
+                dtmstellen = MesstellenTableAdapter.GetMesstellenByMessortID(intMessortNr)
 
                 For Each row As DataRow In dtmstellen
                     'Alle Messwerte der Messstelle löschen

@@ -38,29 +38,29 @@ Partial Public Class frmMain
         ' The end is pushed to 23:59:59 of the picked day so readings taken during the end day
         ' pass the Datum <= test. Picking the same start and end day therefore shows that day from
         ' the start time on.
-        Dim tagktENDE As New Date(dtpEnde.Value.Year, dtpEnde.Value.Month, dtpEnde.Value.Day, 23, 59, 59)
+        Dim dEndedatum As New Date(dtpEnde.Value.Year, dtpEnde.Value.Month, dtpEnde.Value.Day, 23, 59, 59)
         Try
             Select Case True
                 Case MessmodusComboBox.SelectedValue = 0
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'mm/s' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'mm/s' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     MesswerteChart.ChartAreas(0).AxisY.Title = "mm/s"
                 Case MessmodusComboBox.SelectedValue = 1
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'mm/s' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'mm/s' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     MesswerteChart.ChartAreas(0).AxisY.Title = "mm/s"
                 Case MessmodusComboBox.SelectedValue = 2
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'm/s^2' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'm/s^2' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     MesswerteChart.ChartAreas(0).AxisY.Title = "m/s²"
                 Case MessmodusComboBox.SelectedValue = 3
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'm/s^2' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'm/s^2' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     MesswerteChart.ChartAreas(0).AxisY.Title = "m/s²"
                 Case MessmodusComboBox.SelectedValue = 4
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'm/s^2' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'm/s^2' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     MesswerteChart.ChartAreas(0).AxisY.Title = "m/s²"
                 Case MessmodusComboBox.SelectedValue = 5
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'mm' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = 'mm' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     MesswerteChart.ChartAreas(0).AxisY.Title = "mm"
                 Case MessmodusComboBox.SelectedValue = 6
-                    Messstellen_MesswerteBindingSource.Filter = "Einheit = '1/min' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Einheit = '1/min' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     Try
                         MesswerteChart.Series(4).LegendText = My.Resources.strTemperature
                         MesswerteChart.Series(5).LegendText = My.Resources.strRevolution
@@ -72,9 +72,9 @@ Partial Public Class frmMain
                     If dgvMessstellen_Messwerte.Visible Then
                         ' Mode 7 with the grid visible: AND binds tighter than OR, so m/s^2 rows
                         ' flagged BasisKt are shown whatever the date range.
-                        Messstellen_MesswerteBindingSource.Filter = "Einheit = 'K(t)' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "' OR Einheit = 'm/s^2' AND BasisKt = TRUE"
+                        Messstellen_MesswerteBindingSource.Filter = "Einheit = 'K(t)' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "' OR Einheit = 'm/s^2' AND BasisKt = TRUE"
                     Else
-                        Messstellen_MesswerteBindingSource.Filter = "Einheit = 'K(t)' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                        Messstellen_MesswerteBindingSource.Filter = "Einheit = 'K(t)' AND Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
                     End If
                     Try
                         MesswerteChart.Series(5).LegendText = "K(t)"
@@ -88,7 +88,7 @@ Partial Public Class frmMain
                 ' An unknown mode filters by date only and leaves the axis title as it was.
                 Case Else
                     'Default filter
-                    Messstellen_MesswerteBindingSource.Filter = "Datum >= '" & dtpStart.Value & "' AND Datum <= '" & tagktENDE & "'"
+                    Messstellen_MesswerteBindingSource.Filter = "Datum >= '" & dtpStart.Value & "' AND Datum <= '" & dEndedatum & "'"
             End Select
         Catch ex As Exception
             ' If building the filter fails, the filter is cleared and every row is shown.
@@ -214,7 +214,7 @@ Partial Public Class frmMain
         ' IgnoreVisible.
         If Not IgnoreVisible AndAlso Not dgvMessstellen_Messwerte.Visible Then Exit Sub
         Dim ABWert, BCWert, CDWert As Double
-        Dim tmpWert, i As Integer
+        Dim intValueColumn, i As Integer
         Dim tWert As Double
 
         ' With zones switched off, both value cells get the row colour and no zone colour is
@@ -230,9 +230,9 @@ Partial Public Class frmMain
         ' Cell 2 holds the RMS value and cell 3 the peak value. Only the one chosen in the
         ' settings is coloured.
         If My.Settings.RMS Then
-            tmpWert = 2
+            intValueColumn = 2
         Else
-            tmpWert = 3
+            intValueColumn = 3
         End If
 
         ' Worked case with AB=2.8, BC=7.1 and CD=18: 1.5 gives GreenYellow, 5 gives LimeGreen, 10
@@ -244,7 +244,7 @@ Partial Public Class frmMain
             ' run or a switched RMS/peak setting is cleared.
             dgvMessstellen_Messwerte.Rows(i).Cells(2).Style.BackColor = dgvMessstellen_Messwerte.Rows(i).Cells(0).Style.BackColor
             dgvMessstellen_Messwerte.Rows(i).Cells(3).Style.BackColor = dgvMessstellen_Messwerte.Rows(i).Cells(0).Style.BackColor
-            tWert = dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Value
+            tWert = dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Value
             Try
                 ABWert = CDbl(txtZoneLimitAB.Text)
             Catch ex As Exception
@@ -263,17 +263,17 @@ Partial Public Class frmMain
             Select Case True
                 ' With no limits set, the value cell keeps the plain row colour.
                 Case ABWert = 0 And BCWert = 0 And CDWert = 0
-                    dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Style.BackColor = dgvMessstellen_Messwerte.Rows(i).Cells(0).Style.BackColor
+                    dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Style.BackColor = dgvMessstellen_Messwerte.Rows(i).Cells(0).Style.BackColor
                 Case tWert < ABWert
-                    dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Style.BackColor = Color.GreenYellow
+                    dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Style.BackColor = Color.GreenYellow
                 Case ABWert <= tWert And (tWert < BCWert Or (CDWert = 0 And BCWert = 0))
-                    dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Style.BackColor = Color.LimeGreen
+                    dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Style.BackColor = Color.LimeGreen
                 Case BCWert <= tWert And (tWert < CDWert Or CDWert = 0)
-                    dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Style.BackColor = Color.Orange
+                    dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Style.BackColor = Color.Orange
                 Case CDWert <= tWert And CDWert <> 0
-                    dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Style.BackColor = Color.OrangeRed
+                    dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Style.BackColor = Color.OrangeRed
                 Case Else
-                    dgvMessstellen_Messwerte.Rows(i).Cells(tmpWert).Style.BackColor = dgvMessstellen_Messwerte.Rows(i).Cells(0).Style.BackColor
+                    dgvMessstellen_Messwerte.Rows(i).Cells(intValueColumn).Style.BackColor = dgvMessstellen_Messwerte.Rows(i).Cells(0).Style.BackColor
             End Select
         Next
     End Sub

@@ -73,10 +73,10 @@ Partial Public Class frmMain
                 If IsDBNull(selectedrow.Item(6)) = True Then
                     tscbxNeuerMessort.SelectedItem = Nothing
                 Else
-                    ' equState counts items until a match. If nothing matches, it ends at
+                    ' intItemIndex counts items until a match. If nothing matches, it ends at
                     ' Items.Count, setting SelectedIndex throws, and the catch clears the
                     ' selection.
-                    Dim equState As Integer = Nothing
+                    Dim intItemIndex As Integer = Nothing
                     Dim vglstritem As String = Nothing
                     Dim vglint As Integer = CInt(selectedrow.Item(6))
                     For Each menueitem In tscbxNeuerMessort.Items
@@ -84,10 +84,10 @@ Partial Public Class frmMain
                         ' that is not a number makes CInt throw outside the Try.
                         vglstritem = menueitem.ToString.Substring(0, menueitem.ToString.IndexOf("-")).Replace(" ", "")
                         If CInt(vglstritem) = vglint Then Exit For
-                        equState = equState + 1
+                        intItemIndex = intItemIndex + 1
                     Next
                     Try
-                        tscbxNeuerMessort.SelectedIndex = equState
+                        tscbxNeuerMessort.SelectedIndex = intItemIndex
                     Catch ex As Exception
                         tscbxNeuerMessort.SelectedItem = Nothing
                     End Try
@@ -293,7 +293,7 @@ Partial Public Class frmMain
                 If Not System.DBNull.Value.Equals(ceresultset.Item("GrenzwertAlarm")) Then tmpmstdatarow.GrenzwertAlarm = CDbl(ceresultset.Item("GrenzwertAlarm"))
 
                 datasetforreport.Messtellen.Rows.Add(tmpmstdatarow)
-                CType(ceresultset, SqlCeDataReader).Close()
+                ceresultset.Close()
             Next
 
         End Using
@@ -408,7 +408,6 @@ Partial Public Class frmMain
     ''' still built.
     ''' </summary>
     Private Function MIMOSA(ByVal Bauteil As String, ByVal Messpunktnummer As String, ByVal Winkellage As String, ByVal Messachslage As Messachslage, ByVal Bewegunsrichtung As Boolean) As String
-        Dim bC2 As Boolean = True
         Dim strMIMOSA As String = ""
 
         If Bauteil = "" Then
@@ -475,7 +474,7 @@ Partial Public Class frmMain
         If Bewegunsrichtung = False Then
             strMIMOSA += "R"
             'Reverse
-        ElseIf Bewegunsrichtung = bC2 Then
+        ElseIf Bewegunsrichtung = True Then
             strMIMOSA += "N"
             'Normal
         Else : strMIMOSA += "X"

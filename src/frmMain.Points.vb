@@ -58,25 +58,25 @@ Partial Public Class frmMain
         Thread.Sleep(100)
 
         Dim t As Long 'Differenz ab dem Code ausgeführt wird
-        Dim MP() As String = {}
-        Dim Lines As String = ""
+        Dim strRecords() As String = {}
+        Dim strReply As String = ""
         ' Each received byte becomes one character of the reply text.
         For intZeichen As Integer = 0 To Points.Length - 1
-            Lines += Chr(Points(intZeichen))
+            strReply += Chr(Points(intZeichen))
             GlobalerCode.UpdateWindow(intZeichen)
         Next
         Try
             ' A reply of "/n" or one containing "no data" counts as no points. The Catch restores
             ' the progress form and returns without touching the database.
-            If Lines = "/n" Then
+            If strReply = "/n" Then
                 Throw New ArgumentException
             End If
-            If Lines.Contains("no data") = True Then
+            If strReply.Contains("no data") = True Then
                 Throw New ArgumentException
             End If
             ' "/a" markers are removed, and the records are separated by CR (Chr(13)).
-            Lines = Lines.Replace("/a", "")
-            MP = Lines.Split(Chr(13))
+            strReply = strReply.Replace("/a", "")
+            strRecords = strReply.Split(ControlChars.Cr)
         Catch ex As Exception
             frmProgress.lblInfo.Text = My.Resources.strWait
             frmProgress.pbProgress.Value = pbstartvalue
@@ -104,7 +104,7 @@ Partial Public Class frmMain
                     ceComm.Connection = ceConnection
                     'Verarbeitung der Inhaltszeilen
                     Dim strZeile As String
-                    For Each strZeile In MP
+                    For Each strZeile In strRecords
                         ' Empty entries, such as the one after a trailing CR, are skipped without
                         ' advancing the progress count.
                         If strZeile = "" Then
@@ -118,8 +118,8 @@ Partial Public Class frmMain
                         ' name in 28-37 and the mode digit at 39. A record shorter than 40
                         ' characters throws here, outside the per-record Try, so the outer Catch
                         ' ends the whole import at that point.
-                        Dim strMPBest1 As String = strZeile.Substring(17, 10)
-                        Dim strMPBest2 As String = strZeile.Substring(28, 10)
+                        Dim strMPBez1 As String = strZeile.Substring(17, 10)
+                        Dim strMPBez2 As String = strZeile.Substring(28, 10)
                         Dim strMPMMd As String = strZeile.Substring(39, 1)
                         ' A non-digit at column 39 throws InvalidCastException, which also reaches
                         ' the outer Catch and stops the import.
@@ -134,24 +134,24 @@ Partial Public Class frmMain
                             ceComm.Parameters.AddWithValue("@ID", strMPID)
                             Dim ceDRRo As SqlCeResultSet = ceComm.ExecuteResultSet(ResultSetOptions.Scrollable)
                             ceDRRo.ReadFirst()
-                            Dim strExists As Integer = ceDRRo(0)
+                            Dim intCount As Integer = ceDRRo(0)
                             ceDRRo.Close()
 
                             ' A count of 0 means the ID is new and gets inserted; any other count
                             ' updates the existing row.
-                            If strExists = 0 Then
+                            If intCount = 0 Then
                                 ceComm.CommandText = "INSERT INTO Messtellen (ID, Bezeichnung_1, Bezeichnung_2, Messmodus) VALUES (@ID, @Bez1, @Bez2, @Modus)"
                                 ceComm.Parameters.Clear()
                                 ceComm.Parameters.AddWithValue("@ID", strMPID)
-                                ceComm.Parameters.AddWithValue("@Bez1", strMPBest1)
-                                ceComm.Parameters.AddWithValue("@Bez2", strMPBest2)
+                                ceComm.Parameters.AddWithValue("@Bez1", strMPBez1)
+                                ceComm.Parameters.AddWithValue("@Bez2", strMPBez2)
                                 ceComm.Parameters.AddWithValue("@Modus", intMPMMd)
                                 ceComm.ExecuteNonQuery()
                             Else
                                 ceComm.CommandText = "UPDATE Messtellen SET Bezeichnung_1 = @Bez1, Bezeichnung_2 = @Bez2, Messmodus = @Modus WHERE ID = @ID"
                                 ceComm.Parameters.Clear()
-                                ceComm.Parameters.AddWithValue("@Bez1", strMPBest1)
-                                ceComm.Parameters.AddWithValue("@Bez2", strMPBest2)
+                                ceComm.Parameters.AddWithValue("@Bez1", strMPBez1)
+                                ceComm.Parameters.AddWithValue("@Bez2", strMPBez2)
                                 ceComm.Parameters.AddWithValue("@Modus", intMPMMd)
                                 ceComm.Parameters.AddWithValue("@ID", strMPID)
                                 ceComm.ExecuteNonQuery()
@@ -162,13 +162,13 @@ Partial Public Class frmMain
 
                         ' "/" is floating-point division in VB, and the result is rounded into the
                         ' Integer. For example, record 3 of 12 gives 25.
-                        frmProgress.pbProgress.Value = (CInt(iCount) / CInt(MP.Length)) * 100
+                        frmProgress.pbProgress.Value = (iCount / strRecords.Length) * 100
                         t = (Now.Subtract(dtNow)).Ticks
                         ' Remaining time is the projected total minus the time elapsed. For
                         ' example, 20 s after 10 of 40 records gives 40*20/10 - 20 = 60 s, shown
                         ' as "01:00". Only the Minutes part is shown, so a total over an hour
                         ' wraps.
-                        t = (((MP.Length * t) / CInt(iCount) - t))
+                        t = (((strRecords.Length * t) / iCount - t))
                         frmProgress.lblFortschritt.Text = CStr(iCount) & My.Resources.strRecordsprocessed & Format(TimeSpan.FromTicks(t).Minutes, "00") & ":" & Format(TimeSpan.FromTicks(t).Seconds, "00")
                         frmProgress.Refresh()
                         iCount += 1

@@ -72,14 +72,14 @@ Partial Public Class frmMain
         Dim dblRMS As Double
         Dim dblPEAK As Double
         Dim datMessdatum As Date
-        Dim lngID As Integer
-        Dim lngLfdNr As Integer
+        Dim intMessstellenID As Integer
+        Dim intDuplicates As Integer
         Dim intNumberOfRecords As Integer
         Dim strMessstelle As String
-        Dim strMesslage As String
+        Dim strTiefpass As String
         Dim strDecimalSeparator As String
-        Dim strGeraeteStatus As String
-        Dim strKalibrierDatum As String
+        Dim strEinheit As String
+        Dim strHochpass As String
 
         frmProgress.lblInfo.Text = My.Resources.strDatenaufbereiten
         frmProgress.Refresh()
@@ -101,7 +101,7 @@ Partial Public Class frmMain
             If strMeasurements.Contains("no data") Then Throw New System.ArgumentException()
 
             strMeasurements = strMeasurements.Replace("/a", "")
-            strMessdaten = strMeasurements.Split(Chr(13))
+            strMessdaten = strMeasurements.Split(ControlChars.Cr)
             ' Records arrive as two CR-separated lines that are joined with a space. ReDim (n \ 2)
             ' gives n \ 2 + 1 slots. For example, 5 parts give slots 0 to 2: pairs (0,1) and (2,3)
             ' fill slots 0 and 1, the fifth part is dropped and slot 2 stays Nothing.
@@ -164,9 +164,9 @@ Partial Public Class frmMain
                             ' 32-37 RMS, 39-44 peak, 46-50 Einheit, 52-58 Hochpass and 59-65
                             ' Tiefpass. A shorter record throws here and is dropped.
                             strMessstelle = strDatensatz.Substring(0, 16)
-                            strGeraeteStatus = strDatensatz.Substring(46, 5).Replace(" ", "")
-                            strKalibrierDatum = strDatensatz.Substring(52, 7).Replace(" ", "").Replace("-", "")
-                            strMesslage = strDatensatz.Substring(59, 7).Replace(" ", "")
+                            strEinheit = strDatensatz.Substring(46, 5).Replace(" ", "")
+                            strHochpass = strDatensatz.Substring(52, 7).Replace(" ", "").Replace("-", "")
+                            strTiefpass = strDatensatz.Substring(59, 7).Replace(" ", "")
                             cmdCommand.Parameters.Clear()
                             cmdCommand.Parameters.Add("@ID", strMessstelle)
 
@@ -184,7 +184,7 @@ Partial Public Class frmMain
                                     cmdCommand.CommandText = "INSERT INTO Messtellen (ID, Bezeichnung_1, Bezeichnung_2, Messmodus) VALUES (@ID, 'NO ID     ', 'NO PAD    ', 8 )"
                                     cmdCommand.ExecuteResultSet(ResultSetOptions.None)
                                 Else
-                                    intMode = GetMode(strGeraeteStatus, strKalibrierDatum)
+                                    intMode = GetMode(strEinheit, strHochpass)
                                     cmdCommand.CommandText = "INSERT INTO Messtellen (ID, Bezeichnung_1, Bezeichnung_2, Messmodus) VALUES (@ID, @Bez1, @Bez2, " & intMode & ")"
                                     cmdCommand.Parameters.Add("@Bez1", strTitle1)
                                     cmdCommand.Parameters.Add("@Bez2", strTitle2)
@@ -243,7 +243,7 @@ Partial Public Class frmMain
                             ' its lfdNr. That value becomes the reading's MessstellenID.
                             rsResult = cmdCommand.ExecuteResultSet(ResultSetOptions.Scrollable)
                             rsResult.ReadFirst()
-                            lngID = CInt(rsResult(0))
+                            intMessstellenID = CInt(rsResult(0))
                             rsResult.Close()
 
                             'Prüfen, ob bereits ein Eintrag mit dieser Messstelle und diesem Datum vorhanden ist
@@ -256,38 +256,38 @@ Partial Public Class frmMain
                             cmdCommand.Parameters.Add("@PEAK", dblPEAK)
                             rsResult = cmdCommand.ExecuteResultSet(ResultSetOptions.Scrollable)
                             rsResult.ReadFirst()
-                            lngLfdNr = CInt(rsResult(0))
+                            intDuplicates = CInt(rsResult(0))
                             rsResult.Close()
 
                             ' These parameters are added before the branch so that the insert and
                             ' the update share them.
                             cmdCommand.Parameters.Add("@Title1", strTitle1)
                             cmdCommand.Parameters.Add("@Title2", strTitle2)
-                            cmdCommand.Parameters.Add("@Unit", strGeraeteStatus)
-                            cmdCommand.Parameters.Add("@HP", strKalibrierDatum)
-                            cmdCommand.Parameters.Add("@TP", strMesslage)
+                            cmdCommand.Parameters.Add("@Unit", strEinheit)
+                            cmdCommand.Parameters.Add("@HP", strHochpass)
+                            cmdCommand.Parameters.Add("@TP", strTiefpass)
                             cmdCommand.Parameters.Add("@Device", If(strDevice, ""))
 
                             'Wenn kein Datensatz vorhanden -> Anlegen eines Messwertes
-                            If lngLfdNr = 0 Then
+                            If intDuplicates = 0 Then
                                 'Wenn reguläre Messdaten
                                 If KValues = False Then
-                                    ' The serial number and lngID are integers concatenated into
+                                    ' The serial number and intMessstellenID are integers concatenated into
                                     ' the SQL. The two inserts differ only in BasisKt, which is
                                     ' True for K-value data.
-                                    cmdCommand.CommandText = "INSERT INTO Messwerte (Messstelle, Bezeichnung_1, Bezeichnung_2, Datum, Effektivwert, Spitzenwert, Einheit, Hochpass, Tiefpass, Gerät, Gerätenummer, MessstellenID, BasisKt, DemoMesswert) VALUES (@ID, @Title1, @Title2, @Date, @RMS, @PEAK, @Unit, @HP, @TP, @Device, " & intSerialnumber & ", " & lngID & ", @BasisKT, @Demo)"
+                                    cmdCommand.CommandText = "INSERT INTO Messwerte (Messstelle, Bezeichnung_1, Bezeichnung_2, Datum, Effektivwert, Spitzenwert, Einheit, Hochpass, Tiefpass, Gerät, Gerätenummer, MessstellenID, BasisKt, DemoMesswert) VALUES (@ID, @Title1, @Title2, @Date, @RMS, @PEAK, @Unit, @HP, @TP, @Device, " & intSerialnumber & ", " & intMessstellenID & ", @BasisKT, @Demo)"
                                     cmdCommand.Parameters.Add("@BasisKT", False)
                                     cmdCommand.Parameters.Add("@Demo", False)
                                     cmdCommand.ExecuteResultSet(ResultSetOptions.None)
                                 Else           'Wenn K-Werte-Definitionsdaten
-                                    cmdCommand.CommandText = "INSERT INTO Messwerte (Messstelle, Bezeichnung_1, Bezeichnung_2, Datum, Effektivwert, Spitzenwert, Einheit, Hochpass, Tiefpass, Gerät, Gerätenummer, MessstellenID, BasisKt, DemoMesswert) VALUES (@ID, @Title1, @Title2, @Date, @RMS, @PEAK, @Unit, @HP, @TP, @Device, " & intSerialnumber & ", " & lngID & ", @BasisKT, @Demo)"
+                                    cmdCommand.CommandText = "INSERT INTO Messwerte (Messstelle, Bezeichnung_1, Bezeichnung_2, Datum, Effektivwert, Spitzenwert, Einheit, Hochpass, Tiefpass, Gerät, Gerätenummer, MessstellenID, BasisKt, DemoMesswert) VALUES (@ID, @Title1, @Title2, @Date, @RMS, @PEAK, @Unit, @HP, @TP, @Device, " & intSerialnumber & ", " & intMessstellenID & ", @BasisKT, @Demo)"
                                     cmdCommand.Parameters.Add("@BasisKT", True)
                                     cmdCommand.Parameters.Add("@Demo", False)
                                     cmdCommand.ExecuteResultSet(ResultSetOptions.None)
                                 End If
                             Else
                                 'Datensatz aktualisieren
-                                cmdCommand.CommandText = "UPDATE Messwerte SET Bezeichnung_1 = @Title1, Bezeichnung_2 = @Title2, MessstellenID = " & lngID & " WHERE Messstelle = @ID"
+                                cmdCommand.CommandText = "UPDATE Messwerte SET Bezeichnung_1 = @Title1, Bezeichnung_2 = @Title2, MessstellenID = " & intMessstellenID & " WHERE Messstelle = @ID"
                                 ' A duplicate is not inserted again. Instead, the titles and
                                 ' MessstellenID of every reading of this measuring point are
                                 ' rewritten.
@@ -459,12 +459,12 @@ Partial Public Class frmMain
     Private Sub tsbMesswerteLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbMesswerteLöschen.Click
         Me.Cursor = Cursors.WaitCursor
         Dim lngCounter As Integer
-        Dim rowView As DataRow
+        Dim row As DataRow
 
         Try
             For lngCounter = 0 To dgvMesswerte.SelectedRows.Count - 1
-                rowView = DirectCast(dgvMesswerte.SelectedRows(lngCounter).DataBoundItem, DataRowView).Row
-                Me.MesswerteTableAdapter.Delete(CInt(rowView(12)))
+                row = DirectCast(dgvMesswerte.SelectedRows(lngCounter).DataBoundItem, DataRowView).Row
+                Me.MesswerteTableAdapter.Delete(CInt(row(12)))
             Next
 
             Me.Validate()

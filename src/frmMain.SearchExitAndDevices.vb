@@ -159,8 +159,8 @@ Partial Public Class frmMain
         frmProgress.Show()
         'Alle seriellen Schnittstellen abfragen
         Dim ComPort As String
-        Dim aPercent As Byte = 0
-        Dim bPercent As Byte = 0
+        Dim bytFoundDevices As Byte = 0
+        Dim bytProgressStep As Byte = 0
         Dim strFoundVM2xString As String = ""
         Me.Cursor = Cursors.WaitCursor
         frmProgress.Cursor = Cursors.WaitCursor
@@ -171,9 +171,9 @@ Partial Public Class frmMain
             ' An empty return string means the device answered and the ByRef fields now hold its
             ' data.
             If GetDeviceID(ComPort, strDevice, intSerialnumber, dCalibrationDate, strFWVersion) = "" Then
-                ' aPercent counts devices that answered. It is a Byte, so a 256th device would
+                ' bytFoundDevices counts devices that answered. It is a Byte, so a 256th device would
                 ' overflow.
-                aPercent += CByte(1)
+                bytFoundDevices += CByte(1)
                 strFoundVM2xString = strDevice & " #" & intSerialnumber & " V.: " & strFWVersion & vbNewLine
 
                 'VM2x ist nicht in der DB
@@ -258,11 +258,11 @@ Partial Public Class frmMain
                 End If
             End If
 
-            bPercent += CByte(1)
-            ' bPercent cycles 0 to 10 and wraps, so the bar moves 0, 10 … 100 and restarts. For
+            bytProgressStep += CByte(1)
+            ' bytProgressStep cycles 0 to 10 and wraps, so the bar moves 0, 10 … 100 and restarts. For
             ' example, the 11th port shows 0 again. This assumes Maximum is at least 100.
-            If bPercent = 11 Then bPercent = 0
-            frmProgress.pbProgress.Value = bPercent * 10
+            If bytProgressStep = 11 Then bytProgressStep = 0
+            frmProgress.pbProgress.Value = bytProgressStep * 10
             frmProgress.Refresh()
 
             Thread.Sleep(100)
@@ -277,7 +277,7 @@ Partial Public Class frmMain
         Thread.Sleep(500)
 
         Me.Cursor = Cursors.Default
-        If aPercent = 0 Then
+        If bytFoundDevices = 0 Then
             MessageBox.Show(My.Resources.strNoDevice, My.Application.Info.AssemblyName, MessageBoxButtons.OK, Exclamation)
         Else
             frmProgress.Refresh()
@@ -312,9 +312,8 @@ Partial Public Class frmMain
             ' This throws when no row is selected. The Catch then still saves and reloads the grid
             ' and tree.
             Dim drv As DataRowView = CType(dgvGeräte.SelectedRows(0).DataBoundItem, DataRowView)
-            Dim dr As DataRow = drv.Row
             ' Column 0 of the Geräte row is used as the device key for Delete.
-            VM2XdeviceID = CInt(dr(0))
+            VM2XdeviceID = CInt(drv.Row(0))
 
             ' The delete goes straight to the database through the adapter. Fill then reloads the
             ' local table so it matches.
@@ -434,8 +433,7 @@ Partial Public Class frmMain
         Try
             Dim d As Date = CDate(CalDateTextBox.Text)
             'Text ändern
-            Dim sDate As String = Microsoft.VisualBasic.Strings.Format(d, "MMMM yyyy")
-            CalDateTextBox.Text = sDate
+            CalDateTextBox.Text = Microsoft.VisualBasic.Strings.Format(d, "MMMM yyyy")
             'Check Age
             Dim p As TimeSpan = Now.Subtract(d)
             If p.TotalDays < 360 Then
@@ -465,12 +463,11 @@ Partial Public Class frmMain
 
     Private Sub dgvGeräte_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvGeräte.CellContentClick
         Try
-            ' Column 8 is the manual button and column 9 the firmware button. Cells(1) holds the
-            ' type and Cells(2) the serial number.
+            ' Cells(1) holds the type and Cells(2) the serial number.
             Select Case e.ColumnIndex
-                Case 8 'Manual
+                Case Manual.Index
                     Call OpenManual(CStr(dgvGeräte.Rows(e.RowIndex).Cells(1).Value))
-                Case 9 'Firmwareupdate
+                Case Firmware.Index
 
                     'Firmwareupdate
                     Dim utResult As String = ""
@@ -502,8 +499,7 @@ Partial Public Class frmMain
     Private Sub OpenManual(ByVal Type As String)
         Try
 
-            Dim executablefile = System.Reflection.Assembly.GetExecutingAssembly().Location
-            Dim executablepath = System.IO.Path.GetDirectoryName(executablefile)
+            Dim executablepath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
             Try
 
                 Select Case Type

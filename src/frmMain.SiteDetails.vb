@@ -526,8 +526,7 @@ Partial Public Class frmMain
 
         tcMain.SelectedTab = tpMesspunkte
 
-        Dim i As Integer = Me.MesstellenBindingSource.Find("lfdNr", MesspointNumber)
-        Me.MesstellenBindingSource.Position = i
+        Me.MesstellenBindingSource.Position = Me.MesstellenBindingSource.Find("lfdNr", MesspointNumber)
 
     End Sub
 

@@ -17,8 +17,8 @@ Partial Public Class frmMain
 
         Dim I As Integer
         Dim CE As SqlCeConnection
-        Dim strStack As String = ""
-        Dim strConcatenateStack As String = ""
+        Dim strGeräteStack As String = ""
+        Dim strProjekteStack As String = ""
         Dim strMessorteStack As String = ""
         Dim strMesspunkteStack As String = ""
 
@@ -33,13 +33,13 @@ Partial Public Class frmMain
         Try
             If tvMain.Nodes.Item(0).Nodes.Count <> 0 Then
                 For Each n As TreeNode In tvMain.Nodes.Item(0).Nodes
-                    SaveTreenodes(n, strStack)
+                    SaveTreenodes(n, strGeräteStack)
                 Next
             End If
 
             If tvMain.Nodes.Item(1).Nodes.Count <> 0 Then
                 For Each n As TreeNode In tvMain.Nodes.Item(1).Nodes
-                    SaveTreenodes(n, strConcatenateStack)
+                    SaveTreenodes(n, strProjekteStack)
                 Next
             End If
 
@@ -95,7 +95,7 @@ Partial Public Class frmMain
                     rs.ReadFirst()
                     Do
                         n1 = n.Nodes.Add(rs.Item("Typ").ToString & " - " & rs.Item("Seriennummer").ToString)
-                        n1.Tag = "0-" & rs.Item("Nr").ToString
+                        n1.Tag = CInt(enNodeType.Gerät) & "-" & rs.Item("Nr").ToString
 
                     Loop While rs.Read
                     rs.Close()
@@ -115,7 +115,7 @@ Partial Public Class frmMain
                     rs.ReadFirst()
                     Do
                         n1 = n.Nodes.Add(rs.Item("Bezeichnung").ToString)
-                        n1.Tag = "1-" & rs.Item("ProjektID")
+                        n1.Tag = CInt(enNodeType.Projekt) & "-" & rs.Item("ProjektID")
 
                         ' One command serves all nested queries, so its parameters are cleared
                         ' before the next key is added.
@@ -132,7 +132,7 @@ Partial Public Class frmMain
                             rs1.ReadFirst()
                             Do
                                 n2 = n1.Nodes.Add(rs1.Item("Bezeichnung"))
-                                n2.Tag = "2-" & rs1.Item("lfdNr")
+                                n2.Tag = CInt(enNodeType.Messort) & "-" & rs1.Item("lfdNr")
 
                                 cmd.Parameters.Clear()
                                 cmd.Parameters.AddWithValue("@MessOrtID", rs1.Item("lfdNr"))
@@ -147,7 +147,7 @@ Partial Public Class frmMain
                                     rsMsp.ReadFirst()
                                     Do
                                         Dim n3 As TreeNode = n2.Nodes.Add(rsMsp.Item("ID"))
-                                        n3.Tag = "3-" & rsMsp.Item("lfdNr")
+                                        n3.Tag = CInt(enNodeType.Messstelle) & "-" & rsMsp.Item("lfdNr")
                                     Loop While rsMsp.Read
                                     rsMsp.Close()
                                 End If
@@ -177,15 +177,15 @@ Partial Public Class frmMain
                     rs.ReadFirst()
                     Do
                         n1 = n.Nodes.Add(rs.Item("Bezeichnung"))
-                        n1.Tag = "2-" & rs.Item("lfdNr")
+                        n1.Tag = CInt(enNodeType.Messort) & "-" & rs.Item("lfdNr")
 
                         ' This holds the worst state (0, 1 or 2) over all evaluated points of the
                         ' site.
                         Dim GrenzwertÜberschritten As Integer = 0
-                        Dim AlleWerteVorhanden As Boolean = False
+                        Dim GrenzwerteVorhanden As Boolean = False
                         ' This becomes True once any point of the site has limits and readings in
                         ' its unit. Only then does the site get a status icon.
-                        Dim somethingwrong As Boolean = False
+                        Dim bPunktBewertet As Boolean = False
 
                         cmd.Parameters.Clear()
                         cmd.Parameters.AddWithValue("@MessOrtID", rs.Item("lfdNr"))
@@ -201,28 +201,28 @@ Partial Public Class frmMain
                             rsMsp.ReadFirst()
                             Do
                                 Dim n3 As TreeNode = n1.Nodes.Add(rsMsp.Item("ID"))
-                                n3.Tag = "3-" & rsMsp.Item("lfdNr")
+                                n3.Tag = CInt(enNodeType.Messstelle) & "-" & rsMsp.Item("lfdNr")
 
                                 Dim d As Double = 0
                                 Dim AB, BC, CD As Double
                                 Dim ImMax As Integer
                                 ' The measuring mode is turned into the unit text that
                                 ' Messwerte.Einheit is filtered on.
-                                Dim My_Measurement_Type = GetUnintAsString(rsMsp.Item("Messmodus"))
+                                Dim strEinheit = GetUnitAsString(rsMsp.Item("Messmodus"))
 
                                 ' The columns are converted to Double at the call. A value that
                                 ' will not convert throws here, is caught, and leaves the point
                                 ' unjudged, whatever the point before it had.
                                 Try
                                     'Grenzwert ok?
-                                    AlleWerteVorhanden = GetLimits(AB, BC, CD, rsMsp.Item("GrenzwertOK"), rsMsp.Item("GrenzwertWarnung"), rsMsp.Item("GrenzwertAlarm"))
+                                    GrenzwerteVorhanden = GetLimits(AB, BC, CD, rsMsp.Item("GrenzwertOK"), rsMsp.Item("GrenzwertWarnung"), rsMsp.Item("GrenzwertAlarm"))
                                 Catch ex As Exception
-                                    AlleWerteVorhanden = False
+                                    GrenzwerteVorhanden = False
                                 End Try
 
                                 cmd.Parameters.Clear()
                                 cmd.Parameters.AddWithValue("@MessstellenID", rsMsp.Item("lfdNr"))
-                                cmd.Parameters.AddWithValue("@Einheit", My_Measurement_Type)
+                                cmd.Parameters.AddWithValue("@Einheit", strEinheit)
                                 cmd.CommandText = "SELECT COUNT(*) FROM Messwerte WHERE MessstellenID = @MessstellenID AND Einheit = @Einheit"
                                 Dim rsMsw As SqlCeResultSet = cmd.ExecuteResultSet(ResultSetOptions.Scrollable)
                                 rsMsw.ReadFirst()
@@ -231,9 +231,9 @@ Partial Public Class frmMain
                                 If ImMax > 0 Then
                                     Dim dDate As DateTime
 
-                                    If AlleWerteVorhanden Then
+                                    If GrenzwerteVorhanden Then
 
-                                        somethingwrong = True
+                                        bPunktBewertet = True
 
                                         'Max-Datum holen
                                         cmd.CommandText = "SELECT MAX(Datum) FROM Messwerte WHERE MessstellenID = @MessstellenID AND Einheit = @Einheit"
@@ -300,7 +300,7 @@ Partial Public Class frmMain
                         End If
 
                         ' A site with no evaluated point gets no state icon and no tooltip.
-                        If somethingwrong Then
+                        If bPunktBewertet Then
                             '0 - Neue Maschine
                             '1 - Begrenzter Weiterbetrieb
                             '2 - Risiko Maschinenschaden
@@ -339,18 +339,18 @@ Partial Public Class frmMain
                         n1.ToolTipText = ""
 
                         Try
-                            Dim e As Integer
+                            Dim intMessOrtID As Integer
 
                             ' Converting MessOrtID to Integer throws when the column holds no
                             ' site, and that marks the point as new or unassigned.
-                            e = rs.Item("MessOrtID")
+                            intMessOrtID = rs.Item("MessOrtID")
                         Catch ex As Exception
                             n1.ForeColor = Color.DarkBlue
                             n1.ToolTipText = My.Resources.strNewOrUnassignedVMID
                         End Try
 
 
-                        n1.Tag = "3-" & rs.Item("lfdNr")
+                        n1.Tag = CInt(enNodeType.Messstelle) & "-" & rs.Item("lfdNr")
                     Loop While rs.Read
 
                     rs.Close()
@@ -371,11 +371,11 @@ Partial Public Class frmMain
         RestoreMainNodes()
 
         For Each nn As TreeNode In tvMain.Nodes.Item(0).Nodes
-            ExpandTreenodes(nn, strStack)
+            ExpandTreenodes(nn, strGeräteStack)
         Next
 
         For Each nn As TreeNode In tvMain.Nodes.Item(1).Nodes
-            ExpandTreenodes(nn, strConcatenateStack)
+            ExpandTreenodes(nn, strProjekteStack)
         Next
 
         For Each nn As TreeNode In tvMain.Nodes.Item(2).Nodes
@@ -527,9 +527,9 @@ Partial Public Class frmMain
     ''' Modes 0 and 1 give mm/s, modes 2 to 4 give m/s^2, 5 gives mm and 6 gives 1/min. Because
     ''' several modes share a unit, readings are matched by unit rather than by mode.
     ''' </summary>
-    Private Function GetUnintAsString(ByVal Unit As Integer) As String
+    Private Function GetUnitAsString(ByVal Messmodus As Integer) As String
 
-        Select Case Unit
+        Select Case Messmodus
             Case 0
                 Return ("mm/s")
             Case 1
