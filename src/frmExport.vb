@@ -21,7 +21,7 @@ Public Class frmExport
     ''' runs SelectAndDeselect on a filled list and clears all checks. Unchecking the designer
     ''' default rbVMiD enables chbxOpenSubreports again.
     ''' </summary>
-    Private Sub frmSendtoDevice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmExport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         frmMain.Cursor = Cursors.WaitCursor
 
@@ -224,7 +224,7 @@ Public Class frmExport
     ''' Subreports are only offered for projects and sites. Selecting points disables the option,
     ''' and leaving points enables it again.
     ''' </summary>
-    Private Sub rbAllVMiD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbVMiD.CheckedChanged
+    Private Sub rbVMiD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbVMiD.CheckedChanged
         If rbVMiD.Checked = True Then
             Me.Width = 800
             lvProjekte.Visible = False
@@ -395,7 +395,7 @@ Public Class frmExport
         Dim result As DialogResult = MessageBox.Show(My.Resources.strDeviceDeleteWarning, My.Application.Info.AssemblyName, MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
         If result = DialogResult.OK Then
             Dim datetime_start As Date
-            Dim int_written As Integer = 0
+            Dim int_refused As Integer = 0
             Dim str_Port As String = ""
 
             Try
@@ -429,19 +429,19 @@ Public Class frmExport
                 Try
                     ' Using closes the port on every path out of the block, including a
                     ' TimeoutException thrown by the wait loops.
-                    Using frmPort As IO.Ports.SerialPort = My.Computer.Ports.OpenSerialPort(str_Port, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One)
+                    Using objComPort As IO.Ports.SerialPort = My.Computer.Ports.OpenSerialPort(str_Port, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One)
                         Dim counter As Integer = 0
                         frmProgress.pbProgress.Maximum = 100
 
                         'Delete Measuringpoints on device
-                        frmPort.Write("#K" & vbNewLine)
+                        objComPort.Write("#K" & vbNewLine)
                         datetime_start = Now()
                         ' Each delete command is finished when the device sends "/a". What
                         ' ReadExisting takes from the receive buffer is kept until then, so a
                         ' marker split across two reads is found too.
                         Dim strReply As String = ""
                         Do Until strReply.Contains("/a")
-                            strReply &= frmPort.ReadExisting
+                            strReply &= objComPort.ReadExisting
                             ' The counter wraps at 101 so that pbProgress.Value stays within
                             ' 0..100, matching the Maximum set above. It only animates while
                             ' waiting and shows no real progress.
@@ -456,7 +456,7 @@ Public Class frmExport
                         Threading.Thread.Sleep(250)
 
                         'Delete old measurements
-                        frmPort.Write("#N" & vbNewLine)
+                        objComPort.Write("#N" & vbNewLine)
                         datetime_start = Now()
                         counter = 0
                         frmProgress.lblInfo.Text = My.Resources.strLöscheMesswerte
@@ -464,7 +464,7 @@ Public Class frmExport
 
                         strReply = ""
                         Do Until strReply.Contains("/a")
-                            strReply &= frmPort.ReadExisting
+                            strReply &= objComPort.ReadExisting
                             If counter = 101 Then counter = 0
                             Threading.Thread.Sleep(100)
                             frmProgress.pbProgress.Value = counter
@@ -476,7 +476,7 @@ Public Class frmExport
                         Threading.Thread.Sleep(250)
 
                         'Delete all calculated measurements
-                        frmPort.Write("#Y" & vbNewLine)
+                        objComPort.Write("#Y" & vbNewLine)
                         datetime_start = Now()
                         counter = 0
                         frmProgress.lblInfo.Text = My.Resources.strLöscheKWerte
@@ -484,7 +484,7 @@ Public Class frmExport
 
                         strReply = ""
                         Do Until strReply.Contains("/a")
-                            strReply &= frmPort.ReadExisting
+                            strReply &= objComPort.ReadExisting
                             If counter = 101 Then counter = 0
                             Threading.Thread.Sleep(100)
                             frmProgress.pbProgress.Value = counter
@@ -506,34 +506,32 @@ Public Class frmExport
 
                         ' This is the start of the record phase. The remaining-time estimate is
                         ' measured from it, not from the delete commands.
-                        Dim datetime_current As Date = Now()
+                        Dim datetime_recordsStart As Date = Now()
                         Dim ticks As Long
 
                         ' The last element of String_Data is always the empty text after the final
                         ' CR. The loop stops at Length - 2 so that element is never sent. Two
                         ' records split into three elements, and only indexes 0 and 1 are written.
                         For i As Integer = 0 To String_Data.Length - 2
-                            frmPort.Write(String_Data(i))
+                            objComPort.Write(String_Data(i))
 
                             datetime_start = Now()
                             ' This busy-waits without sleeping until at least one byte of reply
                             ' has arrived.
-                            Do Until frmPort.BytesToRead <> 0
+                            Do Until objComPort.BytesToRead <> 0
                                 If (Now - datetime_start).Seconds > 5 Then
                                     Throw New TimeoutException
                                 End If
                             Loop
 
-                            Dim string_response As String = frmPort.ReadExisting()
-
-                            ' A record counts in int_written only when the device reply contains
+                            ' A record counts in int_refused only when the device reply contains
                             ' "/n". Any other reply still lets the loop go on to the next record.
-                            If string_response.Contains("/n") Then
-                                int_written += 1
+                            If objComPort.ReadExisting().Contains("/n") Then
+                                int_refused += 1
                             End If
 
                             frmProgress.pbProgress.Value = i
-                            ticks = Now.Subtract(datetime_current).Ticks
+                            ticks = Now.Subtract(datetime_recordsStart).Ticks
                             ' This estimates the remaining time as the elapsed time scaled to the
                             ' whole array, minus the time already spent. With Length 101, 10
                             ' elements sent and 20 s elapsed: 101 * 20 / 10 - 20 = 182 s, shown as
@@ -574,7 +572,7 @@ Public Class frmExport
             ' The first number is the record count minus the number of replies that contained
             ' "/n". With 100 records and 98 such replies, the text starts with "2" and the second
             ' number is "100".
-            MessageBox.Show(CStr(String_Data.Length - int_written - 1) & My.Resources.strOf & CStr(String_Data.Length - 1) & My.Resources.strDatatransferSuccessfully, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(CStr(String_Data.Length - int_refused - 1) & My.Resources.strOf & CStr(String_Data.Length - 1) & My.Resources.strDatatransferSuccessfully, My.Application.Info.AssemblyName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             frmProgress.pbProgress.Value = frmProgress.pbProgress.Maximum
             frmProgress.Refresh()
             Threading.Thread.Sleep(500)
@@ -626,8 +624,7 @@ Public Class frmExport
                                     ' Sites are matched by their displayed name, not by the lfdNr
                                     ' kept in Tag. Every site with that name contributes its
                                     ' points.
-                                    Dim str_MOID As String = "SELECT * FROM Messtellen WHERE MessOrtID IN (SELECT lfdNr FROM Messorte WHERE Bezeichnung = @Bezeichnung)"
-                                    .CommandText = str_MOID
+                                    .CommandText = "SELECT * FROM Messtellen WHERE MessOrtID IN (SELECT lfdNr FROM Messorte WHERE Bezeichnung = @Bezeichnung)"
                                     .Parameters.AddWithValue("@Bezeichnung", temListviewItem.Text)
 
                                     Reader = .ExecuteResultSet(ResultSetOptions.Scrollable)
@@ -680,8 +677,7 @@ Public Class frmExport
                                     ' Projects are matched by their displayed name, and all their
                                     ' sites' points are collected. A project without points is
                                     ' skipped by the Catch below.
-                                    Dim str_ProjekteSelect As String = "SELECT * FROM Messtellen WHERE MessOrtID IN (SELECT lfdNr FROM Messorte WHERE ProjektNr IN (SELECT ProjektID FROM Projekte WHERE Bezeichnung = @Bezeichnung))"
-                                    .CommandText = str_ProjekteSelect
+                                    .CommandText = "SELECT * FROM Messtellen WHERE MessOrtID IN (SELECT lfdNr FROM Messorte WHERE ProjektNr IN (SELECT ProjektID FROM Projekte WHERE Bezeichnung = @Bezeichnung))"
                                     .Parameters.AddWithValue("@Bezeichnung", temListviewItem.Text)
 
                                     Reader = .ExecuteResultSet(ResultSetOptions.Scrollable)
@@ -723,10 +719,10 @@ Public Class frmExport
 
     End Function
 
-    Private Function ExtractPointData(ByRef Input As String, ByVal Point As String) As Boolean
+    Private Function ExtractPointData(ByRef Records As String, ByVal Point As String) As Boolean
         ExtractPointData = False
 
-        ' Any exception ends this point's records at that place. Records already appended to Input
+        ' Any exception ends this point's records at that place. Those already appended to Records
         ' stay in it.
         Try
             ceconn = New SqlCeConnection(My.Settings.VM2XConnectionString)
@@ -743,7 +739,7 @@ Public Class frmExport
                 SelectMesspunkte.Parameters.AddWithValue("@ID", Point)
                 Reader = SelectMesspunkte.ExecuteResultSet(ResultSetOptions.Scrollable)
                 Reader.ReadFirst()
-                Input = Input & "#I" & FormatLength(Reader.Item("ID").ToString, 16, CChar("0"), False) & FormatLength(Reader.Item("Bezeichnung_1").ToString, 10, CChar(" "), True) & FormatLength(Reader.Item("Bezeichnung_2").ToString, 10, CChar(" "), True) & FormatLength(Reader.Item("Messmodus").ToString, 1, CChar("0"), False) & vbCrLf
+                Records = Records & "#I" & FormatLength(Reader.Item("ID").ToString, 16, CChar("0"), False) & FormatLength(Reader.Item("Bezeichnung_1").ToString, 10, CChar(" "), True) & FormatLength(Reader.Item("Bezeichnung_2").ToString, 10, CChar(" "), True) & FormatLength(Reader.Item("Messmodus").ToString, 1, CChar("0"), False) & vbCrLf
 
                 Dim i32_MesstID As Int32 = Reader.Item("lfdNr")
                 Dim byte_mode As Byte = CByte(Reader.Item("Messmodus"))
@@ -767,18 +763,18 @@ Public Class frmExport
                                     ' for example 42 as "000042". The date is sent as ten digits
                                     ' in this order: day, month, two-digit year, hour (24 h),
                                     ' minute.
-                                    Input = Input & "#W" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & Format(Reader.Item("Effektivwert"), "000000") & Format(Reader.Item("Spitzenwert"), "000000") & CStr(byte_mode) & vbCrLf
+                                    Records = Records & "#W" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & Format(Reader.Item("Effektivwert"), "000000") & Format(Reader.Item("Spitzenwert"), "000000") & CStr(byte_mode) & vbCrLf
                                 Case 7
                                     ' Mode 7 sends only the effective value and puts six spaces
                                     ' where the peak value would be. The record length stays the
                                     ' same as in the other modes.
-                                    Input = Input & "#W" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & FormatLength(Format(Reader.Item("Effektivwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & "      " & CStr(byte_mode) & vbCrLf
+                                    Records = Records & "#W" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & FormatLength(Format(Reader.Item("Effektivwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & "      " & CStr(byte_mode) & vbCrLf
                                 Case Else
                                     ' Values are formatted with five decimals, the culture's comma
                                     ' is replaced by '.', and the result is cut to its first 6
                                     ' characters. Examples: 12.3456 becomes "12.34560", then
                                     ' "12.345". 0.5 becomes ".50000".
-                                    Input = Input & "#W" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & FormatLength(Format(Reader.Item("Effektivwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & FormatLength(Format(Reader.Item("Spitzenwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & CStr(byte_mode) & vbCrLf
+                                    Records = Records & "#W" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & FormatLength(Format(Reader.Item("Effektivwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & FormatLength(Format(Reader.Item("Spitzenwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & CStr(byte_mode) & vbCrLf
                             End Select
                         Loop While Reader.Read()
                     End If
@@ -794,7 +790,7 @@ Public Class frmExport
                         Dim date_Datum As Date
                         Do
                             date_Datum = CDate(Reader.Item("Datum"))
-                            Input = Input & "#Z" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & FormatLength(Format(Reader.Item("Effektivwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & FormatLength(Format(Reader.Item("Spitzenwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & vbCrLf
+                            Records = Records & "#Z" & FormatLength(CStr(Reader.Item("Messstelle")), 16, CChar("0"), False) & Format(date_Datum, "dd") & Format(date_Datum, "MM") & Format(date_Datum, "yy") & Format(date_Datum, "HH") & Format(date_Datum, "mm") & FormatLength(Format(Reader.Item("Effektivwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & FormatLength(Format(Reader.Item("Spitzenwert"), "#####.00000").Replace(",", "."), 6, CChar("0"), True) & vbCrLf
                         Loop While Reader.Read()
                     End If
                 End If
@@ -816,7 +812,6 @@ Public Class frmExport
     ''' RequiredLength 0 returns "".
     ''' </summary>
     Private Function FormatLength(ByVal Input As String, ByVal RequiredLength As Integer, ByVal FillCharacter As Char, ByVal Suffix As Boolean) As String
-        Dim int_difference As Integer
         Dim AppendString As String = ""
 
         If Input.Length = RequiredLength Then Return Input
@@ -827,8 +822,7 @@ Public Class frmExport
                 Return Input.Substring(Input.Length - RequiredLength)
             End If
         Else
-            int_difference = RequiredLength - Input.Length
-            For i = 1 To int_difference
+            For i = 1 To RequiredLength - Input.Length
                 AppendString &= CStr(FillCharacter)
             Next
         End If
@@ -859,8 +853,8 @@ Public Class frmExport
                 ceconn = New SqlCeConnection(My.Settings.VM2XConnectionString)
                 ceconn.Open()
 
-                Using SelectProjekte As New SqlCeCommand
-                    With SelectProjekte
+                Using SelectMesspunkte As New SqlCeCommand
+                    With SelectMesspunkte
                         .Connection = ceconn
                         For Each temListviewItem As ListViewItem In lvMesspunkte.Items
                             If temListviewItem.Checked = True Then
@@ -905,8 +899,8 @@ Public Class frmExport
                 ceconn = New SqlCeConnection(My.Settings.VM2XConnectionString)
                 ceconn.Open()
 
-                Using SelectProjekte As New SqlCeCommand
-                    With SelectProjekte
+                Using SelectMesspunkte As New SqlCeCommand
+                    With SelectMesspunkte
                         .Connection = ceconn
                         For Each temListviewItem As ListViewItem In lvMessorte.Items
                             If temListviewItem.Checked = True Then
@@ -957,8 +951,7 @@ Public Class frmExport
                             If temListviewItem.Checked = True Then
                                 Found = True
                                 Dim reader_Messstellen As SqlCeResultSet
-                                Dim str_ProjekteSelect As String = "SELECT * FROM Messtellen WHERE MessOrtID IN (SELECT lfdNr FROM Messorte WHERE ProjektNr IN (SELECT ProjektID FROM Projekte WHERE Bezeichnung = @Bezeichnung))"
-                                .CommandText = str_ProjekteSelect
+                                .CommandText = "SELECT * FROM Messtellen WHERE MessOrtID IN (SELECT lfdNr FROM Messorte WHERE ProjektNr IN (SELECT ProjektID FROM Projekte WHERE Bezeichnung = @Bezeichnung))"
                                 .Parameters.Clear()
                                 .Parameters.AddWithValue("@Bezeichnung", temListviewItem.Text)
                                 reader_Messstellen = .ExecuteResultSet(ResultSetOptions.Scrollable)
@@ -1065,8 +1058,8 @@ Public Class frmExport
                 ceconn = New SqlCeConnection(My.Settings.VM2XConnectionString)
                 ceconn.Open()
 
-                Using SelectProjekte As New SqlCeCommand
-                    With SelectProjekte
+                Using SelectMesspunkte As New SqlCeCommand
+                    With SelectMesspunkte
                         .Connection = ceconn
                         For Each temListviewItem As ListViewItem In lvMesspunkte.Items
                             If temListviewItem.Checked = True Then
@@ -1129,8 +1122,8 @@ Public Class frmExport
                 ceconn = New SqlCeConnection(My.Settings.VM2XConnectionString)
                 ceconn.Open()
 
-                Using SelectProjekte As New SqlCeCommand
-                    With SelectProjekte
+                Using SelectMessorte As New SqlCeCommand
+                    With SelectMessorte
                         .Connection = ceconn
                         For Each temListviewItem As ListViewItem In lvMessorte.Items
                             If temListviewItem.Checked = True Then
@@ -1287,25 +1280,25 @@ Public Class frmExport
     ''' why the export tab disables the lists.
     ''' </summary>
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
-        Dim btye_Format As Byte
+        Dim byte_Format As Byte
 
         Select Case True
             Case rbExcel.Checked
                 sfdExport.DefaultExt = ".xls"
                 sfdExport.Filter = "Excel-file|*.xls"
-                btye_Format = Exportformat.Excel
+                byte_Format = Exportformat.Excel
             Case rbWord.Checked
                 sfdExport.DefaultExt = ".doc"
                 sfdExport.Filter = "Word-file|*.doc"
-                btye_Format = Exportformat.Word
+                byte_Format = Exportformat.Word
             Case rbPDF.Checked
                 sfdExport.DefaultExt = ".pdf"
                 sfdExport.Filter = "PDF-file|*.pdf"
-                btye_Format = Exportformat.PDF
+                byte_Format = Exportformat.PDF
             Case rbXML.Checked
                 sfdExport.DefaultExt = ".xml"
                 sfdExport.Filter = "XML-file|*.xml"
-                btye_Format = Exportformat.XML
+                byte_Format = Exportformat.XML
         End Select
 
         Select Case True
@@ -1321,7 +1314,7 @@ Public Class frmExport
 
         ' Excel, Word and PDF are rendered through a hidden report. XML writes the DataTable
         ' directly.
-        If btye_Format <= Exportformat.PDF Then
+        If byte_Format <= Exportformat.PDF Then
             Dim Result As DialogResult = sfdExport.ShowDialog()
 
             If Result = DialogResult.OK Then
@@ -1348,7 +1341,7 @@ Public Class frmExport
                         frm_Report.rvMainReport.LocalReport.ReportEmbeddedResource = My.Resources.strProjecttablelocation
                         ' The exported file is opened with the program associated with its
                         ' extension. If that fails, only an information message is shown.
-                        If ExportData(btye_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
+                        If ExportData(byte_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
                             Try
                                 Process.Start(sfdExport.FileName)
                             Catch ex As Exception
@@ -1368,7 +1361,7 @@ Public Class frmExport
                         frm_Report.rvMainReport.LocalReport.DataSources.Add(ds)
 
                         frm_Report.rvMainReport.LocalReport.ReportEmbeddedResource = My.Resources.strMeasuringsitetableLocation
-                        If ExportData(btye_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
+                        If ExportData(byte_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
                             Try
                                 Process.Start(sfdExport.FileName)
                             Catch ex As Exception
@@ -1388,7 +1381,7 @@ Public Class frmExport
                         frm_Report.rvMainReport.LocalReport.DataSources.Add(ds)
 
                         frm_Report.rvMainReport.LocalReport.ReportEmbeddedResource = My.Resources.strMeasuringpointtableLocation
-                        If ExportData(btye_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
+                        If ExportData(byte_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
                             Try
                                 Process.Start(sfdExport.FileName)
                             Catch ex As Exception
@@ -1409,7 +1402,7 @@ Public Class frmExport
                         frm_Report.rvMainReport.LocalReport.DataSources.Add(ds)
 
                         frm_Report.rvMainReport.LocalReport.ReportEmbeddedResource = My.Resources.strMeasurementtableLocation
-                        If ExportData(btye_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
+                        If ExportData(byte_Format, frm_Report.rvMainReport.LocalReport, sfdExport.FileName) Then
                             Try
                                 Process.Start(sfdExport.FileName)
                             Catch ex As Exception
