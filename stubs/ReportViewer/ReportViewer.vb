@@ -122,15 +122,15 @@ Namespace Microsoft.Reporting.WinForms
             Dim lines As New List(Of String) From {title}
             lines.AddRange(params.Select(Function(p) p.Name & ": " & p.Value))
             ' Subreports belong to the reports (those given parameters), not to the plain table exports.
-            Dim subs = params.Count > 0 AndAlso SubreportProcessingEvent IsNot Nothing
+            Dim withSubreports = params.Count > 0 AndAlso SubreportProcessingEvent IsNot Nothing
             For Each ds In DataSources.Where(Function(d) d.Value IsNot Nothing)
-                AddTable(lines, ds, "", Nothing, subs)
+                AddTable(lines, ds, "", Nothing, withSubreports)
             Next
             Return lines
         End Function
 
         ' Adds a source's header and rows; for a subreport (parent given) only the rows related to the parent row.
-        Private Sub AddTable(lines As List(Of String), ds As ReportDataSource, indent As String, parent As DataRow, subs As Boolean)
+        Private Sub AddTable(lines As List(Of String), ds As ReportDataSource, indent As String, parent As DataRow, withSubreports As Boolean)
             Dim props = ListBindingHelper.GetListItemProperties(ds.Value).Cast(Of PropertyDescriptor)().Where(
                 Function(p) p.PropertyType Is GetType(String) OrElse Not GetType(IEnumerable).IsAssignableFrom(p.PropertyType)).ToList()
             lines.Add("")
@@ -140,7 +140,7 @@ Namespace Microsoft.Reporting.WinForms
                 Dim row = If(TypeOf item Is DataRowView, CType(item, DataRowView).Row, Nothing)
                 If parent IsNot Nothing AndAlso row IsNot Nothing AndAlso Not Related(parent, row) Then Continue For
                 lines.Add(indent & String.Join(vbTab, props.Select(Function(p) Convert.ToString(p.GetValue(item)).Replace(vbCr, " ").Replace(vbLf, " ").Replace(vbTab, " "))))
-                If subs AndAlso row IsNot Nothing Then Subreport(lines, row, indent & vbTab)
+                If withSubreports AndAlso row IsNot Nothing Then Subreport(lines, row, indent & vbTab)
             Next
         End Sub
 

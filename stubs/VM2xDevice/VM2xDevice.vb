@@ -68,9 +68,9 @@ Module VM2xDevice
             If c <> "" AndAlso Setting("mute").Contains(c.Substring(1)) Then Return
             Select Case c
                 Case "#S" : Reply(Setting("type") & " " & Setting("firmware") & " " & Setting("serial") & " " & Setting("calibrated") & "/a")
-                Case "#J" : Reply(List(Points, Function(p) p(0) & " " & Fit(p(1), 10) & " " & Fit(p(2), 10) & " " & p(3) & vbCr))
-                Case "#M" : Reply(List(Readings, Function(r) Reading(r, r(4))))
-                Case "#X" : Reply(If(Setting("type") = "VM25", List(KValues, Function(k) Reading(k, If(ModeOf(k(0)), "7"))), "no data/a"))
+                Case "#J" : Reply(ListReply(Points, Function(p) p(0) & " " & Fit(p(1), 10) & " " & Fit(p(2), 10) & " " & p(3) & vbCr))
+                Case "#M" : Reply(ListReply(Readings, Function(r) Reading(r, r(4))))
+                Case "#X" : Reply(If(Setting("type") = "VM25", ListReply(KValues, Function(k) Reading(k, If(ModeOf(k(0)), "7"))), "no data/a"))
                 Case "#K" : Points.Clear() : Save() : Reply("/a")
                 Case "#N" : Readings.Clear() : Save() : Reply("/a")
                 Case "#Y" : KValues.Clear() : Save() : Reply("/a")
@@ -114,7 +114,7 @@ Module VM2xDevice
     End Function
 
     ' "no data" for an empty list, else the records, each ending in CR, then "/a"
-    Function List(items As List(Of String()), format As Func(Of String(), String)) As String
+    Function ListReply(items As List(Of String()), format As Func(Of String(), String)) As String
         If items.Count = 0 Then Return "no data/a"
         Return String.Concat(items.Select(format)) & "/a"
     End Function

@@ -1,7 +1,7 @@
 Imports Res = VM2x_Measurement_Management.My.Resources.Resources
 
 ''' <summary>
-''' The device jobs against the stand-in device (stubs/VM2xDevice), which each test starts on /dev/ttyUSB0 of the
+''' The device functions tested against the stand-in device (stubs/VM2xDevice), which each test starts on /dev/ttyUSB0 of the
 ''' private /dev that tests/run gives the runner. Licensed paths begin behind CheckLicence; no key is ever made.
 ''' </summary>
 Public Class DeviceTests
@@ -46,17 +46,17 @@ Public Class DeviceTests
         Next
     End Sub
 
-    ''' <summary>GlobalerCode.GetVM2XData (a Friend module): its error text, "" when done; selector 0 points, 1 readings, 2 K(t) values.</summary>
-    Private Shared Function GetVM2XData(ByVal intSelector As Integer, ByRef data As Byte()) As String
+    ''' <summary>GlobalerCode.GetVM2XData (a Friend module): its error text, "" when done.</summary>
+    Private Shared Function GetVM2XData(ByVal selector As GlobalerCode.DataSelector, ByRef data As Byte()) As String
         Dim method = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.GlobalerCode").GetMethod("GetVM2XData")
-        Dim args() As Object = {Port, Nothing, [Enum].ToObject(method.GetParameters()(2).ParameterType, intSelector)}
+        Dim args() As Object = {Port, Nothing, selector}
         GetVM2XData = method.Invoke(Nothing, args)
         data = args(1)
     End Function
 
-    Private Shared Function Download(ByVal intSelector As Integer) As Byte()
+    Private Shared Function Download(ByVal selector As GlobalerCode.DataSelector) As Byte()
         Dim data() As Byte = Nothing
-        Assert.Equal("", GetVM2XData(intSelector, data))
+        Assert.Equal("", GetVM2XData(selector, data))
         Return data
     End Function
 
@@ -80,9 +80,9 @@ Public Class DeviceTests
             Assert.Equal({"VM25 #123456:" & vbNewLine & Res.strActivationNotice, Res.strActivationNotice}, boxes.Texts)
 
             ' behind CheckLicence: the download as tsbtnRefresh_Click makes it
-            CallPrivate(frm, "StoreMeasurementPoints", Download(0))
-            CallPrivate(frm, "StoreMeasurements", Download(2), True)
-            CallPrivate(frm, "StoreMeasurements", Download(1), False)
+            CallPrivate(frm, "StoreMeasurementPoints", Download(GlobalerCode.DataSelector.MeasurementPoints))
+            CallPrivate(frm, "StoreMeasurements", Download(GlobalerCode.DataSelector.KtValues), True)
+            CallPrivate(frm, "StoreMeasurements", Download(GlobalerCode.DataSelector.Measurements), False)
             Assert.Equal("0000000000000101 PUMP 1     MOTOR DE   0;0000000000000102 PUMP 1     MOTOR NDE  4;0000000000000103 6", TestDatabase.Scalar("SELECT group_concat(ID || ' ' || CASE WHEN ID LIKE '%103' THEN '' ELSE Bezeichnung_1 || ' ' || Bezeichnung_2 || ' ' END || Messmodus, ';') FROM Messtellen"))
             Assert.Equal("0000000000000101 2013-03-10 07:05 2.345 3.316 mm/s 0;0000000000000101 2013-04-10 07:10 2.871 4.06 mm/s 0;0000000000000103 2013-04-11 08:00 1480 1480 1/min 0;0000000000000102 2013-03-01 08:00 11 15.56 m/s^2 1",
                          TestDatabase.Scalar("SELECT group_concat(Messstelle || ' ' || substr(Datum, 1, 16) || ' ' || printf('%g %g', Effektivwert, Spitzenwert) || ' ' || Einheit || ' ' || BasisKt, ';') FROM (SELECT * FROM Messwerte ORDER BY BasisKt, Datum)"))
@@ -93,7 +93,7 @@ Public Class DeviceTests
     Public Sub ADownloadThatStopsBeforeItsEndIsAnError()
         Dim data() As Byte = Nothing
         Using dev As New Device("mute=J")
-            Assert.NotEqual("", GetVM2XData(0, data))
+            Assert.NotEqual("", GetVM2XData(GlobalerCode.DataSelector.MeasurementPoints, data))
         End Using
     End Sub
 

@@ -226,8 +226,8 @@ Public Class MainFormTests
     Public Sub MimosaCodeIsBuiltFromItsParts()
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm()
             Dim tAxis As Type = GetType(frmMain).GetNestedType("Messachslage", Reflection.BindingFlags.NonPublic)
-            Assert.Equal("M1XX005AC090RN", CallPrivate(frm, "MIMOSA", "M1", "5", "90", [Enum].ToObject(tAxis, 0), True))
-            Assert.Equal("PUMP1XXXACXXXXR", CallPrivate(frm, "MIMOSA", "PUMP1", "0", "-", [Enum].ToObject(tAxis, 5), False))
+            Assert.Equal("M1XX005AC090RN", CallPrivate(frm, "MIMOSA", "M1", "5", "90", [Enum].Parse(tAxis, "radial"), True))
+            Assert.Equal("PUMP1XXXACXXXXR", CallPrivate(frm, "MIMOSA", "PUMP1", "0", "-", [Enum].Parse(tAxis, "Unbekannt"), False))
         End Using
     End Sub
 

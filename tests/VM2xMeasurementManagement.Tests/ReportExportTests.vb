@@ -7,17 +7,17 @@ Public Class ReportExportTests
     Implements IDisposable
 
     Private ReadOnly strDir As String = Path.Combine(Path.GetTempPath(), "vm2x-out-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly strPath As String = Environment.GetEnvironmentVariable("PATH")
+    Private ReadOnly strSavedPATH As String = Environment.GetEnvironmentVariable("PATH")
 
     Public Sub New()
         Directory.CreateDirectory(strDir)
         ' Explorer, which the program opens after saving, is any program called explorer on the PATH.
         File.Copy("/bin/true", Path.Combine(strDir, "explorer"))
-        Environment.SetEnvironmentVariable("PATH", strDir & ":" & strPath)
+        Environment.SetEnvironmentVariable("PATH", strDir & ":" & strSavedPATH)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Environment.SetEnvironmentVariable("PATH", strPath)
+        Environment.SetEnvironmentVariable("PATH", strSavedPATH)
         Directory.Delete(strDir, True)
     End Sub
 

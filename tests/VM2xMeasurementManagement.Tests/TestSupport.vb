@@ -4,7 +4,7 @@ Imports System.Data.SqlServerCe
 <Assembly: DisposeForms>
 
 ''' <summary>
-''' After every test of the assembly: disposes the forms a job left open and the program's default form instances
+''' After every test of the assembly: disposes the forms a test left open and the program's default form instances
 ''' (My.Forms), so that no form is left to the finalizer when the test domain unloads (a form finalized then may throw
 ''' on the finalizer thread, and the runner ends before its summary).
 ''' </summary>
