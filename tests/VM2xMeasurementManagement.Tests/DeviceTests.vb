@@ -46,12 +46,9 @@ Public Class DeviceTests
         Next
     End Sub
 
-    ''' <summary>GlobalerCode.GetVM2XData (a Friend module): its error text, "" when done.</summary>
+    ''' <summary>GlobalerCode.GetVM2XData on Port: its error text, "" when done.</summary>
     Private Shared Function GetVM2XData(ByVal selector As GlobalerCode.DataSelector, ByRef data As Byte()) As String
-        Dim method = GetType(frmMain).Assembly.GetType("VM2x_Measurement_Management.GlobalerCode").GetMethod("GetVM2XData")
-        Dim args() As Object = {Port, Nothing, selector}
-        GetVM2XData = method.Invoke(Nothing, args)
-        data = args(1)
+        Return GlobalerCode.GetVM2XData(Port, data, selector)
     End Function
 
     Private Shared Function Download(ByVal selector As GlobalerCode.DataSelector) As Byte()
