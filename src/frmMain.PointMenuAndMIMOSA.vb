@@ -128,6 +128,9 @@ Partial Public Class frmMain
             ' EndEdit must run before Update, or the edit still open in the grid is not written.
             MesstellenBindingSource.EndEdit()
             MesstellenTableAdapter.Update(VM2XDataSet)
+            ' The bound detail controls read the changed rows again; otherwise they keep the old site
+            ' and write it back when the form validates them, as it does on closing.
+            MesstellenBindingSource.ResetBindings(False)
             cmsMesstellen.Hide()
             Refresh()
             ' The position is restored because the update and the refresh can move the current

@@ -270,6 +270,10 @@ Public Class MainFormTests
     <Fact>
     Public Sub ExitSavesPendingEditsAndTheTreeState()
         Using boxes As New MessageBoxes, frm As frmMain = StartWithDemoData()
+            ' the current point moved to another site
+            frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(3), "3-2")
+            frm.tscbxNeuerMessort.SelectedIndex = 5
+            Assert.Equal(6, CInt(frm.MessOrtIDComboBox.SelectedValue))
             ' a box typed into and not left
             frm.tvMain.SelectedNode = Node(frm.tvMain.Nodes(1), "1-3")
             frm.txtProjektverantwortlicher.Focus()
@@ -282,6 +286,7 @@ Public Class MainFormTests
         End Using
         Assert.Equal(1, Count("Projekte WHERE Beschreibung = 'pending'"))
         Assert.Equal(1, Count("Projekte WHERE ProjektID = 3 AND Projektverantwortlicher = 'typed'"))
+        Assert.Equal(6, CInt(TestDatabase.Scalar("SELECT MessOrtID FROM Messtellen WHERE lfdNr = 2")))
         Using boxes As New MessageBoxes, frm As frmMain = StartMainForm(False)
             Assert.True(frm.tvMain.Nodes(1).IsExpanded)
             Assert.True(Node(frm.tvMain.Nodes(1), "1-2").IsExpanded)
